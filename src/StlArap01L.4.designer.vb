@@ -1,0 +1,4 @@
+Partial Class StlArap01L
+    Inherits CALRENOR.SC.UI.SCView
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class StlArap04L
+    Inherits CALRENOR.SC.UI.SCView
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class StlDcn02P
+    Inherits CALRENOR.SC.UI.SCView
+
+End Class

@@ -1,0 +1,6 @@
+Imports CALRENOR.SC.UI
+
+Partial Class StlInv31M
+    Inherits UI.SCView
+
+End Class
