@@ -13,6 +13,21 @@ Imports DevExpress.XtraReports.UI
 Partial Public Class StlPay31M
     Inherits CALRENOR.SC.UI.SCView
 
+    Sub PrintData()
+        ' Print needs a loaded payment. The payment and customer codes are the only print
+        ' arguments.
+        If Trim(INV_NO.Text) = "" Then
+            MsgBox("Please search Payment")
+            Exit Sub
+        End If
+        Dim args() As Object = {INV_NO.Text, CUST_CD.Text}
+        Try
+            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlPay31M", "Print", args, AddressOf printOnCompleted)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
     Private Sub printOnCompleted(ByVal sender As System.Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
         Dim ds As DataSet = e.Result
         Dim dr As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)

@@ -1,4 +1,0 @@
-Partial Class StlArap01L
-    Inherits CALRENOR.SC.UI.SCView
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class StlArap04L
-    Inherits CALRENOR.SC.UI.SCView
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class StlDcn02P
-    Inherits CALRENOR.SC.UI.SCView
-
-End Class

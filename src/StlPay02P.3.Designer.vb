@@ -1,4 +1,0 @@
-Partial Class StlPay02P
-    Inherits CALRENOR.SC.UI.SCView
-
-End Class
