@@ -18,6 +18,7 @@ Public Class MainForm
         ClientSessionInfo.SignIn()
         Text = "Settlement - " & ClientSessionInfo.OfficeCode & " " & ClientSessionInfo.UserId
         IsMdiContainer = True
+        Size = New Size(1280, 860)
         WindowState = FormWindowState.Maximized
 
         Dim menu As New MenuStrip()
