@@ -130,6 +130,59 @@ Partial Public Class StlArap04L
         End If
     End Sub
 
+    Public Sub PrintData()
+        ' Appending "" turns a Nothing selection into an empty string, so an unset report type is caught too.
+        If S_RPT_TYPE.SelectedValue & "" = "" Then
+            MsgBox("Please Select Report Type!")
+            S_RPT_TYPE.Focus()
+            Return
+        End If
+
+        Try
+            WCF.WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlArap04L", "Print", ConvertToDataset(), AddressOf print_OnCompleted)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens the preview: report type C takes the combined statement, otherwise the search type picks the detail
+    ''' (D, B) or summary (S) layout. A refused print shows the server's message.
+    ''' </summary>
+    Sub print_OnCompleted(ByVal sender As Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
+        Dim ds As DataSet = e.Result
+        Dim drKeys As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
+
+        If drKeys("Status") = "SUCCESS" Then
+            Dim report As New DevExpress.XtraReports.UI.XtraReport
+
+            If S_RPT_TYPE.SelectedValue = "C" Then
+                report.LoadLayout(Common.ReportPath & "STL\StlArap04L_03.repx")
+            ElseIf S_PRT_TYPE.SelectedValue = "S" Then
+                report.LoadLayout(Common.ReportPath & "STL\StlArap04L_02.repx")
+                report.Parameters("TITLE").Value = "AR/AP Balance Summary List"
+            Else
+                report.LoadLayout(Common.ReportPath & "STL\StlArap04L_01.repx")
+                report.Parameters("OFFICE").Value = OFFICE_CD.SelectedValue
+                report.Parameters("PERIOD").Value = Mid(S_SLIP_YMD_FM.Text, 1, 4) & "-" & Mid(S_SLIP_YMD_FM.Text, 5, 2) & "-" & Mid(S_SLIP_YMD_FM.Text, 7, 2) & " ~ " &
+                                                    Mid(S_SLIP_YMD_TO.Text, 1, 4) & "-" & Mid(S_SLIP_YMD_TO.Text, 5, 2) & "-" & Mid(S_SLIP_YMD_TO.Text, 7, 2)
+                report.Parameters("BASIC").Value = Mid(S_BASIC_YMD.Text, 1, 4) & "-" & Mid(S_BASIC_YMD.Text, 5, 2) & "-" & Mid(S_BASIC_YMD.Text, 7, 2)
+                report.Parameters("ACCT").Value = S_ACCT_CD_FM.Text & " ~ " & S_ACCT_CD_TO.Text
+                report.Parameters("CUST").Value = IIf(Trim(S_CUST_NM.Text) = "", "All", "[" & S_CUST_CD.Text & "] " & S_CUST_NM.Text)
+                report.Parameters("TITLE").Value = "AR/AP Balance Detail List"
+            End If
+
+            ' Stops the preview from prompting for parameters that are already filled in.
+            report.RequestParameters = False
+            report.DataSource = Common.AdaptDataSourceForReport(ds)
+
+            Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+            printTool.ShowPreviewDialog()
+        Else
+            MsgBox(drKeys("StatusMessage"))
+        End If
+    End Sub
+
     Private Sub StlDcn01L_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         setDefaultValues()
     End Sub
@@ -140,6 +193,10 @@ Partial Public Class StlArap04L
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         SearchData()
+    End Sub
+
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        PrintData()
     End Sub
 
     Private Sub S_PRT_TYPE_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles S_PRT_TYPE.SelectedIndexChanged

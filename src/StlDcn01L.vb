@@ -133,7 +133,15 @@ Public Class StlDcn01L
 
     Private Sub target_onLoad(ByVal frmName As String, ByVal MblHbl As String, ByVal Mbl As String _
                               , ByVal SrNo As String, ByVal Svc As String)
-
+        Dim parent As IMainForm = Me.MdiParent
+        Dim fStlDcn01M As Object = parent.NavigateTo(frmName, NavigatedWindowModes.Normal, True)
+        If Not fStlDcn01M Is Nothing Then
+            fStlDcn01M.MBLHBL.Text = MblHbl & ""
+            fStlDcn01M.SVC_TYPE.SelectedValue = Svc & ""
+            fStlDcn01M.ORGN_HBL_NO.Text = Mbl & ""
+            fStlDcn01M.HBL_NO.Text = SrNo & ""
+            fStlDcn01M.btnSearch_Click(Me, EventArgs.Empty)
+        End If
     End Sub
     Private Sub target_onLoad2(ByVal frmName As String, ByVal Svc As String, ByVal InvNo As String)
         Dim form As IMainForm = MdiParent

@@ -377,7 +377,7 @@ Partial Public Class StlDcn02P
             Dim fStlDcn31M As Object = parent.NavigateTo("StlDcn31M", NavigatedWindowModes.Normal, True)
             If Not fStlDcn31M Is Nothing Then
                 fStlDcn31M.S_MBL_NO.Text = GV1.GetRowCellValue(GV1.FocusedRowHandle, "MBL_NO") & ""
-                fStlDcn31M.S_SR_NO.Text = GV1.GetRowCellValue(GV1.FocusedRowHandle, "HBL_NO") & ""
+                fStlDcn31M.S_SR_NO.Text = GV1.GetRowCellValue(GV1.FocusedRowHandle, "SR_NO") & ""
                 fStlDcn31M.S_REQ_SVC.SelectedValue = GV1.GetRowCellValue(GV1.FocusedRowHandle, "SVC_TYPE") & ""
                 ' The HBL field is cleared so an earlier value does not narrow the new search.
                 fStlDcn31M.S_HBL_NO.Text = ""

@@ -153,7 +153,20 @@ Public Class StlInv01L
     End Sub
 
     Private Sub target_onLoad_Etc(ByVal frmName As String, ByVal mbl As String, ByVal inv As String, ByVal mngt As String, ByVal svc As String)
+        '목적 화면과 연결  
+        Dim target As CALRENOR.SC.UI.IMainForm = CType(Me.MdiParent, CALRENOR.SC.UI.IMainForm)
+        Dim wnd As Object = target.NavigateTo(frmName, NavigatedWindowModes.Normal, True)
 
+        If Not wnd Is Nothing Then
+
+            wnd.MBLHBL.Text = mbl
+            wnd.INV_NO.Text = inv
+            wnd.HBL_NO.Text = mngt
+            wnd.SVC_TYPE.SelectedValue = svc
+
+            ' The target form must expose MBLHBL, INV_NO, HBL_NO, SVC_TYPE and Search.
+            wnd.Search()
+        End If
     End Sub
 
 

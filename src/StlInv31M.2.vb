@@ -405,7 +405,7 @@ Partial Public Class StlInv31M
 
             Next
 
-            If currChk = bgv2.RowCount Then
+            If currChk = bgv2.RowCount AndAlso Enumerable.Range(0, bgv2.RowCount).Select(Function(h) bgv2.GetRowCellValue(h, "CURR_CD").ToString).Distinct().Count() > 1 Then
                 MsgBox("Currency exists more than one. Processing canceled! ==> " & currChk)
                 Exit Sub
             Else

@@ -66,7 +66,7 @@ Namespace CALRENOR.Biz
             Columns(ds, "INVOICE", "S", "")                                     ' StlArap family
             Columns(ds, "INVOICE", "S", "")                                     ' StlDcn family
             Columns(ds, "INVOICE", "S", "BILG_TYPE,BILG_RSN_CD,OPT_ITEM3,OPT_ITEM4") ' StlInv family
-            Columns(ds, "INVOICE", "S", "PAYFOR_CD,REQ_YMD,PAY_CURR")           ' StlPay family
+            Columns(ds, "INVOICE", "S", "PAYFOR_CD,REQ_YMD,PAY_CURR,CUST_TYPE") ' StlPay family
             Key(ds, "INVOICE", "INV_NO")
 
             Columns(ds, "FARE", "I", "FARE_SEQ")

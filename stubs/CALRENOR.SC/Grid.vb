@@ -57,6 +57,7 @@ Namespace CALRENOR.SC.UI
             _view = view
             CheckMarkColumn = New CheckMarkGridColumn(Me) With {.Caption = "", .ColumnEdit = New RepositoryItemCheckEdit}
             CType(CheckMarkColumn, GridColumn).FieldName = "CheckMarkSelection"
+            CheckMarkColumn.OptionsColumn.AllowEdit = False ' ticked by ViewClick below, not by the grid's check editor
             view.Columns.Add(CheckMarkColumn)
             CheckMarkColumn.VisibleIndex = 0
             AddHandler view.DataSourceChanged, Sub(s, e) EnsureColumn()

@@ -16,6 +16,8 @@ Namespace DevExpress.XtraGrid
             Controls.Add(Grid) : Controls.Add(Footer)
             AddHandler Grid.CellClick, Sub(s, e) ForwardClick(e, False)
             AddHandler Grid.CellDoubleClick, Sub(s, e) ForwardClick(e, True)
+            ' A double-click off the cells (e.g. on an empty grid) is still the view's DoubleClick.
+            AddHandler Grid.MouseDoubleClick, Sub(s, e) If Grid.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.None Then OnDoubleClick(EventArgs.Empty)
         End Sub
 
         ' Setting a DataTable rebinds the main view.
@@ -44,6 +46,7 @@ Namespace DevExpress.XtraGrid
             Dim v = TryCast(_mainView, GridView)
             If v IsNot Nothing AndAlso e.RowIndex >= 0 Then v.FocusedRowHandle = e.RowIndex
             If v IsNot Nothing AndAlso e.ColumnIndex >= 0 Then v.FocusedColumn = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            If v IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso Not dbl Then v.ToggleCheck()
             If dbl Then OnDoubleClick(EventArgs.Empty) Else OnClick(EventArgs.Empty)
         End Sub
 
@@ -281,6 +284,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
         Public Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
             SetRowCellValue(rowHandle, column.FieldName, value)
+        End Sub
+
+        ' A click on a check cell of an editable column ticks or unticks it, as the in-place check editor does.
+        Friend Sub ToggleCheck()
+            Dim c = FocusedColumn
+            If c Is Nothing OrElse Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly OrElse Not c.OptionsColumn.AllowEdit OrElse
+               c.OptionsColumn.ReadOnly OrElse Not TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse RowCount = 0 Then Return
+            Dim v = GetRowCellValue(FocusedRowHandle, c.FieldName)
+            SetRowCellValue(FocusedRowHandle, c.FieldName, Not (TypeOf v Is Boolean AndAlso CBool(v)))
         End Sub
 
         Friend Overrides Sub Bind(grid As DevExpress.XtraGrid.GridControl)

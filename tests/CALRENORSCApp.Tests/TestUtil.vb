@@ -64,8 +64,14 @@ Public Class ProgramRun
         Next
     End Sub
 
-    ''' <summary>Clicks (or double-clicks) the cell of the grid's row in the column of that field, as the user does.</summary>
+    ''' <summary>Clicks (or double-clicks) the cell of the grid's row in the column of that field, as the user does; row -1 clicks the empty grid.</summary>
     Public Sub ClickCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer, ByVal fieldName As String, Optional ByVal doubleClick As Boolean = False)
+        If row < 0 Then
+            ' Below the last row (an empty grid): the grid control itself is clicked.
+            GetType(Control).GetMethod(If(doubleClick, "OnDoubleClick", "OnClick"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+            Pump()
+            Return
+        End If
         Dim cells As DataGridView = CType(grid.Controls(0), DataGridView)
         Dim column As Integer = cells.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = fieldName).Index
         Dim method As String = If(doubleClick, "OnCellDoubleClick", "OnCellClick")
