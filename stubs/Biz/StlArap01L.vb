@@ -44,24 +44,12 @@ Namespace CALRENOR.Biz
             Dim summary As DataTable = NewTable("Data.WG2", "CUST_CD,CUST_NM,ARAP", "TOT_FCUR_AMT,TOT_LOC_AMT," & String.Join(",", Ages.Select(Function(a) a & "_FCUR_AMT," & a & "_LOC_AMT")))
             If type = "S" Then
                 For Each doc As DataRow In docs.Rows
-                    Dim row As DataRow = GroupRow(summary, doc, "CUST_CD,ARAP")
                     Dim age As String = Ages({0, 1, 1, 2, 2, 2, 3, 3, 3, 3, 3, 3, 4}(Math.Min(AgeMonths(doc("INV_YMD"), baseYmd), 12)))
-                    For Each cur As String In {"FCUR", "LOC"}
-                        row("TOT_" & cur & "_AMT") += doc("PEND_" & cur & "_AMT")
-                        row(age & "_" & cur & "_AMT") += doc("PEND_" & cur & "_AMT")
-                    Next
+                    AddAged(GroupRow(summary, doc, "CUST_CD,ARAP"), doc, "PEND_", age)
                 Next
                 docs.Rows.Clear()
             ElseIf type = "B" Then
-                Dim byBl As DataTable = docs.Clone()
-                For Each doc As DataRow In docs.Rows
-                    Dim row As DataRow = GroupRow(byBl, doc, "MNGT_NO,CUST_CD,ARAP,CURR_CD")
-                    If Txt(row("INV_NO")) <> Txt(doc("INV_NO")) Then row("INV_NO") = row("INV_NO") & ", " & doc("INV_NO")
-                    For Each col As String In DetailAmounts.Split(","c).Skip(1)
-                        row(col) += doc(col)
-                    Next
-                Next
-                docs = byBl
+                docs = Grouped(docs, "MNGT_NO,CUST_CD,ARAP,CURR_CD", DetailAmounts.Split(","c).Skip(1))
             End If
             If type = "C" Then docs.DefaultView.Sort = "CUST_CD, ARAP, INV_YMD, INV_NO"
             summary.DefaultView.Sort = "CUST_CD, ARAP"
@@ -82,6 +70,27 @@ Namespace CALRENOR.Biz
             Return row
         End Function
 
+        ''' <summary>Adds the source's amount pair (prefix & "FCUR_AMT", prefix & "LOC_AMT") to the row's TOT_ pair and to its pair of that age.</summary>
+        Friend Shared Sub AddAged(ByVal row As DataRow, ByVal source As DataRow, ByVal prefix As String, ByVal age As String)
+            For Each cur As String In {"FCUR", "LOC"}
+                row("TOT_" & cur & "_AMT") += source(prefix & cur & "_AMT")
+                row(age & "_" & cur & "_AMT") += source(prefix & cur & "_AMT")
+            Next
+        End Sub
+
+        ''' <summary>The table's rows summed per key (GroupRow): their INV_NOs joined, the amount columns added.</summary>
+        Friend Shared Function Grouped(ByVal table As DataTable, ByVal keys As String, ByVal amounts As IEnumerable(Of String)) As DataTable
+            Dim result As DataTable = table.Clone()
+            For Each source As DataRow In table.Rows
+                Dim row As DataRow = GroupRow(result, source, keys)
+                If Txt(row("INV_NO")) <> Txt(source("INV_NO")) Then row("INV_NO") = row("INV_NO") & ", " & source("INV_NO")
+                For Each col As String In amounts
+                    row(col) += source(col)
+                Next
+            Next
+            Return result
+        End Function
+
         ''' <summary>The documents that fit every filled criterion, one Data.WG1 row each, amounts as of the base date.</summary>
         Private Function Documents(ByVal ds As DataSet, ByVal arap As String, ByVal baseYmd As String) As DataTable
             Dim table As DataTable = NewTable("Data.WG1", "REQ_SVC,CUST_CD,CUST_NM,MNGT_NO,INV_NO,INV_YMD,ARAP,CURR_CD,SLIP_NO,SLIP_YMD,TAX_NO,PIC_NM", DetailAmounts)
@@ -94,7 +103,7 @@ Namespace CALRENOR.Biz
                     AndAlso Match(inv("SALES_CD"), Arg(ds, "S_SALES_CD")) AndAlso Match(inv("INV_NO"), Arg(ds, "S_INV_NO"), True) _
                     AndAlso Match(inv("CURR_CD"), Arg(ds, "S_CURR_CD"))) Then Continue For
                 If customers IsNot Nothing AndAlso Not customers.Contains(Txt(inv("CUST_CD"))) Then Continue For
-                If slip <> "" AndAlso (Txt(inv("SLIP_NO")) <> "") <> (slip = "Y") Then Continue For
+                If Not NumberFits(inv("SLIP_NO"), slip) Then Continue For
                 If local <> "" AndAlso (CodeValue("Customer", inv("CUST_CD"), "COUNTRY_CD") = CodeValue("Office", inv("OFFICE_CD"), "COUNTRY_CD")) <> (local = "L") Then Continue For
                 Dim amount() As Decimal = DocumentAmount(inv)
                 Dim type As String = If(Txt(inv("KIND")) = "AP" OrElse amount(0) < 0, "AP", "AR")
@@ -103,7 +112,7 @@ Namespace CALRENOR.Biz
                 Dim row As DataRow = table.NewRow()
                 CopyFields(inv, row)
                 row("CUST_NM") = CodeName("Customer", inv("CUST_CD"))
-                row("MNGT_NO") = If(Txt(inv("HBL_NO")) <> "", inv("HBL_NO"), inv("MBL_NO"))
+                row("MNGT_NO") = ManagementNo(inv)
                 row("ARAP") = type
                 row("TAX_NO") = inv("TAX_BILL_NO")
                 row("PIC_NM") = CodeName("User", If(Txt(inv("SALES_CD")) <> "", inv("SALES_CD"), inv("OP_CD")))
@@ -131,22 +140,11 @@ Namespace CALRENOR.Biz
             Return {Math.Round(amount(0), 2), Math.Round(amount(1), 2)}
         End Function
 
-        ''' <summary>{in the document's currency, local}: the RECEIPT rows of the document dated up to the base date.</summary>
-        Friend Shared Function Received(ByVal invNo As Object, ByVal baseYmd As String) As Decimal()
-            Dim rows = Data.Tables("RECEIPT").Rows.Cast(Of DataRow)().Where(Function(r) Txt(r("INV_NO")) = Txt(invNo) AndAlso InRange(r("RCV_YMD"), "", baseYmd)).ToList()
-            Return {rows.Sum(Function(r) CDec(r("RCV_AMT"))), rows.Sum(Function(r) CDec(r("RCV_LOC_AMT")))}
-        End Function
-
         ''' <summary>Nothing for no customer; type G: the customers of that group (GRP_CD); else the code itself.</summary>
         Friend Shared Function CustomerCodes(ByVal type As String, ByVal code As String) As List(Of String)
             If code = "" Then Return Nothing
             If type <> "G" Then Return New List(Of String) From {code}
             Return Data.Tables("CODE").Rows.Cast(Of DataRow)().Where(Function(r) Txt(r("CODE_TYPE")) = "Customer" AndAlso (Match(r("GRP_CD"), code) AndAlso Txt(r("GRP_CD")) <> "" OrElse Match(r("CODE"), code))).Select(Function(r) Txt(r("CODE"))).ToList()
-        End Function
-
-        Friend Shared Function CodeValue(ByVal codeType As String, ByVal code As Object, ByVal column As String) As String
-            Dim row As DataRow = Data.Tables("CODE").Rows.Find(New Object() {codeType, Txt(code)})
-            Return If(row Is Nothing, "", Txt(row(column)))
         End Function
 
         ''' <summary>Whole months from the date to the base date (0 within the first month; never below 0).</summary>

@@ -40,25 +40,13 @@ Namespace CALRENOR.Biz
                                                 "MON3_FCUR_AMT,MON3_LOC_AMT,MON4_FCUR_AMT,MON4_LOC_AMT,MON5_FCUR_AMT,MON5_LOC_AMT")
             If type = "S" Then
                 For Each line As DataRow In lines.Rows
-                    Dim row As DataRow = StlArap01L.GroupRow(summary, line, "CUST_CD")
                     Dim age As String = "MON" & (Math.Min(StlArap01L.AgeMonths(line("SLIP_YMD"), Arg(ds, "S_BASIC_YMD")), 4) + 1)
-                    For Each cur As String In {"FCUR", "LOC"}
-                        row("TOT_" & cur & "_AMT") += line("BAL_" & cur & "_AMT")
-                        row(age & "_" & cur & "_AMT") += line("BAL_" & cur & "_AMT")
-                    Next
+                    StlArap01L.AddAged(StlArap01L.GroupRow(summary, line, "CUST_CD"), line, "BAL_", age)
                 Next
                 lines.Rows.Clear()
                 summary.DefaultView.RowFilter = "TOT_FCUR_AMT <> 0 OR TOT_LOC_AMT <> 0" ' settled customers are left out
             ElseIf type = "B" Then
-                Dim byBl As DataTable = lines.Clone()
-                For Each line As DataRow In lines.Rows
-                    Dim row As DataRow = StlArap01L.GroupRow(byBl, line, "CUST_CD,MNGT_NO,CURR_CD")
-                    If Txt(row("INV_NO")) <> Txt(line("INV_NO")) Then row("INV_NO") = row("INV_NO") & ", " & line("INV_NO")
-                    For Each col As String In Amounts.Split(","c)
-                        row(col) += line(col)
-                    Next
-                Next
-                lines = byBl
+                lines = StlArap01L.Grouped(lines, "CUST_CD,MNGT_NO,CURR_CD", Amounts.Split(","c))
             End If
             lines.DefaultView.Sort = If(type = "C", "CUST_CD, SLIP_YMD, SLIP_NO", "SLIP_YMD, SLIP_NO, SLIP_SEQ")
             summary.DefaultView.Sort = "CUST_CD"
@@ -79,11 +67,11 @@ Namespace CALRENOR.Biz
                 Dim inv As DataRow = Data.Tables("INVOICE").Rows.Find(Txt(slip("INV_NO")))
                 If (Arg(ds, "S_SYS") <> "" OrElse Arg(ds, "S_REQ_SVC") <> "") AndAlso
                    (inv Is Nothing OrElse Not Match(inv("SYS"), Arg(ds, "S_SYS")) OrElse Not Match(inv("REQ_SVC"), Arg(ds, "S_REQ_SVC"))) Then Continue For
-                Dim paid() As Decimal = StlArap01L.Received(slip("INV_NO"), Arg(ds, "S_BASIC_YMD"))
+                Dim paid() As Decimal = Received(slip("INV_NO"), Arg(ds, "S_BASIC_YMD"))
                 Dim row As DataRow = table.NewRow()
                 CopyFields(slip, row)
                 row("CUST_NM") = CodeName("Customer", slip("CUST_CD"))
-                If inv IsNot Nothing Then row("MNGT_NO") = If(Txt(inv("HBL_NO")) <> "", inv("HBL_NO"), inv("MBL_NO"))
+                If inv IsNot Nothing Then row("MNGT_NO") = ManagementNo(inv)
                 row("FCUR_AMT") = slip("DR_AMT") + slip("CR_AMT") : row("LOC_AMT") = slip("DR_LOC_AMT") + slip("CR_LOC_AMT")
                 row("RNPAY_FCUR_AMT") = paid(0) : row("RNPAY_LOC_AMT") = paid(1)
                 row("BAL_FCUR_AMT") = row("FCUR_AMT") - paid(0) : row("BAL_LOC_AMT") = row("LOC_AMT") - paid(1)

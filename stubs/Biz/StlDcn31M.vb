@@ -15,54 +15,38 @@ Namespace CALRENOR.Biz
         ''' <summary>{service, MBL, S/R, HBL, note no}: Data.WG1, the session office's notes matching every filled value; AMOUNT = debit - credit.</summary>
         Public Function Search(ByVal svc As String, ByVal mblNo As String, ByVal srNo As String, ByVal hblNo As String, ByVal invNo As String) As DataSet
             Dim wg1 As DataTable = NewTable("Data.WG1", "INV_NO,CUST_CD,CUST_NM,CURR_CD,MBL_NO,HBL_NO,REQ_SVC,SR_NO", "AMOUNT")
-            For Each doc As DataRow In StlDcn01L.Notes(StlDcn01L.SessionOffice())
-                If Not (Match(doc("REQ_SVC"), svc) AndAlso Match(doc("MBL_NO"), mblNo) AndAlso Match(doc("SR_NO"), srNo) _
-                    AndAlso (Match(doc("HBL_NO"), hblNo) OrElse Match(doc("ORGN_HBL_NO"), hblNo)) AndAlso Match(doc("INV_NO"), invNo)) Then Continue For
-                Dim row As DataRow = wg1.Rows.Add()
-                StlDcn01L.Fill(doc, row)
-                row("AMOUNT") = StlDcn01L.Net(doc, "FARE_AMT")
-            Next
-            Return Ok(wg1)
+            Return Ok(ManagementList(wg1, "DC", svc, mblNo, srNo, hblNo, invNo, Function(doc) StlDcn01L.Net(doc, "FARE_AMT")))
         End Function
 
         ''' <summary>The screen (request "Data" INV_NO): header "Data" and the note's lines Data.WG2.</summary>
         Public Function Search_Detail(ByVal request As DataSet) As DataSet
-            Dim doc As DataRow = StlDcn01L.Note(Arg(request, "INV_NO"))
+            Dim doc As DataRow = Document("DC", Arg(request, "INV_NO"))
             If doc Is Nothing Then Return Fail("D/C note " & Arg(request, "INV_NO") & " does not exist.")
             Dim header As DataTable = NewTable("Data", HeaderColumns)
             Dim head As DataRow = header.Rows.Add()
-            StlDcn01L.Fill(doc, head)
+            Fill(doc, head)
             head("CUST_PIC_NM") = CodeName("CustomerPic", doc("CUST_PIC_CD"))
             head("DEPT_NM") = CodeName("Organization", doc("DEPT_CD"))
-            head("PL_CONFIRM_NM") = If(Txt(doc("PL_CONFIRM")) = "Y", "YES", "NO")
+            head("PL_CONFIRM_NM") = YesNo(doc("PL_CONFIRM"))
             Dim wg2 As DataTable = NewTable("Data.WG2", LineColumns, LineNumbers)
-            For Each line As DataRow In StlDcn01L.Lines(doc("INV_NO"))
-                Dim row As DataRow = wg2.Rows.Add()
-                StlDcn01L.Fill(line, row)
-                For Each name As String In {"ORGN_HBL_NO", "PERF_YMD", "EX_IM_TYPE", "SR_NO"}
-                    row(name) = Txt(doc(name))
-                Next
-                row("MBL_HBL_TYPE") = If(Txt(line("HBL_NO")) = "", "M", "H")
-                row("MNGT_NO") = Txt(line(If(Txt(line("HBL_NO")) = "", "MBL_NO", "HBL_NO")))
+            For Each line As DataRow In Lines(doc("INV_NO"))
+                Dim row As DataRow = LineRow(wg2, line, doc)
                 row("DISP_BL_NO") = row("MNGT_NO")
-                row("INV_SEQ") = wg2.Rows.Count.ToString()
-                row("ISDTRS_YN") = "N"
                 Dim side As String = If(Txt(line("SELL_BUY_TYPE")) = "S", "DR", "CR")
                 row(side & "_AMT") = Nz(line("FARE_AMT")) : row(side & "_LOC_AMT") = Nz(line("FARE_LOC_AMT"))
-                If Txt(line("CURR_CD")) = "USD" Then row("USD_EXRT") = Nz(line("EXRT")) : row("FARE_USD_AMT") = Nz(line("FARE_AMT"))
             Next
             Return Ok(header, wg2)
         End Function
 
         ''' <summary>{flag, request}: refuses a note that has a slip or is PL-confirmed, and lines not on it.</summary>
         Public Function SaveChk(ByVal flag As String, ByVal request As DataSet) As DataSet
-            Dim doc As DataRow = StlDcn01L.Note(Arg(request, "INV_NO"))
+            Dim doc As DataRow = Document("DC", Arg(request, "INV_NO"))
             If doc Is Nothing Then Return Fail("D/C note " & Arg(request, "INV_NO") & " does not exist.")
             If Txt(doc("SLIP_NO")) <> "" Then Return Fail("Slip No is already exist! (" & Txt(doc("SLIP_NO")) & ")")
             If Txt(doc("PL_CONFIRM")) = "Y" Then Return Fail("PL-Confirm 'YES' can not be saved.")
-            Dim own As List(Of DataRow) = StlDcn01L.Lines(doc("INV_NO"))
+            Dim own As List(Of DataRow) = Lines(doc("INV_NO"))
             For Each row As DataRow In request.Tables("WG2").Rows
-                If Not own.Contains(Data.Tables("FARE").Rows.Find(CInt(Nz(row("FARE_SEQ"))))) Then Return Fail("Freight " & Txt(row("FARE_SEQ")) & " is not on D/C note " & Txt(doc("INV_NO")) & ".")
+                If Not own.Contains(FareLine(row("FARE_SEQ"))) Then Return Fail("Freight " & Txt(row("FARE_SEQ")) & " is not on D/C note " & Txt(doc("INV_NO")) & ".")
             Next
             Return Ok()
         End Function
@@ -70,53 +54,35 @@ Namespace CALRENOR.Biz
         ''' <summary>{flag, request}: writes the header fields and makes the ticked lines (request WG2) exactly the note's lines.</summary>
         Public Function Save(ByVal flag As String, ByVal request As DataSet) As DataSet
             Dim check As DataSet = SaveChk(flag, request)
-            If Txt(check.Tables("KEY_VALUE_PAIRS").Rows(0)("Status")) <> "SUCCESS" Then Return check
-            Dim ticked As List(Of DataRow) = request.Tables("WG2").Rows.Cast(Of DataRow)().Select(Function(r) Data.Tables("FARE").Rows.Find(CInt(Nz(r("FARE_SEQ"))))).ToList()
+            If Not Succeeded(check) Then Return check
+            Dim ticked As List(Of DataRow) = request.Tables("WG2").Rows.Cast(Of DataRow)().Select(Function(r) FareLine(r("FARE_SEQ"))).ToList()
             If ticked.Count = 0 Then Return Fail("Check the Freight!")
-            Dim doc As DataRow = StlDcn01L.Note(Arg(request, "INV_NO"))
+            Dim doc As DataRow = Document("DC", Arg(request, "INV_NO"))
             For Each name As String In {"INV_YMD", "PRE_SLIP_YYMM", "PTN_INV_NO", "CUST_PIC_CD", "ADD_YN", "DEPT_CD", "RMK", "BANK_INFO", "TAX_RMK"}
                 doc(name) = NullIfEmpty(Arg(request, name))
             Next
-            For Each line As DataRow In StlDcn01L.Lines(doc("INV_NO")).Except(ticked)
-                line("INV_NO") = DBNull.Value
-            Next
-            For Each line As DataRow In ticked
-                line("INV_NO") = doc("INV_NO")
-            Next
-            DataStore.Save()
-            Dim result As DataTable = NewTable("SearchResult.Data", "INV_NO")
-            result.Rows.Add(Txt(doc("INV_NO")))
-            Return Reply("SUCCESS", "", Txt(doc("INV_NO")), result)
+            Return SaveLines(doc, ticked)
         End Function
 
         ''' <summary>Deletes the note (request "Data" INV_NO) and frees its lines; refuses one with a slip or PL-confirmed.</summary>
         Public Function Delete(ByVal request As DataSet) As DataSet
-            Dim doc As DataRow = StlDcn01L.Note(Arg(request, "INV_NO"))
-            If doc Is Nothing Then Return Fail("D/C note " & Arg(request, "INV_NO") & " does not exist.")
-            If Txt(doc("SLIP_NO")) <> "" Then Return Fail("Slip No is already exist!")
-            If Txt(doc("PL_CONFIRM")) = "Y" Then Return Fail("PL-Confirm 'YES' can not be deleted.")
-            For Each line As DataRow In StlDcn01L.Lines(doc("INV_NO"))
-                line("INV_NO") = DBNull.Value
-            Next
-            doc.Delete()
-            DataStore.Save()
-            Return Ok()
+            Return DeleteDocument("DC", Arg(request, "INV_NO"), "D/C note {0} does not exist.")
         End Function
 
         ''' <summary>{note no}: Data.HEAD (the note with its B/L data and totals) and Data.DETAIL (its lines), which the layout lists.</summary>
         Public Function Print(ByVal invNo As String) As DataSet
-            Dim doc As DataRow = StlDcn01L.Note(invNo)
+            Dim doc As DataRow = Document("DC", invNo)
             If doc Is Nothing Then Return Fail("D/C note " & Txt(invNo) & " does not exist.")
             Dim head As DataTable = NewTable("Data.HEAD", "INV_NO,INV_YMD,CUST_CD,CUST_NM,CUST_PIC_NM,PTN_INV_NO,REQ_SVC,MBL_NO,HBL_NO,SR_NO,POL_CD,POD_CD,ETD,ETA,SHPR,CNEE,VSL,VOY,CURR_CD,BANK_INFO,RMK",
                                             "CHB_WGT,MSRMT,DR_AMT,CR_AMT,BAL_AMT")
             Dim h As DataRow = head.Rows.Add()
-            StlDcn01L.Fill(doc, h)
+            Fill(doc, h)
             h("CUST_PIC_NM") = CodeName("CustomerPic", doc("CUST_PIC_CD"))
             h("DR_AMT") = StlDcn01L.Side(doc, "FARE_AMT", True) : h("CR_AMT") = StlDcn01L.Side(doc, "FARE_AMT", False) : h("BAL_AMT") = StlDcn01L.Net(doc, "FARE_AMT")
             Dim detail As DataTable = NewTable("Data.DETAIL", "FARE_CD,FARE_NM,CURR_CD,SELL_BUY_TYPE,FARE_RMK", "PKG,UNIT_PRC,EXRT,DR_AMT,CR_AMT,FARE_LOC_AMT")
-            For Each line As DataRow In StlDcn01L.Lines(invNo)
+            For Each line As DataRow In Lines(invNo)
                 Dim row As DataRow = detail.Rows.Add()
-                StlDcn01L.Fill(line, row)
+                Fill(line, row)
                 row(If(Txt(line("SELL_BUY_TYPE")) = "S", "DR_AMT", "CR_AMT")) = Nz(line("FARE_AMT"))
             Next
             Return Ok(head, detail)

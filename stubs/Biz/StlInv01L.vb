@@ -1,6 +1,4 @@
 ' Stand-in for the business server's StlInv01L (invoice search), with the invoice lookups the StlInv* classes share.
-Imports System.Configuration
-
 Namespace CALRENOR.Biz
 
     ''' <summary>Invoice search: the office's AR invoices that match every criterion the user filled.</summary>
@@ -16,7 +14,7 @@ Namespace CALRENOR.Biz
             Dim wg1 As DataTable = NewTable("Data.WG1", "INV_NO,CUST_CD,CUST_NM,MBL_NO,SR_NO,HBL_NO,ORGN_HBL_NO,ST_YMD,PERF_YMD,ETD,ETA," &
                                             "POL_CD,POD_CD,OFFICE_CD,SLIP_NO,TAX_BILL_NO,SVC_TYPE,MBL_HBL_TYPE", "FARE_LOC_AMT")
             wg1.Columns.Add("SEQ", GetType(Integer))
-            For Each inv As DataRow In Invoices(officeCode)
+            For Each inv As DataRow In OfficeDocuments("AR", officeCode)
                 If Not (InRange(inv(If(a("S_YMD_TYPE") = "P", "PERF_YMD", "INV_YMD")), a("DATE_FROM"), a("DATE_TO")) AndAlso
                         CustomerFits(inv, a("S_CUST_TYPE"), a("CUST_CD")) AndAlso Match(inv("REQ_SVC"), a("SVC_TYPE")) AndAlso
                         Match(inv("MBL_NO"), a("MBL_NO"), True) AndAlso
@@ -36,45 +34,17 @@ Namespace CALRENOR.Biz
                 row("SVC_TYPE") = Txt(inv("REQ_SVC"))
                 row("SLIP_NO") = NullIfEmpty(Txt(inv("SLIP_NO")))
                 row("TAX_BILL_NO") = NullIfEmpty(Txt(inv("TAX_BILL_NO")))
-                row("FARE_LOC_AMT") = Lines(inv).Sum(Function(f) Nz(f("FARE_LOC_AMT")))
+                row("FARE_LOC_AMT") = Lines(inv("INV_NO")).Sum(Function(f) Nz(f("FARE_LOC_AMT")))
                 wg1.Rows.Add(row)
             Next
             Return Ok(wg1)
         End Function
 
-        ''' <summary>The AR invoices of an office, by invoice date and number.</summary>
-        Friend Shared Function Invoices(ByVal officeCode As String) As List(Of DataRow)
-            Return Data.Tables("INVOICE").Rows.Cast(Of DataRow)().Where(Function(r) Txt(r("KIND")) = "AR" AndAlso Match(r("OFFICE_CD"), officeCode)) _
-                .OrderBy(Function(r) Txt(r("INV_YMD"))).ThenBy(Function(r) Txt(r("INV_NO"))).ToList()
-        End Function
-
-        ''' <summary>The AR invoice of this number, Nothing when there is none.</summary>
-        Friend Shared Function Invoice(ByVal invNo As String) As DataRow
-            Dim row As DataRow = Data.Tables("INVOICE").Rows.Find(Txt(invNo))
-            Return If(row IsNot Nothing AndAlso Txt(row("KIND")) = "AR", row, Nothing)
-        End Function
-
-        ''' <summary>The freight lines on an invoice, in line order.</summary>
-        Friend Shared Function Lines(ByVal inv As DataRow) As List(Of DataRow)
-            Return Data.Tables("FARE").Rows.Cast(Of DataRow)().Where(Function(f) Txt(f("INV_NO")) = Txt(inv("INV_NO"))) _
-                .OrderBy(Function(f) CInt(f("FARE_SEQ"))).ToList()
-        End Function
-
         ''' <summary>True for an empty code; type "G": the invoice's customer belongs to that group; else it is that customer.</summary>
         Friend Shared Function CustomerFits(ByVal inv As DataRow, ByVal custType As String, ByVal custCd As String) As Boolean
             If custType <> "G" Then Return Match(inv("CUST_CD"), custCd)
-            Dim cust As DataRow = Data.Tables("CODE").Rows.Find(New Object() {"Customer", Txt(inv("CUST_CD"))})
-            Return Txt(custCd) = "" OrElse (cust IsNot Nothing AndAlso Match(cust("GRP_CD"), custCd) AndAlso Txt(cust("GRP_CD")) <> "")
-        End Function
-
-        ''' <summary>The signed-in user's office (the program's setting OfficeCode), for calls that do not send it.</summary>
-        Friend Shared Function SessionOffice() As String
-            Return If(ConfigurationManager.AppSettings("OfficeCode"), "")
-        End Function
-
-        ''' <summary>"YES" / "NO" for a PL-confirm flag.</summary>
-        Friend Shared Function YesNo(ByVal flag As Object) As String
-            Return If(Txt(flag) = "Y", "YES", "NO")
+            Dim group As String = CodeValue("Customer", inv("CUST_CD"), "GRP_CD")
+            Return Txt(custCd) = "" OrElse (group <> "" AndAlso Match(group, custCd))
         End Function
 
     End Class

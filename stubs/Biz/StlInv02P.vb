@@ -34,39 +34,23 @@ Namespace CALRENOR.Biz
         ''' item name (FARE_GRP_GB), where chosen, goes onto its invoice's lines of that currency.</summary>
         Public Function Save(ByVal status As String, ByVal request As DataSet) As DataSet
             Dim rows As List(Of DataRow) = Ticked(request)
-            Dim invs As List(Of DataRow) = rows.Select(Function(r) StlInv01L.Invoice(Txt(r("INV_NO")))).Distinct().ToList()
-            If rows.Count = 0 Then Return Fail("Please select at least one fare!")
-            If invs.Contains(Nothing) Then Return Fail("INVOICE does not exist.")
-            If invs.Any(Function(i) Txt(i("SLIP_NO")) <> "" OrElse Txt(i("TAX_BILL_NO")) <> "") Then Return Fail("Slip-no or Tax-no exist. Process canceled!")
-            If invs.Select(Function(i) Txt(i("CUST_CD"))).Distinct().Count() > 1 Then Return Fail("Customer exists more than one. Processing canceled!")
-            If invs.Any(Function(i) Txt(i("PL_CONFIRM")) = "N") Then Return Fail("PL-Confirm 'NO' base cannot generate the Group Invoice.")
-            If invs.Any(Function(i) Txt(i("INV_GRP_NO")) <> "") Then
-                Return Fail("Group invoice data that already exists." & vbNewLine & "Please you have to delete and re-worked.")
-            End If
-            Dim grpNo As String = NewNumber(Data.Tables("INVOICE"), "INV_GRP_NO", "GR" & Today.ToString("yyMM"))
-            For Each inv As DataRow In invs
-                inv("INV_GRP_NO") = grpNo
-            Next
-            For Each r As DataRow In rows.Where(Function(x) Txt(x("FARE_GRP_GB")) <> "")
-                For Each f As DataRow In StlInv01L.Lines(StlInv01L.Invoice(Txt(r("INV_NO")))).Where(Function(x) Txt(x("CURR_CD")) = Txt(r("CURR_CD")))
-                    f("FARE_GRP_GB") = Txt(r("FARE_GRP_GB"))
-                Next
-            Next
-            DataStore.Save()
-            Return Reply("SUCCESS", "Operation completed successfully.", grpNo)
+            Return GroupNoCreate(rows, "AR", "INVOICE does not exist.", True, False, True, "Operation completed successfully.",
+                                 Sub()
+                                     For Each r As DataRow In rows.Where(Function(x) Txt(x("FARE_GRP_GB")) <> "")
+                                         For Each f As DataRow In Lines(r("INV_NO")).Where(Function(x) Txt(x("CURR_CD")) = Txt(r("CURR_CD")))
+                                             f("FARE_GRP_GB") = Txt(r("FARE_GRP_GB"))
+                                         Next
+                                     Next
+                                 End Sub)
         End Function
 
         ''' <summary>"Group No Delete": the invoices of the ticked rows leave their group.</summary>
         Public Function Delete(ByVal status As String, ByVal request As DataSet) As DataSet
-            Dim invs As List(Of DataRow) = Ticked(request).Select(Function(r) StlInv01L.Invoice(Txt(r("INV_NO")))).Distinct().ToList()
+            Dim invs As List(Of DataRow) = Ticked(request).Select(Function(r) Document("AR", r("INV_NO"))).Distinct().ToList()
             If invs.Count = 0 Then Return Fail("Please select at least one fare!")
             If invs.Any(Function(i) i Is Nothing OrElse Txt(i("INV_GRP_NO")) = "") Then Return Fail("Group invoice does not exist.")
             If invs.Any(Function(i) Txt(i("SLIP_NO")) <> "" OrElse Txt(i("TAX_BILL_NO")) <> "") Then Return Fail("Slip-no or Tax-no exist. Process canceled!")
-            For Each inv As DataRow In invs
-                inv("INV_GRP_NO") = DBNull.Value
-            Next
-            DataStore.Save()
-            Return Reply("SUCCESS", "Operation completed successfully.", "")
+            Return ClearGroupNo(invs)
         End Function
 
         ''' <summary>Stores the tax remark on every invoice of the group.</summary>
@@ -96,32 +80,31 @@ Namespace CALRENOR.Biz
                 "EXRT,PKG,UNIT_PRC,FRT_AMT,FRT_LOC_AMT,OTH1_AMT,OTH2_AMT,OTH3_AMT,OTH4_AMT,OTH5_AMT,OTH_AMT,VAT_AMT,TOT_AMT,TOT_LOC_AMT")
             t.Columns.Add("SEQ", GetType(Integer))
             Dim seq As Integer = 0
-            For Each inv As DataRow In StlInv01L.Invoices(StlInv01L.SessionOffice())
+            For Each inv As DataRow In OfficeDocuments("AR", SessionOffice())
                 Dim import As Boolean = Txt(inv("EX_IM_TYPE")) = "I"
                 If Not (Match(inv("REQ_SVC"), a("REQ_SVC")) AndAlso Match(inv("EX_IM_TYPE"), a("EX_IM_TYPE")) AndAlso
                         InRange(inv("INV_YMD"), a("FR_YMD"), a("TO_YMD")) AndAlso Match(inv("PRE_SLIP_YYMM"), a("PRE_SLIP_YYMM")) AndAlso
                         StlInv01L.CustomerFits(inv, a("CUST_TYPE"), a("CUST_CD")) AndAlso
                         (Match(inv("POL_CD"), a("PORT_CD")) OrElse Match(inv("POD_CD"), a("PORT_CD"))) AndAlso
-                        InRange(inv("TAX_YMD"), a("FR_TAX_YMD"), a("TO_TAX_YMD")) AndAlso YesNo(inv("SLIP_NO"), a("SLIP_YN")) AndAlso
-                        YesNo(inv("TAX_BILL_NO"), a("TAX_YN")) AndAlso Match(inv("INV_GRP_NO"), a("INV_GRP_NO")) AndAlso
+                        InRange(inv("TAX_YMD"), a("FR_TAX_YMD"), a("TO_TAX_YMD")) AndAlso NumberFits(inv("SLIP_NO"), a("SLIP_YN")) AndAlso
+                        NumberFits(inv("TAX_BILL_NO"), a("TAX_YN")) AndAlso Match(inv("INV_GRP_NO"), a("INV_GRP_NO")) AndAlso
                         Match(inv("SEA_SVC_TYPE"), a("SVC_TYPE")) AndAlso Match(inv("INS_USR"), a("INS_USR")) AndAlso
                         Match(inv("DEPT_CD"), a("DEPT_CD"))) Then Continue For
-                Dim cust As DataRow = Data.Tables("CODE").Rows.Find(New Object() {"Customer", Txt(inv("CUST_CD"))})
                 seq += 1
                 Dim first As Boolean = True
-                For Each cur In StlInv01L.Lines(inv).GroupBy(Function(f) Txt(f("CURR_CD")))
+                For Each cur In Lines(inv("INV_NO")).GroupBy(Function(f) Txt(f("CURR_CD")))
                     Dim row As DataRow = t.NewRow()
                     If first Then row("SEQ") = seq
                     first = False
                     For Each name As String In "CUST_CD,INV_NO,PL_CONFIRM,SR_NO,MBL_NO,CI_NO".Split(","c)
                         row(name) = Txt(inv(name))
                     Next
-                    row("FCUST_GRP_CD") = If(cust Is Nothing, "", Txt(cust("GRP_CD")))
-                    row("CUST_NM") = If(cust Is Nothing, "", Txt(cust("NAME")))
+                    row("FCUST_GRP_CD") = CodeValue("Customer", inv("CUST_CD"), "GRP_CD")
+                    row("CUST_NM") = CodeName("Customer", inv("CUST_CD"))
                     row("ETD_ETA") = Txt(inv(If(import, "ETA", "ETD")))
                     row("PORT_CD") = Txt(inv(If(import, "POL_CD", "POD_CD")))
-                    row("MNGT_NO") = If(Txt(inv("HBL_NO")) <> "", Txt(inv("HBL_NO")), Txt(inv("MBL_NO")))
-                    row("PL_CONFIRM_NM") = StlInv01L.YesNo(inv("PL_CONFIRM"))
+                    row("MNGT_NO") = Txt(ManagementNo(inv))
+                    row("PL_CONFIRM_NM") = YesNo(inv("PL_CONFIRM"))
                     row("INV_GRP_NO") = NullIfEmpty(Txt(inv("INV_GRP_NO")))
                     row("SLIP_NO") = NullIfEmpty(Txt(inv("SLIP_NO")))
                     row("TAX_BILL_NO") = NullIfEmpty(Txt(inv("TAX_BILL_NO")))
@@ -148,11 +131,6 @@ Namespace CALRENOR.Biz
                 Next
             Next
             Return t
-        End Function
-
-        ''' <summary>Slip/Tax (Y/N): "Y" only documents with the number, "N" only those without, "" all.</summary>
-        Private Function YesNo(ByVal number As Object, ByVal wanted As String) As Boolean
-            Return wanted = "" OrElse (wanted = "Y") = (Txt(number) <> "")
         End Function
 
     End Class

@@ -9,13 +9,13 @@ Namespace CALRENOR.Biz
 
 #Region "Server methods"
         Public Function Search(ByVal request As DataSet) As DataSet
-            Dim office As String = StlPay01L.SessionOffice()
-            Dim localCurr As String = StlPay01L.LocalCurrency(office)
+            Dim office As String = SessionOffice()
+            Dim localCurr As String = CodeValue("Office", office, "CURR_CD")
             Dim wg1 As DataTable = NewTable("Data.WG1", "SEQ,ETD_ETA,SR_NO,MBL_NO,MNGT_NO,MH_TYPE,REQ_SVC,INV_NO,PL_CONFIRM,PL_CONFIRM_NM,ORG_CI_NO,CI_NO,CUST_CD,CUST_NM,PORT_CD,CNTR_TYPE,INV_GRP_NO,SLIP_NO,INS_USER",
                                             "PKG,UNIT_PRC,FRT_LOC_AMT,OTH_AMT,WFG_AMT,VAT_AMT,TOT_LOC_AMT,TOT_AMT")
             Dim wg2 As DataTable = NewTable("Data.WG2", "SEQ,CUST_CD,CUST_NM", "FRT_LOC_AMT,OTH_AMT,VAT_AMT,TOT_LOC_AMT")
             Dim mngtNo As String = Arg(request, "MNGT_NO"), slipYn As String = Arg(request, "SLIP_YN")
-            For Each doc As DataRow In StlPay01L.Payments(office)
+            For Each doc As DataRow In OfficeDocuments("AP", office)
                 If Not (InRange(doc("INV_YMD"), Arg(request, "FR_YMD"), Arg(request, "TO_YMD")) AndAlso Match(doc("PRE_SLIP_YYMM"), Arg(request, "PRE_SLIP_YYMM")) _
                     AndAlso Match(doc("REQ_SVC"), Arg(request, "REQ_SVC")) AndAlso Match(doc("EX_IM_TYPE"), Arg(request, "EX_IM_TYPE")) _
                     AndAlso Match(doc("MBL_HBL_TYPE"), Arg(request, "MBL_HBL_TYPE")) AndAlso Match(doc("CUST_CD"), Arg(request, "CUST_CD")) _
@@ -23,20 +23,20 @@ Namespace CALRENOR.Biz
                     AndAlso Match(doc("OP_CD"), Arg(request, "OP_CD")) AndAlso Match(doc("DEPT_CD"), Arg(request, "DEPT_CD")) _
                     AndAlso (Match(doc("MBL_NO"), mngtNo, True) OrElse Match(doc("HBL_NO"), mngtNo, True)) AndAlso Match(doc("INV_GRP_NO"), Arg(request, "INV_GRP_NO")) _
                     AndAlso Match(doc("SLIP_NO"), Arg(request, "SLIP_NO"), True) AndAlso Match(doc("INV_NO"), Arg(request, "INV_NO"), True) _
-                    AndAlso (slipYn = "" OrElse (Txt(doc("SLIP_NO")) <> "") = (slipYn = "Y"))) Then Continue For
+                    AndAlso NumberFits(doc("SLIP_NO"), slipYn)) Then Continue For
                 Dim row As DataRow = wg1.Rows.Add()
-                StlPay01L.Fill(doc, row)
+                Fill(doc, row)
                 Dim house As Boolean = Txt(doc("MBL_HBL_TYPE")) = "H", import As Boolean = Txt(doc("EX_IM_TYPE")) = "I"
                 row("SEQ") = wg1.Rows.Count.ToString()
                 row("MH_TYPE") = Txt(doc("MBL_HBL_TYPE"))
                 row("MNGT_NO") = Txt(doc(If(house, "HBL_NO", "MBL_NO")))
                 row("ETD_ETA") = Txt(doc(If(import, "ETA", "ETD")))
                 row("PORT_CD") = Txt(doc(If(import, "POL_CD", "POD_CD")))
-                row("PL_CONFIRM_NM") = If(Txt(doc("PL_CONFIRM")) = "Y", "YES", "NO")
+                row("PL_CONFIRM_NM") = YesNo(doc("PL_CONFIRM"))
                 row("INS_USER") = Txt(doc("INS_USR"))
                 row("CNTR_TYPE") = String.Join(",", Data.Tables("CONTAINER").Rows.Cast(Of DataRow)() _
                     .Where(Function(c) If(house, Txt(c("HBL_NO")) = Txt(doc("HBL_NO")), Txt(c("MBL_NO")) = Txt(doc("MBL_NO")))).Select(Function(c) Txt(c("CNTR_TYPE"))).Distinct())
-                Dim lines As List(Of DataRow) = StlPay01L.Lines(doc("INV_NO"))
+                Dim lines As List(Of DataRow) = DataStore.Lines(doc("INV_NO"))
                 Dim freight As DataRow = If(lines.FirstOrDefault(AddressOf IsFreight), lines.FirstOrDefault())
                 If freight IsNot Nothing Then row("PKG") = Nz(freight("PKG")) : row("UNIT_PRC") = Nz(freight("UNIT_PRC"))
                 For Each line As DataRow In lines
@@ -62,40 +62,12 @@ Namespace CALRENOR.Biz
 
         ''' <summary>Group No Create: the ticked payments (CHK_ALL) get one new group number, the reply's ReturnCode.</summary>
         Public Function Save(ByVal request As DataSet) As DataSet
-            Dim docs As New List(Of DataRow)
-            For Each row As DataRow In request.Tables("WG1").Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso Txt(r("CHK_ALL")) = "True")
-                Dim doc As DataRow = StlPay01L.Payment(row("INV_NO"))
-                If doc Is Nothing Then Return Fail("Payment " & Txt(row("INV_NO")) & " does not exist.")
-                If Not docs.Contains(doc) Then docs.Add(doc)
-            Next
-            If docs.Count = 0 Then Return Fail("Please select at least one fare!")
-            If docs.Any(Function(d) Txt(d("SLIP_NO")) <> "") Then Return Fail("Slip no or Tax no exist. Process canceled!")
-            If docs.Select(Function(d) Txt(d("CUST_CD"))).Distinct().Count() > 1 Then Return Fail("Customer exists more than one. Processing canceled!")
-            If docs.Any(Function(d) Txt(d("PL_CONFIRM")) = "N") Then Return Fail("PL-Confirm 'NO' base cannot generate the Group Invoice.")
-            Dim groupNo As String = NewNumber(Data.Tables("INVOICE"), "INV_GRP_NO", "GR" & Today.ToString("yyMM"))
-            For Each doc As DataRow In docs
-                doc("INV_GRP_NO") = groupNo
-            Next
-            DataStore.Save()
-            Return Reply("SUCCESS", "", groupNo)
+            Return GroupNoCreate(TickedRows(request), "AP", "Payment {0} does not exist.", False, False, False, "")
         End Function
 
         ''' <summary>Group No Delete: WG1 holds the ticked rows (INV_NO, INV_GRP_NO); their payments lose the group number.</summary>
         Public Function Delete(ByVal request As DataSet) As DataSet
-            Dim docs As New List(Of DataRow)
-            For Each row As DataRow In request.Tables("WG1").Rows
-                Dim doc As DataRow = StlPay01L.Payment(row("INV_NO"))
-                If doc Is Nothing Then Return Fail("Payment " & Txt(row("INV_NO")) & " does not exist.")
-                If Txt(doc("INV_GRP_NO")) = "" Then Return Fail("Group invoice does not exist.")
-                If Txt(doc("SLIP_NO")) <> "" Then Return Fail("Slip no or Tax no exist. Process canceled!")
-                docs.Add(doc)
-            Next
-            If docs.Count = 0 Then Return Fail("Please select at least one fare!")
-            For Each doc As DataRow In docs
-                doc("INV_GRP_NO") = DBNull.Value
-            Next
-            DataStore.Save()
-            Return Reply("SUCCESS", "Operation completed successfully.", "")
+            Return GroupNoDelete(request.Tables("WG1").Rows, "AP", "Payment {0} does not exist.")
         End Function
 #End Region
 

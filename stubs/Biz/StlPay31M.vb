@@ -15,12 +15,7 @@ Namespace CALRENOR.Biz
         ''' <summary>{service, MBL, S/R, HBL, payment no}: Data.WG1, the session office's payments matching them, then (searched by B/L) the B/L's unpaid buy lines per provider.</summary>
         Public Function Search(ByVal svc As String, ByVal mblNo As String, ByVal srNo As String, ByVal hblNo As String, ByVal invNo As String) As DataSet
             Dim wg1 As DataTable = NewTable("Data.WG1", "INV_NO,CUST_CD,CUST_NM,MBL_NO,HBL_NO,REQ_SVC,SR_NO", "AMOUNT")
-            For Each doc As DataRow In StlPay01L.Payments(StlPay01L.SessionOffice())
-                If Not (Match(doc("REQ_SVC"), svc) AndAlso Match(doc("MBL_NO"), mblNo) AndAlso Match(doc("SR_NO"), srNo) _
-                    AndAlso (Match(doc("HBL_NO"), hblNo) OrElse Match(doc("ORGN_HBL_NO"), hblNo)) AndAlso Match(doc("INV_NO"), invNo)) Then Continue For
-                StlPay01L.Fill(doc, wg1.Rows.Add())
-                wg1.Rows(wg1.Rows.Count - 1)("AMOUNT") = StlPay01L.Lines(doc("INV_NO")).Sum(Function(l) Nz(l("FARE_LOC_AMT")) + Nz(l("FARE_VAT_AMT")))
-            Next
+            ManagementList(wg1, "AP", svc, mblNo, srNo, hblNo, invNo, Function(doc) Lines(doc("INV_NO")).Sum(Function(l) Nz(l("FARE_LOC_AMT")) + Nz(l("FARE_VAT_AMT"))))
             If Txt(srNo) = "" AndAlso Txt(invNo) = "" AndAlso (Txt(mblNo) <> "" OrElse Txt(hblNo) <> "") Then
                 For Each group In FreeLines(svc, mblNo, hblNo, "").GroupBy(Function(l) Txt(l("MBL_NO")) & "|" & Txt(l("HBL_NO")) & "|" & Txt(l("CUST_CD")))
                     Dim first As DataRow = group.First()
@@ -38,10 +33,10 @@ Namespace CALRENOR.Biz
             Dim head As DataRow = header.Rows.Add()
             Dim lines As List(Of DataRow)
             If Txt(invNo) <> "" Then
-                Dim doc As DataRow = StlPay01L.Payment(invNo)
+                Dim doc As DataRow = Document("AP", invNo)
                 If doc Is Nothing Then Return Fail("Payment " & Txt(invNo) & " does not exist.")
-                StlPay01L.Fill(doc, head)
-                lines = StlPay01L.Lines(invNo)
+                Fill(doc, head)
+                lines = DataStore.Lines(invNo)
             Else
                 lines = FreeLines(svc, mblNo, hblNo, custCd)
                 For Each col As DataColumn In header.Columns
@@ -50,27 +45,15 @@ Namespace CALRENOR.Biz
                 head("MBL_NO") = Txt(mblNo) : head("HBL_NO") = Txt(hblNo) : head("SR_NO") = Txt(srNo) : head("REQ_SVC") = Txt(svc)
                 head("CUST_CD") = Txt(custCd) : head("CUST_NM") = CodeName("Customer", custCd)
                 head("INV_YMD") = Today.ToString("yyyyMMdd") : head("PRE_SLIP_YYMM") = Today.ToString("yyyyMM") : head("ADD_YN") = "N" : head("PL_CONFIRM") = "N"
-                head("PAY_CURR") = If(lines.All(Function(l) Txt(l("CURR_CD")) = StlPay01L.LocalCurrency(StlPay01L.SessionOffice())), "L", "F")
+                head("PAY_CURR") = If(lines.All(Function(l) Txt(l("CURR_CD")) = CodeValue("Office", SessionOffice(), "CURR_CD")), "L", "F")
             End If
             head("PAYFOR_NM") = CodeName("Customer", head("PAYFOR_CD"))
             head("DEPT_NM") = CodeName("Organization", head("DEPT_CD"))
-            head("PL_CONFIRM_NM") = If(Txt(head("PL_CONFIRM")) = "Y", "YES", "NO")
+            head("PL_CONFIRM_NM") = YesNo(head("PL_CONFIRM"))
             Dim wg2 As DataTable = NewTable("Data.WG2", LineColumns, LineNumbers)
             For Each line As DataRow In lines
-                Dim row As DataRow = wg2.Rows.Add()
-                StlPay01L.Fill(line, row)
-                Dim bl As DataRow = BlDocument(line("REQ_SVC"), line("MBL_NO"), line("HBL_NO"))
-                If bl IsNot Nothing Then
-                    For Each name As String In {"ORGN_HBL_NO", "PERF_YMD", "EX_IM_TYPE", "SR_NO"}
-                        row(name) = Txt(bl(name))
-                    Next
-                End If
-                row("MBL_HBL_TYPE") = If(Txt(line("HBL_NO")) = "", "M", "H")
-                row("MNGT_NO") = Txt(line(If(Txt(line("HBL_NO")) = "", "MBL_NO", "HBL_NO")))
-                row("INV_SEQ") = wg2.Rows.Count.ToString()
+                Dim row As DataRow = LineRow(wg2, line, BlDocument(line("REQ_SVC"), line("MBL_NO"), line("HBL_NO")))
                 row("FROM_CUST_CD") = Txt(line("CUST_CD")) : row("FROM_CUST_NM") = CodeName("Customer", line("CUST_CD"))
-                row("ISDTRS_YN") = "N"
-                If Txt(line("CURR_CD")) = "USD" Then row("USD_EXRT") = Nz(line("EXRT")) : row("FARE_USD_AMT") = Nz(line("FARE_AMT"))
             Next
             Return Ok(header, wg2)
         End Function
@@ -79,12 +62,12 @@ Namespace CALRENOR.Biz
         Public Function SaveChk(ByVal flag As String, ByVal request As DataSet) As DataSet
             Dim invNo As String = Arg(request, "INV_NO")
             If invNo <> "" Then
-                Dim doc As DataRow = StlPay01L.Payment(invNo)
+                Dim doc As DataRow = Document("AP", invNo)
                 If doc Is Nothing Then Return Fail("Payment " & invNo & " does not exist.")
                 If Txt(doc("SLIP_NO")) <> "" Then Return Fail("Slip No is already exist! (" & Txt(doc("SLIP_NO")) & ")")
             End If
             For Each row As DataRow In request.Tables("WG2").Rows
-                Dim line As DataRow = Data.Tables("FARE").Rows.Find(CInt(Nz(row("FARE_SEQ"))))
+                Dim line As DataRow = FareLine(row("FARE_SEQ"))
                 If line Is Nothing OrElse Txt(line("KIND")) <> "AP" Then Return Fail("Freight " & Txt(row("FARE_SEQ")) & " does not exist.")
                 If Txt(line("INV_NO")) <> "" AndAlso Txt(line("INV_NO")) <> invNo Then Return Fail("Freight " & Txt(line("FARE_NM")) & " is on payment " & Txt(line("INV_NO")) & ".")
             Next
@@ -94,54 +77,36 @@ Namespace CALRENOR.Biz
         ''' <summary>{flag, request}: writes the header and makes the ticked lines (request WG2) exactly the payment's lines; a new payment where INV_NO is "".</summary>
         Public Function Save(ByVal flag As String, ByVal request As DataSet) As DataSet
             Dim check As DataSet = SaveChk(flag, request)
-            If Txt(check.Tables("KEY_VALUE_PAIRS").Rows(0)("Status")) <> "SUCCESS" Then Return check
-            Dim ticked As List(Of DataRow) = request.Tables("WG2").Rows.Cast(Of DataRow)().Select(Function(r) Data.Tables("FARE").Rows.Find(CInt(Nz(r("FARE_SEQ"))))).ToList()
+            If Not Succeeded(check) Then Return check
+            Dim ticked As List(Of DataRow) = request.Tables("WG2").Rows.Cast(Of DataRow)().Select(Function(r) FareLine(r("FARE_SEQ"))).ToList()
             If ticked.Count = 0 Then Return Fail("Check the Freight!")
             Dim invNo As String = Arg(request, "INV_NO")
-            Dim doc As DataRow = StlPay01L.Payment(invNo)
-            If doc Is Nothing Then doc = NewPayment(request, ticked(0))
+            Dim doc As DataRow = Document("AP", invNo)
+            If doc Is Nothing Then doc = NewPayment(ticked(0))
             For Each name As String In {"INV_YMD", "PAY_CURR", "ADD_YN", "PAYFOR_CD", "REQ_YMD", "PRE_SLIP_YYMM", "PTN_INV_NO", "DEPT_CD", "RMK"}
                 doc(name) = NullIfEmpty(Arg(request, name))
             Next
-            For Each line As DataRow In StlPay01L.Lines(doc("INV_NO")).Except(ticked)
-                line("INV_NO") = DBNull.Value
-            Next
-            For Each line As DataRow In ticked
-                line("INV_NO") = doc("INV_NO")
-            Next
             Dim currencies As List(Of String) = ticked.Select(Function(l) Txt(l("CURR_CD"))).Distinct().ToList()
-            doc("CURR_CD") = If(currencies.Count = 1, currencies(0), StlPay01L.LocalCurrency(doc("OFFICE_CD")))
+            doc("CURR_CD") = If(currencies.Count = 1, currencies(0), CodeValue("Office", doc("OFFICE_CD"), "CURR_CD"))
             doc("EXRT") = If(currencies.Count = 1, Nz(ticked(0)("EXRT")), 1D)
-            DataStore.Save()
-            Dim result As DataTable = NewTable("SearchResult.Data", "INV_NO")
-            result.Rows.Add(Txt(doc("INV_NO")))
-            Return Reply("SUCCESS", "", Txt(doc("INV_NO")), result)
+            Return SaveLines(doc, ticked)
         End Function
 
         ''' <summary>Deletes the payment (request "Data" INV_NO) and frees its lines; refuses one with a slip or PL-confirmed.</summary>
         Public Function Delete(ByVal request As DataSet) As DataSet
-            Dim doc As DataRow = StlPay01L.Payment(Arg(request, "INV_NO"))
-            If doc Is Nothing Then Return Fail("Payment " & Arg(request, "INV_NO") & " does not exist.")
-            If Txt(doc("SLIP_NO")) <> "" Then Return Fail("Slip No is already exist!")
-            If Txt(doc("PL_CONFIRM")) = "Y" Then Return Fail("PL-Confirm 'YES' can not be deleted.")
-            For Each line As DataRow In StlPay01L.Lines(doc("INV_NO"))
-                line("INV_NO") = DBNull.Value
-            Next
-            doc.Delete()
-            DataStore.Save()
-            Return Ok()
+            Return DeleteDocument("AP", Arg(request, "INV_NO"), "Payment {0} does not exist.")
         End Function
 
         ''' <summary>{payment no, provider}: Data.HEAD (payment and B/L: VSL, VOY, CHB_WGT, MSRMT ...) and Data.DETAIL (its lines), which the layout lists.</summary>
         Public Function Print(ByVal invNo As String, ByVal custCd As String) As DataSet
-            Dim doc As DataRow = StlPay01L.Payment(invNo)
+            Dim doc As DataRow = Document("AP", invNo)
             If doc Is Nothing OrElse Not Match(doc("CUST_CD"), custCd) Then Return Fail("Payment " & Txt(invNo) & " does not exist.")
             Dim head As DataTable = NewTable("Data.HEAD", "INV_NO,INV_YMD,CUST_CD,CUST_NM,PAYFOR_CD,PAYFOR_NM,PTN_INV_NO,REQ_SVC,MBL_NO,HBL_NO,SR_NO,POL_CD,POD_CD,ETD,ETA,SHPR,CNEE,VSL,VOY,CURR_CD,RMK", "CHB_WGT,MSRMT")
-            StlPay01L.Fill(doc, head.Rows.Add())
+            Fill(doc, head.Rows.Add())
             head.Rows(0)("PAYFOR_NM") = CodeName("Customer", doc("PAYFOR_CD"))
             Dim detail As DataTable = NewTable("Data.DETAIL", "FARE_CD,FARE_NM,CURR_CD,FARE_RMK", "PKG,UNIT_PRC,EXRT,FARE_AMT,FARE_LOC_AMT,FARE_VAT_AMT")
-            For Each line As DataRow In StlPay01L.Lines(invNo)
-                StlPay01L.Fill(line, detail.Rows.Add())
+            For Each line As DataRow In Lines(invNo)
+                Fill(line, detail.Rows.Add())
             Next
             Return Ok(head, detail)
         End Function
@@ -159,8 +124,8 @@ Namespace CALRENOR.Biz
             Return Data.Tables("INVOICE").Rows.Cast(Of DataRow)().FirstOrDefault(Function(d) Txt(d("REQ_SVC")) = Txt(svc) AndAlso Txt(d("MBL_NO")) = Txt(mblNo) AndAlso Txt(d("HBL_NO")) = Txt(hblNo))
         End Function
 
-        ''' <summary>A new payment (number PYyyMMnnn) for the request's provider, with the B/L data of the first line's B/L.</summary>
-        Private Shared Function NewPayment(ByVal request As DataSet, ByVal firstLine As DataRow) As DataRow
+        ''' <summary>A new payment (number PYyyMMnnn) for the first line's provider, with the B/L data of the first line's B/L.</summary>
+        Private Shared Function NewPayment(ByVal firstLine As DataRow) As DataRow
             Dim doc As DataRow = Data.Tables("INVOICE").NewRow()
             Dim bl As DataRow = BlDocument(firstLine("REQ_SVC"), firstLine("MBL_NO"), firstLine("HBL_NO"))
             If bl IsNot Nothing Then
@@ -170,7 +135,7 @@ Namespace CALRENOR.Biz
             End If
             doc("KIND") = "AP"
             doc("INV_NO") = NewNumber(Data.Tables("INVOICE"), "INV_NO", "PY" & Today.ToString("yyMM"))
-            doc("OFFICE_CD") = StlPay01L.SessionOffice()
+            doc("OFFICE_CD") = SessionOffice()
             doc("REQ_SVC") = Txt(firstLine("REQ_SVC")) : doc("MBL_NO") = firstLine("MBL_NO") : doc("HBL_NO") = firstLine("HBL_NO")
             doc("MBL_HBL_TYPE") = If(Txt(firstLine("HBL_NO")) = "", "M", "H")
             doc("CUST_CD") = firstLine("CUST_CD")

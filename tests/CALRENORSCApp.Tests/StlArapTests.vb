@@ -1,65 +1,34 @@
-Imports System.IO
 Imports CALRENOR.SC.UI.SCControls
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>The AR/AP screens StlArap01L and StlArap04L, run from the program's start, and the server rules they rest on.</summary>
 Public Class StlArapTests
 
-    ''' <summary>The control of the screen with that name.</summary>
-    Private Shared Function Ctl(Of T As Control)(ByVal view As Form, ByVal name As String) As T
-        Return CType(view.Controls.Find(name, True).Single(), T)
-    End Function
-
-    Private Shared Function Grid(ByVal view As Form, ByVal name As String) As GridView
-        Return CType(Ctl(Of WebGrid)(view, name).MainView, GridView)
-    End Function
-
-    Private Shared Function Column(ByVal view As GridView, ByVal field As String) As String()
-        Return Enumerable.Range(0, view.RowCount).Select(Function(i) Convert.ToString(view.GetRowCellValue(i, field))).ToArray()
-    End Function
-
-    Private Shared Sub Click(ByVal run As ProgramRun, ByVal view As Form, ByVal button As String)
-        Ctl(Of CALRENOR.SC.UI.SCControls.Button)(view, button).PerformClick()
-        run.Pump()
-    End Sub
-
     ''' <summary>StlArap01L's criteria: invoices of 2025-01-01 .. 2026-07-31 at the base date 2026-12-14, all AR/AP, local and pending filters off.</summary>
     Private Shared Function Open01L(ByVal run As ProgramRun) As StlArap01L
-        Dim view As StlArap01L = run.Open(Of StlArap01L)()
-        Ctl(Of DateBox)(view, "S_INV_YMD_FM").Text = "20250101"
-        Ctl(Of DateBox)(view, "S_INV_YMD_TO").Text = "20260731"
-        Ctl(Of DateBox)(view, "S_BASIC_YMD").Text = "20261214"
-        Ctl(Of ComboBox)(view, "S_LOC_TYPE").SelectedValue = ""
-        Ctl(Of ComboBox)(view, "S_PEND").SelectedValue = "N"
-        Return view
+        Return run.Open(Of StlArap01L)("S_INV_YMD_FM", "20250101", "S_INV_YMD_TO", "20260731", "S_BASIC_YMD", "20261214", "S_LOC_TYPE", "", "S_PEND", "N")
     End Function
 
     ''' <summary>StlArap04L's criteria: SEL slips of 2025-01-01 .. 2026-11-30 on the accounts 1100 .. 1199 at 2026-12-14.</summary>
     Private Shared Function Open04L(ByVal run As ProgramRun) As StlArap04L
-        Dim view As StlArap04L = run.Open(Of StlArap04L)()
-        Ctl(Of DateBox)(view, "S_SLIP_YMD_FM").Text = "20250101"
-        Ctl(Of DateBox)(view, "S_SLIP_YMD_TO").Text = "20261130"
-        Ctl(Of DateBox)(view, "S_BASIC_YMD").Text = "20261214"
-        Ctl(Of CodeBox)(view, "S_ACCT_CD_FM").Text = "1100"
-        Ctl(Of CodeBox)(view, "S_ACCT_CD_TO").Text = "1199"
-        Return view
+        Return run.Open(Of StlArap04L)("S_SLIP_YMD_FM", "20250101", "S_SLIP_YMD_TO", "20261130", "S_BASIC_YMD", "20261214", "S_ACCT_CD_FM", "1100", "S_ACCT_CD_TO", "1199")
     End Function
 
     <Fact>
     Public Sub StlArap01L_Load_DefaultsDatesAndLocksOfficeUnlessAuthorized()
         Using run As New ProgramRun()
-            Dim view As StlArap01L = run.Open(Of StlArap01L)()
-            Assert.Equal(Now.AddDays(-7).ToString("yyyyMMdd"), Ctl(Of DateBox)(view, "S_INV_YMD_FM").Text)
-            Assert.Equal(Now.ToString("yyyyMMdd"), Ctl(Of DateBox)(view, "S_INV_YMD_TO").Text)
-            Assert.Equal(Now.ToString("yyyyMMdd"), Ctl(Of DateBox)(view, "S_BASIC_YMD").Text)
-            Assert.True(Ctl(Of ComboBox)(view, "OFFICE_CD").Enabled)
-            Dim offices As DataTable = CType(Ctl(Of ComboBox)(view, "OFFICE_CD").DataSource, DataTable)
-            Assert.Equal({"", "SEL", "JAX", "NKG"}, offices.Rows.Cast(Of DataRow)().Select(Function(r) r("CODE").ToString()))
-            Assert.Contains("Sea", CType(Ctl(Of ComboBox)(view, "S_REQ_SVC").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("NAME").ToString()))
-            Assert.Equal("D", Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue)
-            Assert.True(Ctl(Of WebGrid)(view, "WG1").Visible)
-            Assert.False(Ctl(Of WebGrid)(view, "WG2").Visible)
-            view.Close()
+            Dim screen As StlArap01L = run.Open(Of StlArap01L)()
+            Assert.Equal(Now.AddDays(-7).ToString("yyyyMMdd"), Ctl(Of DateBox)(screen, "S_INV_YMD_FM").Text)
+            Assert.Equal(Now.ToString("yyyyMMdd"), Ctl(Of DateBox)(screen, "S_INV_YMD_TO").Text)
+            Assert.Equal(Now.ToString("yyyyMMdd"), Ctl(Of DateBox)(screen, "S_BASIC_YMD").Text)
+            Assert.True(Ctl(Of ComboBox)(screen, "OFFICE_CD").Enabled)
+            Dim offices As DataTable = CType(Ctl(Of ComboBox)(screen, "OFFICE_CD").DataSource, DataTable)
+            Assert.Equal({"", "SEL", "JAX", "NKG"}, Rows(offices, "CODE"))
+            Assert.Contains("Sea", Rows(CType(Ctl(Of ComboBox)(screen, "S_REQ_SVC").DataSource, DataTable), "NAME"))
+            Assert.Equal("D", Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue)
+            Assert.True(Ctl(Of WebGrid)(screen, "WG1").Visible)
+            Assert.False(Ctl(Of WebGrid)(screen, "WG2").Visible)
+            screen.Close()
             ClientSessionInfo.AuthorizationType = "1"
             Try
                 Assert.False(Ctl(Of ComboBox)(run.Open(Of StlArap01L)(), "OFFICE_CD").Enabled)
@@ -72,32 +41,32 @@ Public Class StlArapTests
     <Fact>
     Public Sub StlArap01L_Search_ListsDocumentsBlsAndCustomerAging()
         Using run As New ProgramRun()
-            Dim view As StlArap01L = Open01L(run)
-            Ctl(Of ComboBox)(view, "S_ARAP").SelectedValue = "AR"
-            Click(run, view, "btnSearch")
-            Assert.Equal({"DC2510001", "DC2607001", "IV2603001", "IV2510001", "IV2607001"}, Column(Grid(view, "WG1"), "INV_NO"))
-            Assert.Equal({"0", "60", "1140", "0", "459460"}, Column(Grid(view, "WG1"), "PEND_FCUR_AMT").Select(Function(v) CDec(v).ToString("0.##")))
-            Assert.Equal(7339660, CDbl(Ctl(Of NumericTextBox)(view, "TXT_INV_LOC_AMT").Text))
-            Assert.Equal(2104660, CDbl(Ctl(Of NumericTextBox)(view, "TXT_PEND_LOC_AMT").Text))
+            Dim screen As StlArap01L = Open01L(run)
+            Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AR"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2510001", "DC2607001", "IV2603001", "IV2510001", "IV2607001"}, Column(View(screen, "WG1"), "INV_NO"))
+            Assert.Equal({"0", "60", "1140", "0", "459460"}, Column(View(screen, "WG1"), "PEND_FCUR_AMT").Select(Function(v) CDec(v).ToString("0.##")))
+            Assert.Equal(7339660, Number(screen, "TXT_INV_LOC_AMT"))
+            Assert.Equal(2104660, Number(screen, "TXT_PEND_LOC_AMT"))
 
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "B"
-            Ctl(Of ComboBox)(view, "S_ARAP").SelectedValue = "AP"
-            Click(run, view, "btnSearch")
-            Assert.Equal({"SELA2603001", "180-12345675", "SELI2607001", "HDMU5012345"}, Column(Grid(view, "WG1"), "MNGT_NO"))
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "B"
+            Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AP"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"SELA2603001", "180-12345675", "SELI2607001", "HDMU5012345"}, Column(View(screen, "WG1"), "MNGT_NO"))
 
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "S"
-            Ctl(Of ComboBox)(view, "S_ARAP").SelectedValue = "AR"
-            Ctl(Of ComboBox)(view, "S_PEND").SelectedValue = "Y"
-            Click(run, view, "btnSearch")
-            Assert.False(Ctl(Of WebGrid)(view, "WG1").Visible)
-            Assert.Equal({"A003", "C001", "C004"}, Column(Grid(view, "WG2"), "CUST_CD"))
-            Assert.Equal(2104660, CDbl(Ctl(Of NumericTextBox)(view, "TXT_TOT_LOC_AMT").Text))
-            Assert.Equal(542860, CDbl(Ctl(Of NumericTextBox)(view, "TXT_MON6_LOC_AMT").Text))
-            Assert.Equal(1561800, CDbl(Ctl(Of NumericTextBox)(view, "TXT_MON12_LOC_AMT").Text))
-            Assert.Equal(0, CDbl(Ctl(Of NumericTextBox)(view, "TXT_INV_LOC_AMT").Text))
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
+            Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AR"
+            Ctl(Of ComboBox)(screen, "S_PEND").SelectedValue = "Y"
+            run.Click(screen, "btnSearch")
+            Assert.False(Ctl(Of WebGrid)(screen, "WG1").Visible)
+            Assert.Equal({"A003", "C001", "C004"}, Column(View(screen, "WG2"), "CUST_CD"))
+            Assert.Equal(2104660, Number(screen, "TXT_TOT_LOC_AMT"))
+            Assert.Equal(542860, Number(screen, "TXT_MON6_LOC_AMT"))
+            Assert.Equal(1561800, Number(screen, "TXT_MON12_LOC_AMT"))
+            Assert.Equal(0, Number(screen, "TXT_INV_LOC_AMT"))
 
-            Ctl(Of DateBox)(view, "S_BASIC_YMD").Text = ""
-            Click(run, view, "btnSearch")
+            Ctl(Of DateBox)(screen, "S_BASIC_YMD").Text = ""
+            run.Click(screen, "btnSearch")
             Assert.Equal({"Please input Date!"}, run.Messages)
         End Using
     End Sub
@@ -105,49 +74,41 @@ Public Class StlArapTests
     <Fact>
     Public Sub StlArap01L_Excel_WritesTheShownGridAsXls()
         Using run As New ProgramRun()
-            Dim view As StlArap01L = Open01L(run)
-            Click(run, view, "btnSearch")
-            run.SaveAs = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
-            Click(run, view, "btnExcel")
-            Try
-                Assert.Equal({"Save complete."}, run.Messages)
-                Using stream As New FileStream(run.SaveAs, FileMode.Open, FileAccess.Read)
-                    Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
-                    Assert.Equal(Grid(view, "WG1").RowCount, sheet.LastRowNum)
-                    Assert.Equal("Service", sheet.GetRow(0).GetCell(0).StringCellValue)
-                    Assert.Equal(Column(Grid(view, "WG1"), "INV_NO"), Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(4).StringCellValue))
-                End Using
-            Finally
-                File.Delete(run.SaveAs)
-            End Try
+            Dim screen As StlArap01L = Open01L(run)
+            run.Click(screen, "btnSearch")
+            Dim sheet = run.SaveExcel(screen, ".xls")
+            Assert.Equal({"Save complete."}, run.Messages)
+            Assert.Equal(View(screen, "WG1").RowCount, sheet.LastRowNum)
+            Assert.Equal("Service", sheet.GetRow(0).GetCell(0).StringCellValue)
+            Assert.Equal(Column(View(screen, "WG1"), "INV_NO"), Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(4).StringCellValue))
         End Using
     End Sub
 
     <Fact>
     Public Sub StlArap01L_Print_PreviewsDetailSummaryAndStatement()
         Using run As New ProgramRun()
-            Dim view As StlArap01L = Open01L(run)
-            Ctl(Of ComboBox)(view, "S_ARAP").SelectedValue = "AR"
-            Ctl(Of CodeBox)(view, "S_CUST_CD").Text = "C001"
-            Ctl(Of CodeBox)(view, "S_CUST_CD").ValidateCode()
-            Click(run, view, "btnPrint")
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "S"
-            Click(run, view, "btnPrint")
-            Ctl(Of ComboBox)(view, "S_RPT_TYPE").SelectedValue = "C"
-            Ctl(Of CodeBox)(view, "S_CUST_CD").Text = ""
-            Click(run, view, "btnPrint")
+            Dim screen As StlArap01L = Open01L(run)
+            Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AR"
+            Ctl(Of CodeBox)(screen, "S_CUST_CD").Text = "C001"
+            Ctl(Of CodeBox)(screen, "S_CUST_CD").ValidateCode()
+            run.Click(screen, "btnPrint")
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
+            run.Click(screen, "btnPrint")
+            Ctl(Of ComboBox)(screen, "S_RPT_TYPE").SelectedValue = "C"
+            Ctl(Of CodeBox)(screen, "S_CUST_CD").Text = ""
+            run.Click(screen, "btnPrint")
 
             Assert.Equal(3, run.Previews.Count)
             Dim detail = run.Previews(0)
             Assert.Equal("[C001] Hanil Electronics Co., Ltd.|AR|2025-01-01 ~ 2026-07-31|All|AR Detail List",
                          String.Join("|", {"CUST", "AR_AP", "PERIOD", "SALES", "TITLE"}.Select(Function(p) detail.Parameters(p).Value)))
             Assert.Equal(9, detail.Parameters.Count)
-            Assert.Equal({"IV2603001"}, CType(detail.DataSource, DataSet).Tables("WG1").Rows.Cast(Of DataRow)().Select(Function(r) r("INV_NO")))
+            Assert.Equal({"IV2603001"}, Rows(CType(detail.DataSource, DataSet).Tables("WG1"), "INV_NO"))
             Assert.Equal("AR Summary List", run.Previews(1).Parameters("TITLE").Value)
-            Assert.Equal({"C001"}, CType(run.Previews(1).DataSource, DataSet).Tables("WG2").Rows.Cast(Of DataRow)().Select(Function(r) r("CUST_CD")))
+            Assert.Equal({"C001"}, Rows(CType(run.Previews(1).DataSource, DataSet).Tables("WG2"), "CUST_CD"))
             Assert.Empty(run.Previews(2).Parameters)
             Dim statement As DataTable = CType(run.Previews(2).DataSource, DataSet).Tables("WG1")
-            Assert.Equal({"A001", "A002", "A003", "C001", "C003", "C004", "P001", "P002", "P003"}, statement.Rows.Cast(Of DataRow)().Select(Function(r) r("CUST_CD")))
+            Assert.Equal({"A001", "A002", "A003", "C001", "C003", "C004", "P001", "P002", "P003"}, Rows(statement, "CUST_CD"))
             Assert.Equal(4, statement.Select("ARAP = 'AP'").Length) ' the AR filter does not apply to the combined statement
             Assert.Empty(run.Messages)
         End Using
@@ -156,17 +117,17 @@ Public Class StlArapTests
     <Fact>
     Public Sub CodeBoxes_ShowTheNameOfAValidCodeAndRefuseAnUnknownOne()
         Using run As New ProgramRun()
-            Dim view As StlArap01L = run.Open(Of StlArap01L)()
-            Ctl(Of CodeBox)(view, "S_CUST_CD").Text = "C002"
-            Assert.True(Ctl(Of CodeBox)(view, "S_CUST_CD").ValidateCode())
-            Assert.Equal("Hanil Display Co., Ltd.", Ctl(Of TextBox)(view, "S_CUST_NM").Text)
-            Ctl(Of CodeBox)(view, "S_SALES_CD").Text = "U101" ' a user of another office
-            Assert.False(Ctl(Of CodeBox)(view, "S_SALES_CD").ValidateCode())
-            Assert.Equal("", Ctl(Of CodeBox)(view, "S_SALES_CD").Text)
-            Dim view4 As StlArap04L = run.Open(Of StlArap04L)()
-            Ctl(Of CodeBox)(view4, "S_ACCT_CD_TO").Text = "2102"
-            Assert.True(Ctl(Of CodeBox)(view4, "S_ACCT_CD_TO").ValidateCode())
-            Assert.Equal("Accounts payable - overseas agents", Ctl(Of TextBox)(view4, "S_ACCT_NM_TO").Text)
+            Dim screen As StlArap01L = run.Open(Of StlArap01L)()
+            Ctl(Of CodeBox)(screen, "S_CUST_CD").Text = "C002"
+            Assert.True(Ctl(Of CodeBox)(screen, "S_CUST_CD").ValidateCode())
+            Assert.Equal("Hanil Display Co., Ltd.", Ctl(Of TextBox)(screen, "S_CUST_NM").Text)
+            Ctl(Of CodeBox)(screen, "S_SALES_CD").Text = "U101" ' a user of another office
+            Assert.False(Ctl(Of CodeBox)(screen, "S_SALES_CD").ValidateCode())
+            Assert.Equal("", Ctl(Of CodeBox)(screen, "S_SALES_CD").Text)
+            Dim screen4 As StlArap04L = run.Open(Of StlArap04L)()
+            Ctl(Of CodeBox)(screen4, "S_ACCT_CD_TO").Text = "2102"
+            Assert.True(Ctl(Of CodeBox)(screen4, "S_ACCT_CD_TO").ValidateCode())
+            Assert.Equal("Accounts payable - overseas agents", Ctl(Of TextBox)(screen4, "S_ACCT_NM_TO").Text)
             Assert.Equal({"Invalid code: U101"}, run.Messages)
         End Using
     End Sub
@@ -174,29 +135,29 @@ Public Class StlArapTests
     <Fact>
     Public Sub StlArap04L_Search_ListsSlipBalancesAndMonthlyAging()
         Using run As New ProgramRun()
-            Dim view As StlArap04L = Open04L(run)
-            Assert.Equal("SEL", Ctl(Of ComboBox)(view, "OFFICE_CD").SelectedValue)
-            Click(run, view, "btnSearch")
-            Dim wg1 As GridView = Grid(view, "WG1")
+            Dim screen As StlArap04L = Open04L(run)
+            Assert.Equal("SEL", Ctl(Of ComboBox)(screen, "OFFICE_CD").SelectedValue)
+            run.Click(screen, "btnSearch")
+            Dim wg1 As GridView = View(screen, "WG1")
             Assert.Equal({"SL2510001", "SL2510003", "SL2603001", "SL2607001", "SL2607003", "SL2610001"}, Column(wg1, "SLIP_NO"))
             Assert.Equal({"0", "0", "1140", "459460", "60", "167000"}, Column(wg1, "BAL_FCUR_AMT").Select(Function(v) CDec(v).ToString("0.##")))
-            Assert.Contains("Local: 2,271,660.00", Ctl(Of WebGrid)(view, "WG1").Controls(1).Text) ' the balance footer
+            Assert.Contains("Local: 2,271,660.00", Ctl(Of WebGrid)(screen, "WG1").Controls(1).Text) ' the balance footer
 
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "S"
-            Click(run, view, "btnSearch")
-            Assert.True(Ctl(Of WebGrid)(view, "WG2").Visible)
-            Dim wg2 As GridView = Grid(view, "WG2")
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
+            run.Click(screen, "btnSearch")
+            Assert.True(Ctl(Of WebGrid)(screen, "WG2").Visible)
+            Dim wg2 As GridView = View(screen, "WG2")
             Assert.Equal({"A003", "C001", "C003", "C004"}, Column(wg2, "CUST_CD"))
             Assert.Equal({"0", "0", "167000", "0"}, Column(wg2, "MON2_LOC_AMT").Select(Function(v) CDec(v).ToString("0.##")))
             Assert.Equal({"83400", "1561800", "0", "459460"}, Column(wg2, "MON5_LOC_AMT").Select(Function(v) CDec(v).ToString("0.##")))
 
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "B"
-            Click(run, view, "btnSearch")
-            Assert.Equal({"SELS2510001", "SELS2510001", "SELA2603001", "SELI2607001", "SELI2607001", "TMS2610001"}, Column(Grid(view, "WG1"), "MNGT_NO"))
-            Ctl(Of CodeBox)(view, "S_ACCT_CD_TO").Text = ""
-            Click(run, view, "btnSearch")
-            Ctl(Of ComboBox)(view, "OFFICE_CD").SelectedValue = ""
-            Click(run, view, "btnSearch")
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "B"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"SELS2510001", "SELS2510001", "SELA2603001", "SELI2607001", "SELI2607001", "TMS2610001"}, Column(View(screen, "WG1"), "MNGT_NO"))
+            Ctl(Of CodeBox)(screen, "S_ACCT_CD_TO").Text = ""
+            run.Click(screen, "btnSearch")
+            Ctl(Of ComboBox)(screen, "OFFICE_CD").SelectedValue = ""
+            run.Click(screen, "btnSearch")
             Assert.Equal({"Please input Account Code!", "Please input OFFICE!"}, run.Messages)
         End Using
     End Sub
@@ -204,36 +165,28 @@ Public Class StlArapTests
     <Fact>
     Public Sub StlArap04L_Excel_WritesTheShownGridAsXlsx()
         Using run As New ProgramRun()
-            Dim view As StlArap04L = Open04L(run)
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "S"
-            Click(run, view, "btnSearch")
-            run.SaveAs = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
-            Click(run, view, "btnExcel")
-            Try
-                Assert.Equal({"Save complete."}, run.Messages)
-                Using stream As New FileStream(run.SaveAs, FileMode.Open, FileAccess.Read)
-                    Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(stream).GetSheetAt(0)
-                    Assert.Equal("Code", sheet.GetRow(0).GetCell(0).StringCellValue)
-                    Assert.Equal({"A003", "C001", "C003", "C004"}, Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(0).StringCellValue))
-                    Assert.Equal(1561800, sheet.GetRow(2).GetCell(13).NumericCellValue)
-                End Using
-            Finally
-                File.Delete(run.SaveAs)
-            End Try
+            Dim screen As StlArap04L = Open04L(run)
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
+            run.Click(screen, "btnSearch")
+            Dim sheet = run.SaveExcel(screen, ".xlsx")
+            Assert.Equal({"Save complete."}, run.Messages)
+            Assert.Equal("Code", sheet.GetRow(0).GetCell(0).StringCellValue)
+            Assert.Equal({"A003", "C001", "C003", "C004"}, Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(0).StringCellValue))
+            Assert.Equal(1561800, sheet.GetRow(2).GetCell(13).NumericCellValue)
         End Using
     End Sub
 
     <Fact>
     Public Sub StlArap04L_Print_PreviewsDetailSummaryAndStatement()
         Using run As New ProgramRun()
-            Dim view As StlArap04L = Open04L(run)
-            Click(run, view, "btnPrint")
-            Ctl(Of ComboBox)(view, "S_PRT_TYPE").SelectedValue = "S"
-            Click(run, view, "btnPrint")
-            Ctl(Of ComboBox)(view, "S_RPT_TYPE").SelectedValue = "C"
-            Click(run, view, "btnPrint")
-            Ctl(Of CodeBox)(view, "S_ACCT_CD_FM").Text = ""
-            Click(run, view, "btnPrint")
+            Dim screen As StlArap04L = Open04L(run)
+            run.Click(screen, "btnPrint")
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
+            run.Click(screen, "btnPrint")
+            Ctl(Of ComboBox)(screen, "S_RPT_TYPE").SelectedValue = "C"
+            run.Click(screen, "btnPrint")
+            Ctl(Of CodeBox)(screen, "S_ACCT_CD_FM").Text = ""
+            run.Click(screen, "btnPrint")
 
             Assert.Equal(3, run.Previews.Count)
             Assert.Equal("SEL|2025-01-01 ~ 2026-11-30|2026-12-14|1100 ~ 1199|All|AR/AP Balance Detail List",
@@ -241,32 +194,13 @@ Public Class StlArapTests
             Assert.Equal(6, CType(run.Previews(0).DataSource, DataSet).Tables("WG1").Rows.Count)
             Assert.Equal("AR/AP Balance Summary List", run.Previews(1).Parameters("TITLE").Value)
             Assert.Equal(4, CType(run.Previews(1).DataSource, DataSet).Tables("WG2").Rows.Count)
-            Assert.Equal({"A002", "A003", "C001", "C003", "C003", "C004"}, CType(run.Previews(2).DataSource, DataSet).Tables("WG1").Rows.Cast(Of DataRow)().Select(Function(r) r("CUST_CD")))
+            Assert.Equal({"A002", "A003", "C001", "C003", "C003", "C004"}, Rows(CType(run.Previews(2).DataSource, DataSet).Tables("WG1"), "CUST_CD"))
             Assert.Equal({"Please input Account Code!"}, run.Messages)
         End Using
     End Sub
 
-    ''' <summary>A request: table Data with the defaults, then the given control values (name, value, name, value ...).</summary>
-    Private Shared Function Request(ByVal defaults() As String, ByVal ParamArray values() As String) As DataSet
-        Dim ds As New DataSet()
-        Dim data As DataTable = ds.Tables.Add("Data")
-        Dim all As List(Of String) = defaults.Concat(values).ToList()
-        For i As Integer = 0 To all.Count - 1 Step 2
-            If Not data.Columns.Contains(all(i)) Then data.Columns.Add(all(i))
-        Next
-        Dim row As DataRow = data.Rows.Add()
-        For i As Integer = 0 To all.Count - 1 Step 2
-            row(all(i)) = all(i + 1)
-        Next
-        Return ds
-    End Function
-
     Private Shared ReadOnly Defaults01L() As String = {"S_INV_YMD_FM", "20250101", "S_INV_YMD_TO", "20261231", "S_BASIC_YMD", "20261214", "S_PRT_TYPE", "D", "S_YMD_TYPE", "I", "S_PEND", "N"}
     Private Shared ReadOnly Defaults04L() As String = {"OFFICE_CD", "SEL", "S_SLIP_YMD_FM", "20250101", "S_SLIP_YMD_TO", "20261231", "S_BASIC_YMD", "20261214", "S_ACCT_CD_FM", "1000", "S_ACCT_CD_TO", "2999", "S_PRT_TYPE", "D"}
-
-    Private Shared Function Rows(ByVal reply As DataSet, ByVal table As String, ByVal field As String) As String()
-        Return reply.Tables(table).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(field))).ToArray()
-    End Function
 
     Private Shared Function Amounts(ByVal row As DataRow, ByVal ParamArray fields() As String) As Decimal()
         Return fields.Select(Function(f) CDec(row(f))).ToArray()
@@ -277,10 +211,10 @@ Public Class StlArapTests
         Using run As New ProgramRun()
             Dim server As New CALRENOR.Biz.StlArap01L()
             Assert.Equal({"IV2603001", "IV2611001", "IV2611002"},
-                         Rows(server.Search(Request(Defaults01L, "S_CUST_TYPE", "G", "S_CUST_CD", "C001", "S_INV_YMD_TO", "20261130")), "Data.WG1", "INV_NO"))
-            Assert.Equal({"IV2603001"}, Rows(server.Search(Request(Defaults01L, "S_CUST_TYPE", "G", "S_CUST_CD", "C001", "S_SLIP_YN", "Y")), "Data.WG1", "INV_NO"))
-            Assert.Equal({"DC2603001", "DC2510001", "DC2607001"}, Rows(server.Search(Request(Defaults01L, "S_LOC_TYPE", "F", "S_SLIP_YN", "Y")), "Data.WG1", "INV_NO"))
-            Assert.Equal({"SL2510003", "SL2510001", "SL2510002"}, Rows(server.Search(Request(Defaults01L, "S_YMD_TYPE", "S", "S_INV_YMD_FM", "20251023", "S_INV_YMD_TO", "20251031")), "Data.WG1", "SLIP_NO"))
+                         Rows(server.Search(Request(Defaults01L, "S_CUST_TYPE", "G", "S_CUST_CD", "C001", "S_INV_YMD_TO", "20261130")).Tables("Data.WG1"), "INV_NO"))
+            Assert.Equal({"IV2603001"}, Rows(server.Search(Request(Defaults01L, "S_CUST_TYPE", "G", "S_CUST_CD", "C001", "S_SLIP_YN", "Y")).Tables("Data.WG1"), "INV_NO"))
+            Assert.Equal({"DC2603001", "DC2510001", "DC2607001"}, Rows(server.Search(Request(Defaults01L, "S_LOC_TYPE", "F", "S_SLIP_YN", "Y")).Tables("Data.WG1"), "INV_NO"))
+            Assert.Equal({"SL2510003", "SL2510001", "SL2510002"}, Rows(server.Search(Request(Defaults01L, "S_YMD_TYPE", "S", "S_INV_YMD_FM", "20251023", "S_INV_YMD_TO", "20251031")).Tables("Data.WG1"), "SLIP_NO"))
             Assert.Equal("Please Select Search Type!", server.Search(Request(Defaults01L, "S_PRT_TYPE", "")).Tables("KEY_VALUE_PAIRS").Rows(0)("StatusMessage"))
         End Using
     End Sub
@@ -317,7 +251,7 @@ Public Class StlArapTests
             fare("FARE_SEQ") = 9999 : fare("INV_NO") = "IV2603099" : fare("FARE_AMT") = 100D : fare("FARE_LOC_AMT") = 137000D
             store.Tables("FARE").Rows.Add(fare)
             Dim reply As DataSet = New CALRENOR.Biz.StlArap01L().Search(Request(Defaults01L, "S_PRT_TYPE", "B", "S_CUST_CD", "C001", "S_INV_YMD_FM", "20260315", "S_INV_YMD_TO", "20260315"))
-            Assert.Equal({"IV2603001, IV2603099"}, Rows(reply, "Data.WG1", "INV_NO"))
+            Assert.Equal({"IV2603001, IV2603099"}, Rows(reply.Tables("Data.WG1"), "INV_NO"))
             Assert.Equal({2240D, 3068800D, 1000D, 1240D}, Amounts(reply.Tables("Data.WG1").Rows(0), "INV_FCUR_AMT", "INV_LOC_AMT", "RNPAY_FCUR_AMT", "PEND_FCUR_AMT"))
         End Using
     End Sub

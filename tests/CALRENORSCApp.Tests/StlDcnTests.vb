@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 Imports CALRENOR.SC.UI.SCControls
 Imports DevExpress.XtraGrid.Views.Grid
@@ -6,43 +5,11 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' <summary>The D/C note screens StlDcn01L, StlDcn02P and StlDcn31M, run from the program's start, and the server rules they rest on.</summary>
 Public Class StlDcnTests
 
-    Private Shared Function Ctl(Of T As Control)(ByVal view As Form, ByVal name As String) As T
-        Return CType(view.Controls.Find(name, True).Single(), T)
-    End Function
-
-    Private Shared Function Grid(ByVal view As Form, ByVal name As String) As GridView
-        Return CType(Ctl(Of WebGrid)(view, name).MainView, GridView)
-    End Function
-
-    Private Shared Function Column(ByVal view As GridView, ByVal field As String) As String()
-        Return Enumerable.Range(0, view.RowCount).Select(Function(i) Convert.ToString(view.GetRowCellValue(i, field))).ToArray()
-    End Function
-
-    Private Shared Sub Click(ByVal run As ProgramRun, ByVal view As Form, ByVal button As String)
-        Ctl(Of CALRENOR.SC.UI.SCControls.Button)(view, button).PerformClick()
-        run.Pump()
-    End Sub
-
-    Private Shared Function Number(ByVal view As Form, ByVal name As String) As Double
-        Return CDbl(Ctl(Of Control)(view, name).Text)
-    End Function
-
     ''' <summary>StlDcn02P searched on the invoice dates given.</summary>
     Private Shared Function Search02P(ByVal run As ProgramRun, ByVal fromYmd As String, ByVal toYmd As String) As StlDcn02P
-        Dim view As StlDcn02P = run.Open(Of StlDcn02P)()
-        Ctl(Of DateBox)(view, "FR_YMD").Text = fromYmd
-        Ctl(Of DateBox)(view, "TO_YMD").Text = toYmd
-        Click(run, view, "btnSearch")
-        Return view
-    End Function
-
-    ''' <summary>StlDcn31M searched on service and note number.</summary>
-    Private Shared Function Search31M(ByVal run As ProgramRun, ByVal svc As String, ByVal invNo As String) As StlDcn31M
-        Dim view As StlDcn31M = run.Open(Of StlDcn31M)()
-        view.S_REQ_SVC.SelectedValue = svc
-        view.S_INV_NO.Text = invNo
-        Click(run, view, "btnSearch")
-        Return view
+        Dim screen As StlDcn02P = run.Open(Of StlDcn02P)("FR_YMD", fromYmd, "TO_YMD", toYmd)
+        run.Click(screen, "btnSearch")
+        Return screen
     End Function
 
     ''' <summary>The table a previewed report lists (its layout's DataMember).</summary>
@@ -51,29 +18,24 @@ Public Class StlDcnTests
         Return CType(report.DataSource, DataSet).Tables(member)
     End Function
 
-    Private Shared Function Stored(ByVal table As String, ByVal key As Object) As DataRow
-        CALRENOR.Biz.DataStore.Reload()
-        Return CALRENOR.Biz.DataStore.Data.Tables(table).Rows.Find(key)
-    End Function
-
 #Region "StlDcn01L"
     <Fact>
     Public Sub StlDcn01L_Search_ListsTheOfficesNotesByCriteriaAndTotals()
         Using run As New ProgramRun()
-            Dim view As StlDcn01L = run.Open(Of StlDcn01L)()
-            Assert.Equal(Now.AddDays(-6).ToString("yyyyMMdd"), Ctl(Of DateBox)(view, "DATE_FROM").Text)
-            Ctl(Of DateBox)(view, "DATE_FROM").Text = "20261201"
-            Ctl(Of DateBox)(view, "DATE_TO").Text = "20261231"
-            Click(run, view, "btnSearch")
-            Assert.Equal({"DC2612001", "DC2612002", "DC2612005"}, Column(Grid(view, "WG1"), "INV_NO"))
-            Assert.Equal({"70", "-80", "100"}, Column(Grid(view, "WG1"), "FARE_AMT").Select(Function(v) CDec(v).ToString("0.##")))
-            Assert.Equal(90, Number(view, "T_FARE_AMT"))
-            Assert.Equal(136200, Number(view, "T_FARE_LOC_AMT"))
-            Ctl(Of CodeBox)(view, "CUST_CD").Text = "A001"
-            Ctl(Of ComboBox)(view, "SVC_TYPE").SelectedValue = "AIR"
-            Click(run, view, "btnSearch")
-            Assert.Equal({"DC2612002"}, Column(Grid(view, "WG1"), "INV_NO"))
-            Assert.Equal(-110400, Number(view, "T_FARE_LOC_AMT"))
+            Dim screen As StlDcn01L = run.Open(Of StlDcn01L)()
+            Assert.Equal(Now.AddDays(-6).ToString("yyyyMMdd"), Ctl(Of DateBox)(screen, "DATE_FROM").Text)
+            Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
+            Ctl(Of DateBox)(screen, "DATE_TO").Text = "20261231"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2612001", "DC2612002", "DC2612005"}, Column(View(screen, "WG1"), "INV_NO"))
+            Assert.Equal({"70", "-80", "100"}, Column(View(screen, "WG1"), "FARE_AMT").Select(Function(v) CDec(v).ToString("0.##")))
+            Assert.Equal(90, Number(screen, "T_FARE_AMT"))
+            Assert.Equal(136200, Number(screen, "T_FARE_LOC_AMT"))
+            Ctl(Of CodeBox)(screen, "CUST_CD").Text = "A001"
+            Ctl(Of ComboBox)(screen, "SVC_TYPE").SelectedValue = "AIR"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2612002"}, Column(View(screen, "WG1"), "INV_NO"))
+            Assert.Equal(-110400, Number(screen, "T_FARE_LOC_AMT"))
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -81,42 +43,33 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn01L_Excel_WritesTheGridAsXls()
         Using run As New ProgramRun()
-            Dim view As StlDcn01L = run.Open(Of StlDcn01L)()
-            Ctl(Of DateBox)(view, "DATE_FROM").Text = "20250101"
-            Click(run, view, "btnSearch")
-            run.SaveAs = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
-            Click(run, view, "btnExcel")
-            Try
-                Assert.Equal({"Save complete."}, run.Messages)
-                Using stream As New FileStream(run.SaveAs, FileMode.Open, FileAccess.Read)
-                    Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
-                    Dim col As Integer = sheet.GetRow(0).Cells.First(Function(c) c.StringCellValue = "D/C Note No").ColumnIndex
-                    Assert.Equal(Column(Grid(view, "WG1"), "INV_NO"), Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(col).StringCellValue))
-                    Assert.Equal(8, sheet.LastRowNum)
-                End Using
-            Finally
-                File.Delete(run.SaveAs)
-            End Try
+            Dim screen As StlDcn01L = run.Open(Of StlDcn01L)("DATE_FROM", "20250101")
+            run.Click(screen, "btnSearch")
+            Dim sheet = run.SaveExcel(screen, ".xls")
+            Assert.Equal({"Save complete."}, run.Messages)
+            Dim col As Integer = sheet.GetRow(0).Cells.First(Function(c) c.StringCellValue = "D/C Note No").ColumnIndex
+            Assert.Equal(Column(View(screen, "WG1"), "INV_NO"), Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(col).StringCellValue))
+            Assert.Equal(8, sheet.LastRowNum)
         End Using
     End Sub
 
     <Fact>
     Public Sub StlDcn01L_DoubleClick_OpensTheNoteOrTheWjaxScreen()
         Using run As New ProgramRun()
-            Dim view As StlDcn01L = run.Open(Of StlDcn01L)()
+            Dim screen As StlDcn01L = run.Open(Of StlDcn01L)()
             ClientSessionOfficeInfo.CustomsCode = "WJAX"
-            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(Of WebGrid)(view, "WG1"), {EventArgs.Empty}) ' the empty grid
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), -1, "", True) ' the empty grid
             Assert.Equal({"No Data."}, run.Messages)
-            Ctl(Of DateBox)(view, "DATE_FROM").Text = "20261201"
-            Click(run, view, "btnSearch")
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 0, "INV_NO", True)
+            Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
+            run.Click(screen, "btnSearch")
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 0, "INV_NO", True)
             Assert.Single(run.Main.MdiChildren) ' StlDcn01M is not a screen of this program
             ClientSessionOfficeInfo.CustomsCode = ""
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 2, "INV_NO", True)
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 2, "INV_NO", True)
             Dim note As StlDcn31M = run.Main.MdiChildren.OfType(Of StlDcn31M)().Single()
             Assert.Equal("SEA", note.S_REQ_SVC.SelectedValue)
             Assert.Equal("DC2612005", Ctl(Of TextBox)(note, "INV_NO").Text)
-            Assert.Equal(3, Grid(note, "WG2").RowCount)
+            Assert.Equal(3, View(note, "WG2").RowCount)
             Assert.Equal({"No Data."}, run.Messages)
         End Using
     End Sub
@@ -126,48 +79,48 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn02P_Load_SetsDefaultsCheckColumnsAndCiCaption()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = run.Open(Of StlDcn02P)()
-            Assert.Equal({"", "", "", "D", ""}, {"REQ_SVC", "EX_IM_TYPE", "SLIP_YN", "REPORT_TYPE", "DR_CR"}.Select(Function(n) CStr(Ctl(Of ComboBox)(view, n).SelectedValue)))
-            Assert.Equal(Now.ToString("yyyyMM") & "01", Ctl(Of DateBox)(view, "FR_YMD").Text)
+            Dim screen As StlDcn02P = run.Open(Of StlDcn02P)()
+            Assert.Equal({"", "", "", "D", ""}, SelectedValues(screen, "REQ_SVC", "EX_IM_TYPE", "SLIP_YN", "REPORT_TYPE", "DR_CR"))
+            Assert.Equal(Now.ToString("yyyyMM") & "01", Ctl(Of DateBox)(screen, "FR_YMD").Text)
             For Each gridName As String In {"WG1", "WG2"}
-                Dim check = Grid(view, gridName).Columns("CHK_ALL")
+                Dim check = View(screen, gridName).Columns("CHK_ALL")
                 Assert.Equal("All", check.Caption)
                 Assert.Equal(0, check.VisibleIndex)
             Next
-            Assert.Equal("Invoice No", Grid(view, "WG1").Columns("CI_NO").Caption)
-            Assert.False(Grid(view, "WG1").Columns("CI_NO").Visible)
+            Assert.Equal("Invoice No", View(screen, "WG1").Columns("CI_NO").Caption)
+            Assert.False(View(screen, "WG1").Columns("CI_NO").Visible)
         End Using
         Using run As New ProgramRun()
             ClientSessionOfficeInfo.CustomsCode = "SMCI"
-            Dim view As StlDcn02P = run.Open(Of StlDcn02P)()
-            Assert.Equal({"AIR", "E", "N", "D", "DR"}, {"REQ_SVC", "EX_IM_TYPE", "SLIP_YN", "REPORT_TYPE", "DR_CR"}.Select(Function(n) CStr(Ctl(Of ComboBox)(view, n).SelectedValue)))
-            Assert.Equal("C/I No", Grid(view, "WG1").Columns("CI_NO").Caption)
-            Assert.True(Grid(view, "WG1").Columns("CI_NO").Visible)
+            Dim screen As StlDcn02P = run.Open(Of StlDcn02P)()
+            Assert.Equal({"AIR", "E", "N", "D", "DR"}, SelectedValues(screen, "REQ_SVC", "EX_IM_TYPE", "SLIP_YN", "REPORT_TYPE", "DR_CR"))
+            Assert.Equal("C/I No", View(screen, "WG1").Columns("CI_NO").Caption)
+            Assert.True(View(screen, "WG1").Columns("CI_NO").Visible)
         End Using
     End Sub
 
     <Fact>
     Public Sub StlDcn02P_Search_ListsNotesPartnersAndCurrenciesAllTicked()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261101", "20261231")
-            Dim wg1 As GridView = Grid(view, "WG1")
+            Dim screen As StlDcn02P = Search02P(run, "20261101", "20261231")
+            Dim wg1 As GridView = View(screen, "WG1")
             Assert.Equal({"DC2611001", "DC2611002", "DC2612001", "DC2612002", "DC2612005"}, Column(wg1, "INV_NO"))
             Assert.Equal({"35", "70", "20", "-80", "100"}, Column(wg1, "BALANCE").Select(Function(v) CDec(v).ToString("0.##")))
             Assert.Equal({"True", "True", "True", "True", "True"}, Column(wg1, "CHK_ALL"))
-            Assert.Contains("Balance: 145.00", Ctl(Of WebGrid)(view, "WG1").Controls(1).Text)
-            Assert.Equal({"A002", "A001"}, Column(Grid(view, "WG2"), "CUST_CD"))
-            Assert.Equal({"205", "-60"}, Column(Grid(view, "WG2"), "BALANCE").Select(Function(v) CDec(v).ToString("0.##")))
-            Assert.Equal({"True", "True"}, Column(Grid(view, "WG2"), "CHK_ALL"))
-            Assert.Equal({"EUR", "USD"}, Column(Grid(view, "WG3"), "CURR_CD"))
-            Ctl(Of ComboBox)(view, "REPORT_TYPE").SelectedValue = "S"
-            Ctl(Of ComboBox)(view, "SLIP_YN").SelectedValue = "N"
-            Ctl(Of ComboBox)(view, "DR_CR").SelectedValue = "DR"
-            Click(run, view, "btnSearch")
-            Assert.True(Ctl(Of WebGrid)(view, "WG2").Visible)
-            Assert.False(Ctl(Of WebGrid)(view, "WG1").Visible)
+            Assert.Contains("Balance: 145.00", Ctl(Of WebGrid)(screen, "WG1").Controls(1).Text)
+            Assert.Equal({"A002", "A001"}, Column(View(screen, "WG2"), "CUST_CD"))
+            Assert.Equal({"205", "-60"}, Column(View(screen, "WG2"), "BALANCE").Select(Function(v) CDec(v).ToString("0.##")))
+            Assert.Equal({"True", "True"}, Column(View(screen, "WG2"), "CHK_ALL"))
+            Assert.Equal({"EUR", "USD"}, Column(View(screen, "WG3"), "CURR_CD"))
+            Ctl(Of ComboBox)(screen, "REPORT_TYPE").SelectedValue = "S"
+            Ctl(Of ComboBox)(screen, "SLIP_YN").SelectedValue = "N"
+            Ctl(Of ComboBox)(screen, "DR_CR").SelectedValue = "DR"
+            run.Click(screen, "btnSearch")
+            Assert.True(Ctl(Of WebGrid)(screen, "WG2").Visible)
+            Assert.False(Ctl(Of WebGrid)(screen, "WG1").Visible)
             Assert.Equal({"DC2611001", "DC2611002", "DC2612001", "DC2612005"}, Column(wg1, "INV_NO"))
-            Ctl(Of DateBox)(view, "FR_YMD").Text = ""
-            Click(run, view, "btnSearch")
+            Ctl(Of DateBox)(screen, "FR_YMD").Text = ""
+            run.Click(screen, "btnSearch")
             Assert.Equal({"Invoice Date OR Tax Issue Month is required!"}, run.Messages)
         End Using
     End Sub
@@ -175,84 +128,71 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn02P_Print_PreviewsTheDetailOrSummaryLayout()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261101", "20261231")
-            Click(run, view, "btnPrint")
-            Ctl(Of ComboBox)(view, "REPORT_TYPE").SelectedValue = "S"
-            Click(run, view, "btnPrint")
+            Dim screen As StlDcn02P = Search02P(run, "20261101", "20261231")
+            run.Click(screen, "btnPrint")
+            Ctl(Of ComboBox)(screen, "REPORT_TYPE").SelectedValue = "S"
+            run.Click(screen, "btnPrint")
             Assert.Equal(2, run.Previews.Count)
             Assert.Equal("WG1", Listed(run.Previews(0)).TableName)
             Assert.Equal(5, Listed(run.Previews(0)).Rows.Count)
-            Assert.Equal({"A002", "A001"}, Listed(run.Previews(1)).Rows.Cast(Of DataRow)().Select(Function(r) r("CUST_CD")))
+            Assert.Equal({"A002", "A001"}, Rows(Listed(run.Previews(1)), "CUST_CD"))
         End Using
     End Sub
 
     <Fact>
     Public Sub StlDcn02P_Excel_WritesWG1AsXls()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261101", "20261231")
-            run.SaveAs = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
-            Click(run, view, "btnExcel")
-            Try
-                Assert.Equal({"Save complete."}, run.Messages)
-                Using stream As New FileStream(run.SaveAs, FileMode.Open, FileAccess.Read)
-                    Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
-                    Dim col As Integer = sheet.GetRow(0).Cells.First(Function(c) c.StringCellValue = "Balance").ColumnIndex
-                    Assert.Equal({35.0, 70, 20, -80, 100}, Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(col).NumericCellValue))
-                End Using
-            Finally
-                File.Delete(run.SaveAs)
-            End Try
+            Dim screen As StlDcn02P = Search02P(run, "20261101", "20261231")
+            Dim sheet = run.SaveExcel(screen, ".xls")
+            Assert.Equal({"Save complete."}, run.Messages)
+            Dim col As Integer = sheet.GetRow(0).Cells.First(Function(c) c.StringCellValue = "Balance").ColumnIndex
+            Assert.Equal({35.0, 70, 20, -80, 100}, Enumerable.Range(1, sheet.LastRowNum).Select(Function(r) sheet.GetRow(r).GetCell(col).NumericCellValue))
         End Using
     End Sub
 
     <Fact>
-    Public Sub StlDcn02P_GroupNoCreate_GroupsTheTickedNoteAndSearchesIt()
+    Public Sub StlDcn02P_GroupNoCreate_RefusesOrGroupsTheTickedNoteAndSearchesIt()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261201", "20261231")
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 1, "CHK_ALL")
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 2, "CHK_ALL")
-            Click(run, view, "btnSave")
-            Dim groupNo As String = Ctl(Of TextBox)(view, "INV_GRP_NO").Text
-            Assert.Matches("^GR\d{7}$", groupNo)
-            Assert.Equal({"Operation completed successfully."}, run.Messages)
-            Assert.Equal({"DC2612001"}, Column(Grid(view, "WG1"), "INV_NO"))
-            Assert.Equal({groupNo}, Column(Grid(view, "WG1"), "INV_GRP_NO"))
-            Assert.Equal(groupNo, Stored("INVOICE", "DC2612001")("INV_GRP_NO"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub StlDcn02P_GroupNoCreate_RefusesSlipPartnersPlConfirmGroupAndNothing()
-        Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261201", "20261231")
-            Click(run, view, "btnSave") ' DC2612001 then DC2612002, PL-confirm N
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 1, "CHK_ALL")
-            Click(run, view, "btnSave") ' DC2612001 (A001) and DC2612005 (A002)
+            Dim screen As StlDcn02P = Search02P(run, "20261201", "20261231")
+            Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
+            run.Click(screen, "btnSave") ' DC2612001 then DC2612002, PL-confirm N
+            run.ClickCell(grid, 1, "CHK_ALL")
+            run.Click(screen, "btnSave") ' DC2612001 (A001) and DC2612005 (A002)
             For i As Integer = 0 To 2 Step 2
-                run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), i, "CHK_ALL")
+                run.ClickCell(grid, i, "CHK_ALL")
             Next
-            Click(run, view, "btnSave")
+            run.Click(screen, "btnSave")
             Search02P(run, "20261101", "20261130")
-            Click(run, view, "btnSave")
+            run.Click(screen, "btnSave")
             Search02P(run, "20251001", "20251031")
-            Click(run, view, "btnSave")
+            run.Click(screen, "btnSave")
+
+            Search02P(run, "20261201", "20261231")
+            run.ClickCell(grid, 1, "CHK_ALL")
+            run.ClickCell(grid, 2, "CHK_ALL")
+            run.Click(screen, "btnSave")
             Assert.Equal({"PL-Confirm 'NO' base cannot generate the Group Invoice.", "Customer exists more than one. Processing canceled!",
                           "Please select at least one fare!", "Group invoice data that already exists." & vbCrLf & "Please you have to delete and re-worked.",
-                          "Slip no or Tax no exist. Process canceled!"}, run.Messages)
+                          "Slip no or Tax no exist. Process canceled!", "Operation completed successfully."}, run.Messages)
+            Dim groupNo As String = Ctl(Of TextBox)(screen, "INV_GRP_NO").Text
+            Assert.Matches("^GR\d{7}$", groupNo)
+            Assert.Equal({"DC2612001"}, Column(View(screen, "WG1"), "INV_NO"))
+            Assert.Equal({groupNo}, Column(View(screen, "WG1"), "INV_GRP_NO"))
+            Assert.Equal(groupNo, Stored("INVOICE", "DC2612001")("INV_GRP_NO"))
         End Using
     End Sub
 
     <Fact>
     Public Sub StlDcn02P_GroupNoDelete_UngroupsTheTickedNotes()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261101", "20261130")
-            Assert.Equal({"GR2611003", "GR2611003"}, Column(Grid(view, "WG1"), "INV_GRP_NO"))
-            Click(run, view, "btnDelete")
+            Dim screen As StlDcn02P = Search02P(run, "20261101", "20261130")
+            Assert.Equal({"GR2611003", "GR2611003"}, Column(View(screen, "WG1"), "INV_GRP_NO"))
+            run.Click(screen, "btnDelete")
             Assert.Equal({"Do you want to delete?", "Operation completed successfully."}, run.Messages)
-            Assert.Equal({"", ""}, Column(Grid(view, "WG1"), "INV_GRP_NO"))
+            Assert.Equal({"", ""}, Column(View(screen, "WG1"), "INV_GRP_NO"))
             Assert.True(IsDBNull(Stored("INVOICE", "DC2611002")("INV_GRP_NO")))
             Search02P(run, "20261201", "20261231")
-            Click(run, view, "btnDelete")
+            run.Click(screen, "btnDelete")
             Assert.Equal("Group invoice does not exist.", run.Messages.Last())
         End Using
     End Sub
@@ -260,24 +200,24 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn02P_ColumnsReportTypeDoubleClickAndSlip()
         Using run As New ProgramRun()
-            Dim view As StlDcn02P = Search02P(run, "20261201", "20261231")
-            Dim shpr As CheckBox = Ctl(Of CheckBox)(view, "SHPR")
+            Dim screen As StlDcn02P = Search02P(run, "20261201", "20261231")
+            Dim shpr As CheckBox = Ctl(Of CheckBox)(screen, "SHPR")
             shpr.Checked = True
-            Assert.True(Grid(view, "WG1").Columns("SHPR").Visible)
+            Assert.True(View(screen, "WG1").Columns("SHPR").Visible)
             shpr.Checked = False
-            Assert.False(Grid(view, "WG1").Columns("SHPR").Visible)
-            Ctl(Of CheckBox)(view, "PIC_CD").Checked = True
-            Assert.True(Grid(view, "WG1").Columns("PIC_NM").Visible)
-            Ctl(Of ComboBox)(view, "REPORT_TYPE").SelectedValue = "S"
-            Assert.True(Ctl(Of WebGrid)(view, "WG2").Visible)
-            Ctl(Of ComboBox)(view, "REPORT_TYPE").SelectedValue = "D"
-            Assert.True(Ctl(Of WebGrid)(view, "WG1").Visible)
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 1, "INV_NO", True)
+            Assert.False(View(screen, "WG1").Columns("SHPR").Visible)
+            Ctl(Of CheckBox)(screen, "PIC_CD").Checked = True
+            Assert.True(View(screen, "WG1").Columns("PIC_NM").Visible)
+            Ctl(Of ComboBox)(screen, "REPORT_TYPE").SelectedValue = "S"
+            Assert.True(Ctl(Of WebGrid)(screen, "WG2").Visible)
+            Ctl(Of ComboBox)(screen, "REPORT_TYPE").SelectedValue = "D"
+            Assert.True(Ctl(Of WebGrid)(screen, "WG1").Visible)
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 1, "INV_NO", True)
             Dim note As StlDcn31M = run.Main.MdiChildren.OfType(Of StlDcn31M)().Single()
-            Assert.Equal({"DC2612002"}, Column(Grid(note, "WG1"), "INV_NO"))
+            Assert.Equal({"DC2612002"}, Column(View(note, "WG1"), "INV_NO"))
             Assert.Equal("CREDIT", Ctl(Of Label)(note, "lblBalance").Text)
-            Ctl(Of TextBox)(view, "INV_GRP_NO").Text = "GR2611003"
-            Click(run, view, "btnSlip") ' OvsSlp01M is not a screen of this program
+            Ctl(Of TextBox)(screen, "INV_GRP_NO").Text = "GR2611003"
+            run.Click(screen, "btnSlip") ' OvsSlp01M is not a screen of this program
             Assert.Equal(2, run.Main.MdiChildren.Length)
             Assert.Empty(run.Messages)
         End Using
@@ -288,37 +228,37 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn31M_Search_ShowsTheFirstNoteThenTheClickedOne()
         Using run As New ProgramRun()
-            Dim view As StlDcn31M = Search31M(run, "SEA", "")
-            Assert.Equal({"DC2510001", "DC2607001", "DC2611002", "DC2612001", "DC2612005"}, Column(Grid(view, "WG1"), "INV_NO"))
-            Assert.Equal("DC2510001", Ctl(Of TextBox)(view, "INV_NO").Text)
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG1"), 3, "INV_NO")
-            Assert.Equal("DC2612001", Ctl(Of TextBox)(view, "INV_NO").Text)
-            Assert.Equal("John Smith", Ctl(Of TextBox)(view, "CUST_PIC_NM").Text)
-            Assert.Equal("202612", Ctl(Of MaskedTextBox)(view, "PRE_SLIP_YYMM").Text)
-            Assert.Equal({"48", "49", "50"}, Column(Grid(view, "WG2"), "FARE_SEQ"))
-            Assert.Equal({"True", "True", "True"}, Column(Grid(view, "WG2"), "CHK"))
-            Assert.Equal({130.0, 60, 70, 96600}, {"T_DR_AMT", "T_CR_AMT", "T_BAL_AMT", "T_BAL_LOC_AMT"}.Select(Function(n) Number(view, n)))
-            Assert.Equal("DEBIT", Ctl(Of Label)(view, "lblBalance").Text)
-            Assert.Equal(System.Drawing.Color.Blue, Ctl(Of Label)(view, "lblBalance").ForeColor)
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG2"), 1, "CHK")
-            Assert.Equal({"True", "False", "True"}, Column(Grid(view, "WG2"), "CHK"))
+            Dim screen As StlDcn31M = Search31M(Of StlDcn31M)(run, "SEA", "")
+            Assert.Equal({"DC2510001", "DC2607001", "DC2611002", "DC2612001", "DC2612005"}, Column(View(screen, "WG1"), "INV_NO"))
+            Assert.Equal("DC2510001", Ctl(Of TextBox)(screen, "INV_NO").Text)
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 3, "INV_NO")
+            Assert.Equal("DC2612001", Ctl(Of TextBox)(screen, "INV_NO").Text)
+            Assert.Equal("John Smith", Ctl(Of TextBox)(screen, "CUST_PIC_NM").Text)
+            Assert.Equal("202612", Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text)
+            Assert.Equal({"48", "49", "50"}, Column(View(screen, "WG2"), "FARE_SEQ"))
+            Assert.Equal({"True", "True", "True"}, Column(View(screen, "WG2"), "CHK"))
+            Assert.Equal({130.0, 60, 70, 96600}, {"T_DR_AMT", "T_CR_AMT", "T_BAL_AMT", "T_BAL_LOC_AMT"}.Select(Function(n) Number(screen, n)))
+            Assert.Equal("DEBIT", Ctl(Of Label)(screen, "lblBalance").Text)
+            Assert.Equal(System.Drawing.Color.Blue, Ctl(Of Label)(screen, "lblBalance").ForeColor)
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG2"), 1, "CHK")
+            Assert.Equal({"True", "False", "True"}, Column(View(screen, "WG2"), "CHK"))
         End Using
     End Sub
 
     <Fact>
     Public Sub StlDcn31M_Save_StoresTheHeaderAndKeepsTheTickedLines()
         Using run As New ProgramRun()
-            Dim view As StlDcn31M = Search31M(run, "SEA", "DC2612005")
-            run.ClickCell(Ctl(Of WebGrid)(view, "WG2"), 1, "CHK")
-            Ctl(Of TextBox)(view, "PTN_INV_NO").Text = "ET-26-2400"
-            Click(run, view, "btnSave")
+            Dim screen As StlDcn31M = Search31M(Of StlDcn31M)(run, "SEA", "DC2612005")
+            run.ClickCell(Ctl(Of WebGrid)(screen, "WG2"), 1, "CHK")
+            Ctl(Of TextBox)(screen, "PTN_INV_NO").Text = "ET-26-2400"
+            run.Click(screen, "btnSave")
             Assert.Equal({"Do you want to save?", "Operation completed successfully."}, run.Messages)
-            Assert.Equal({"501", "503"}, Column(Grid(view, "WG2"), "FARE_SEQ"))
-            Assert.Equal("ET-26-2400", Ctl(Of TextBox)(view, "PTN_INV_NO").Text)
-            Assert.Equal(70, Number(view, "T_BAL_AMT"))
+            Assert.Equal({"501", "503"}, Column(View(screen, "WG2"), "FARE_SEQ"))
+            Assert.Equal("ET-26-2400", Ctl(Of TextBox)(screen, "PTN_INV_NO").Text)
+            Assert.Equal(70, Number(screen, "T_BAL_AMT"))
             Assert.True(IsDBNull(Stored("FARE", 502)("INV_NO")))
-            Search31M(run, "SEA", "DC2612001")
-            Click(run, view, "btnSave")
+            Search31M(Of StlDcn31M)(run, "SEA", "DC2612001")
+            run.Click(screen, "btnSave")
             Assert.Equal("PL-Confirm 'YES' can not be saved.", run.Messages.Last())
         End Using
     End Sub
@@ -326,13 +266,13 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn31M_Delete_DeletesTheNoteAndFreesItsLines()
         Using run As New ProgramRun()
-            Dim view As StlDcn31M = Search31M(run, "SEA", "DC2612001")
-            Click(run, view, "btnDelete")
+            Dim screen As StlDcn31M = Search31M(Of StlDcn31M)(run, "SEA", "DC2612001")
+            run.Click(screen, "btnDelete")
             Assert.Equal({"PL-Confirm 'YES' can not be deleted."}, run.Messages)
-            Search31M(run, "AIR", "DC2612002")
-            Click(run, view, "btnDelete")
+            Search31M(Of StlDcn31M)(run, "AIR", "DC2612002")
+            run.Click(screen, "btnDelete")
             Assert.Equal({"Do you want to delete?", "Operation completed successfully."}, run.Messages.Skip(1))
-            Assert.Equal(0, Grid(view, "WG1").RowCount)
+            Assert.Equal(0, View(screen, "WG1").RowCount)
             Assert.Null(Stored("INVOICE", "DC2612002"))
             Assert.True(IsDBNull(Stored("FARE", 61)("INV_NO")))
         End Using
@@ -341,30 +281,18 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn31M_Print_PreviewsTheServicesLayoutTitledDebitOrCredit()
         Using run As New ProgramRun()
-            Dim view As StlDcn31M = Search31M(run, "AIR", "DC2612002")
-            Click(run, view, "btnPrint")
-            Search31M(run, "SEA", "DC2612001")
-            Click(run, view, "btnPrint")
+            Dim screen As StlDcn31M = Search31M(Of StlDcn31M)(run, "AIR", "DC2612002")
+            run.Click(screen, "btnPrint")
+            Search31M(Of StlDcn31M)(run, "SEA", "DC2612001")
+            run.Click(screen, "btnPrint")
             Assert.Equal({"CREDIT", "DEBIT"}, run.Previews.Select(Function(p) p.Parameters("TITLE").Value))
             Assert.Equal({"DC2612002", "DC2612001"}, run.Previews.Select(Function(p) CType(p.DataSource, DataSet).Tables("HEAD").Rows(0)("INV_NO")))
-            Assert.Equal({"HDL,PSH", "HDL,DOC,PSH"}, run.Previews.Select(Function(p) String.Join(",", Listed(p).Rows.Cast(Of DataRow)().Select(Function(r) r("FARE_CD")))))
+            Assert.Equal({"HDL,PSH", "HDL,DOC,PSH"}, run.Previews.Select(Function(p) String.Join(",", Rows(Listed(p), "FARE_CD"))))
         End Using
     End Sub
 #End Region
 
 #Region "Server rules"
-    ''' <summary>A request: table Data with the given control values (name, value, name, value ...).</summary>
-    Private Shared Function Request(ByVal ParamArray values() As String) As DataSet
-        Dim ds As New DataSet()
-        Dim data As DataTable = ds.Tables.Add("Data")
-        Dim row As DataRow = data.Rows.Add()
-        For i As Integer = 0 To values.Length - 1 Step 2
-            data.Columns.Add(values(i))
-            row(values(i)) = values(i + 1)
-        Next
-        Return ds
-    End Function
-
     ''' <summary>A request whose WG1 holds these notes, ticked (CHK_ALL) as the screen sends them.</summary>
     Private Shared Function Ticked(ByVal ParamArray invNos() As String) As DataSet
         Dim ds As DataSet = Request()
@@ -376,13 +304,8 @@ Public Class StlDcnTests
         Return ds
     End Function
 
-    Private Shared Function Status(ByVal reply As DataSet) As String
-        Dim row As DataRow = reply.Tables("KEY_VALUE_PAIRS").Rows(0)
-        Return row("Status") & ": " & row("StatusMessage")
-    End Function
-
     Private Shared Function Notes(ByVal reply As DataSet) As String()
-        Return reply.Tables("Data.WG1").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("INV_NO"))).ToArray()
+        Return Rows(reply.Tables("Data.WG1"), "INV_NO")
     End Function
 
     <Fact>

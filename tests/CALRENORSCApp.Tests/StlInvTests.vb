@@ -1,4 +1,3 @@
-Imports System.IO
 Imports CALRENOR.SC.UI.SCControls
 Imports DevExpress.XtraGrid.Views.Grid
 
@@ -6,83 +5,21 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class StlInvTests
 
 #Region "Helpers"
-    Private Shared Function Ctl(Of T As Control)(ByVal view As Control, ByVal name As String) As T
-        Return CType(ProgramRun.AllControls(view).First(Function(c) c.Name = name), T)
-    End Function
-
-    Private Shared Function View(ByVal screen As Control, ByVal grid As String) As GridView
-        Return CType(Ctl(Of WebGrid)(screen, grid).MainView, GridView)
-    End Function
-
-    Private Shared Function Column(ByVal v As GridView, ByVal field As String) As List(Of String)
-        Return Enumerable.Range(0, v.RowCount).Select(Function(i) Convert.ToString(v.GetRowCellValue(i, field))).ToList()
-    End Function
-
-    Private Shared Function Texts(ByVal screen As Control, ParamArray names() As String) As List(Of String)
-        Return names.Select(Function(n) Ctl(Of Control)(screen, n).Text).ToList()
-    End Function
-
-    Private Shared Sub Click(ByVal screen As Control, ByVal button As String)
-        Ctl(Of Button)(screen, button).PerformClick()
-    End Sub
-
-    ''' <summary>A stored row as the data file holds it (read back from the file).</summary>
-    Private Shared Function Stored(ByVal table As String, ByVal key As Object) As DataRow
-        CALRENOR.Biz.DataStore.Reload()
-        Return CALRENOR.Biz.DataStore.Data.Tables(table).Rows.Find(key)
-    End Function
-
-    ''' <summary>A request as ConvertToDataset makes it: table "Data", one row of name/value pairs.</summary>
-    Private Shared Function Req(ParamArray pairs() As String) As DataSet
-        Dim ds As New DataSet
-        Dim t As DataTable = ds.Tables.Add("Data")
-        For i As Integer = 0 To pairs.Length - 1 Step 2
-            t.Columns.Add(pairs(i))
-        Next
-        t.Rows.Add(Enumerable.Range(0, pairs.Length \ 2).Select(Function(i) CObj(pairs(2 * i + 1))).ToArray())
-        Return ds
-    End Function
-
-    Private Shared Function Status(ByVal reply As DataSet) As String
-        Dim kv As DataRow = reply.Tables("KEY_VALUE_PAIRS").Rows(0)
-        Return kv("Status") & ":" & kv("StatusMessage")
-    End Function
-
-    ''' <summary>Every cell text of the workbook's first sheet, row by row.</summary>
-    Private Shared Function Sheet(ByVal file As String) As List(Of String)
-        Using stream As New FileStream(file, FileMode.Open, FileAccess.Read)
-            Dim sh = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
-            Return Enumerable.Range(0, sh.LastRowNum + 1).Select(Function(r) String.Join("|", sh.GetRow(r).Cells.Select(Function(c) c.ToString()))).ToList()
-        End Using
+    ''' <summary>Every cell text of the sheet, row by row.</summary>
+    Private Shared Function Lines(ByVal sheet As NPOI.SS.UserModel.ISheet) As List(Of String)
+        Return Enumerable.Range(0, sheet.LastRowNum + 1).Select(Function(r) String.Join("|", sheet.GetRow(r).Cells.Select(Function(c) c.ToString()))).ToList()
     End Function
 
     Private Shared Function Search01L(ByVal run As ProgramRun) As StlInv01L
-        Dim screen As StlInv01L = run.Open(Of StlInv01L)()
-        Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
-        Ctl(Of DateBox)(screen, "DATE_TO").Text = "20261214"
-        Click(screen, "btnSearch")
-        run.Pump()
+        Dim screen As StlInv01L = run.Open(Of StlInv01L)("DATE_FROM", "20261201", "DATE_TO", "20261214")
+        run.Click(screen, "btnSearch")
         Return screen
     End Function
 
     ''' <summary>StlInv02P searched on a service and invoice dates (no slip, no tax number: the screen's defaults).</summary>
     Private Shared Function Search02P(ByVal run As ProgramRun, ByVal svc As String, ByVal fromYmd As String) As StlInv02P
-        Dim screen As StlInv02P = run.Open(Of StlInv02P)()
-        Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = svc
-        Ctl(Of DateBox)(screen, "FR_YMD").Text = fromYmd
-        Ctl(Of DateBox)(screen, "TO_YMD").Text = "20261214"
-        Click(screen, "btnSearch")
-        run.Pump()
-        Return screen
-    End Function
-
-    ''' <summary>StlInv31M searched on a service and an invoice number, as StlInv01L hands it on.</summary>
-    Private Shared Function Search31M(ByVal run As ProgramRun, ByVal svc As String, ByVal invNo As String) As StlInv31M
-        Dim screen As StlInv31M = run.Open(Of StlInv31M)()
-        screen.S_REQ_SVC.SelectedValue = svc
-        screen.S_INV_NO.Text = invNo
-        screen.SearchData()
-        run.Pump()
+        Dim screen As StlInv02P = run.Open(Of StlInv02P)("REQ_SVC", svc, "FR_YMD", fromYmd, "TO_YMD", "20261214")
+        run.Click(screen, "btnSearch")
         Return screen
     End Function
 #End Region
@@ -98,8 +35,7 @@ Public Class StlInvTests
 
             Ctl(Of ComboBox)(screen, "SVC_TYPE").SelectedValue = "AIR"
             Ctl(Of CodeBox)(screen, "CUST_CD").Text = "C003"
-            Click(screen, "btnSearch")
-            run.Pump()
+            run.Click(screen, "btnSearch")
             Assert.Equal({"IV2612006", "IV2612007"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal("966,000", Ctl(Of NumericTextBox)(screen, "T_FARE_LOC_AMT").Text)
             Assert.Empty(run.Messages)
@@ -110,14 +46,10 @@ Public Class StlInvTests
     Public Sub Inv01L_Excel_WritesTheGrid()
         Using run As New ProgramRun()
             Dim screen As StlInv01L = Search01L(run)
-            run.SaveAs = Path.Combine(Path.GetTempPath(), "inv01l-" & Guid.NewGuid().ToString("N") & ".xls")
-            Click(screen, "btnExcel")
-            run.Pump(1000)
+            Dim rows As List(Of String) = Lines(run.SaveExcel(screen, ".xls"))
             Assert.Equal({"Save complete."}, run.Messages)
-            Dim rows As List(Of String) = Sheet(run.SaveAs)
             Assert.Equal(1 + 5, rows.Count)
             Assert.StartsWith("2|IV2612006|C003|SELA2612002|660000|20261207", rows(2))
-            File.Delete(run.SaveAs)
         End Using
     End Sub
 
@@ -126,8 +58,8 @@ Public Class StlInvTests
         Using run As New ProgramRun()
             Dim screen As StlInv01L = run.Open(Of StlInv01L)()
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
-            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
-            Assert.Equal({"No Data."}, run.Messages) ' a double-click on the empty grid
+            run.ClickCell(grid, -1, "", True) ' a double-click on the empty grid
+            Assert.Equal({"No Data."}, run.Messages)
 
             Search01L(run)
             run.ClickCell(grid, 2, "INV_NO", True)
@@ -152,7 +84,7 @@ Public Class StlInvTests
     Public Sub Inv01L_Server_FiltersByEveryCriterion()
         Using run As New ProgramRun()
             Dim server As New CALRENOR.Biz.StlInv01L()
-            Dim search = Function(office As String, pairs() As String) server.Search(office, Req(pairs)).Tables("Data.WG1").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("INV_NO"))).ToList()
+            Dim search = Function(office As String, pairs() As String) Rows(server.Search(office, Request(pairs)).Tables("Data.WG1"), "INV_NO")
             Assert.Equal({"IV2612004"}, search("JAX", {}))
             Assert.Equal({"IV2611001", "IV2611002"}, search("SEL", {"S_CUST_TYPE", "G", "CUST_CD", "C001", "DATE_FROM", "20261101", "DATE_TO", "20261130"}))
             Assert.Empty(search("SEL", {"DATE_FROM", "20261208", "DATE_TO", "20261208"}))
@@ -160,7 +92,7 @@ Public Class StlInvTests
             Assert.Equal({"IV2612003"}, search("SEL", {"ORGN_HBL_NO", "ETG26"}))
             Assert.Equal({"IV2607001"}, search("SEL", {"TAX_NO", "TX2607", "PRE_SLIP_YYMM", "202607", "POL_CD", "CNSHA"}))
             Assert.Equal({"IV2610001"}, search("SEL", {"SVC_TYPE", "TMS", "INS_USR", "U004"}))
-            Dim row As DataRow = server.Search("SEL", Req("INV_NO", "IV2612006")).Tables("Data.WG1").Rows(0)
+            Dim row As DataRow = server.Search("SEL", Request("INV_NO", "IV2612006")).Tables("Data.WG1").Rows(0)
             Assert.True(IsDBNull(row("SLIP_NO")) AndAlso IsDBNull(row("TAX_BILL_NO")))
             Assert.Equal({"AIR", "H", "SELA2612002", "20261207"}, {"SVC_TYPE", "MBL_HBL_TYPE", "ORGN_HBL_NO", "ST_YMD"}.Select(Function(n) CStr(row(n))))
         End Using
@@ -174,7 +106,7 @@ Public Class StlInvTests
             Dim screen As StlInv02P = run.Open(Of StlInv02P)()
             Dim labels As String() = {"OTH1", "OTH2", "OTH3", "OTH4", "OTH5"}
             Assert.Equal({Now.ToString("yyyyMM") & "01", Now.ToString("yyyyMMdd")}, Texts(screen, "FR_YMD", "TO_YMD"))
-            Assert.Equal({"AIR", "E", "N", "N", "N"}, {"REQ_SVC", "EX_IM_TYPE", "SLIP_YN", "TAX_YN", "CUST_TYPE"}.Select(Function(n) CStr(Ctl(Of ComboBox)(screen, n).SelectedValue)))
+            Assert.Equal({"AIR", "E", "N", "N", "N"}, SelectedValues(screen, "REQ_SVC", "EX_IM_TYPE", "SLIP_YN", "TAX_YN", "CUST_TYPE"))
             Assert.Equal({"LTR", "FSC", "", "", ""}, Texts(screen, labels))
             Assert.Equal("Detail,Summary", Ctl(Of ComboBox)(screen, "PRINT_TYPE").ItemTextList)
             Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "SEA"
@@ -198,12 +130,11 @@ Public Class StlInvTests
     <Fact>
     Public Sub Inv02P_Search_ListsTheInvoiceLinesAndFillsTheTotals()
         Using run As New ProgramRun()
-            Dim screen As StlInv02P = run.Open(Of StlInv02P)()
-            Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = ""
-            Click(screen, "btnSearch")
+            Dim screen As StlInv02P = run.Open(Of StlInv02P)("REQ_SVC", "")
+            run.Click(screen, "btnSearch")
             Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "AIR"
             Ctl(Of DateBox)(screen, "FR_YMD").Text = ""
-            Click(screen, "btnSearch")
+            run.Click(screen, "btnSearch")
             Assert.Equal({"Please Service Select.", "Invoice Date OR Tax Issue Month is required!"}, run.Messages)
 
             screen = Search02P(run, "AIR", "20261101")
@@ -224,11 +155,9 @@ Public Class StlInvTests
         Using run As New ProgramRun()
             Dim screen As StlInv02P = Search02P(run, "AIR", "20261101")
             Ctl(Of ComboBox)(screen, "PRINT_TYPE").SelectedValue = "D"
-            Click(screen, "btnPrint")
-            run.Pump()
+            run.Click(screen, "btnPrint")
             Ctl(Of ComboBox)(screen, "PRINT_TYPE").SelectedValue = "S"
-            Click(screen, "btnPrint")
-            run.Pump()
+            run.Click(screen, "btnPrint")
             Assert.Equal(2, run.Previews.Count)
             Dim detail = run.Previews(0)
             Assert.Equal({"Invoice List (Air)", "LTR", "FSC", "", "KRW"}, {"TITLE", "OTH1", "OTH2", "OTH3", "LOC_CUR"}.Select(Function(n) CStr(detail.Parameters(n).Value)))
@@ -245,14 +174,10 @@ Public Class StlInvTests
     Public Sub Inv02P_Excel_WritesTheGrid()
         Using run As New ProgramRun()
             Dim screen As StlInv02P = Search02P(run, "AIR", "20261101")
-            run.SaveAs = Path.Combine(Path.GetTempPath(), "inv02p-" & Guid.NewGuid().ToString("N") & ".xls")
-            Click(screen, "btnExcel")
-            run.Pump(1000)
+            Dim rows As List(Of String) = Lines(run.SaveExcel(screen, ".xls"))
             Assert.Equal({"Save complete."}, run.Messages)
-            Dim rows As List(Of String) = Sheet(run.SaveAs)
             Assert.Equal(1 + 5, rows.Count)
             Assert.Contains("|IV2612002|NO|", rows(3))
-            File.Delete(run.SaveAs)
         End Using
     End Sub
 
@@ -261,11 +186,11 @@ Public Class StlInvTests
         Using run As New ProgramRun()
             Dim screen As StlInv02P = Search02P(run, "AIR", "20261201") ' IV2612006 C003, IV2612002 C001 PL-N (KRW, USD), IV2612007 C003
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG_AIR")
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSave")
             run.ClickCell(grid, 1, "CHK")
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSave")
             run.ClickCell(grid, 0, "CHK")
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSave")
             Assert.Equal({"Please select at least one fare!", "PL-Confirm 'NO' base cannot generate the Group Invoice.",
                           "Customer exists more than one. Processing canceled!"}, run.Messages)
 
@@ -273,8 +198,7 @@ Public Class StlInvTests
             run.ClickCell(grid, 3, "CHK")
             run.ClickCell(grid, 3, "FARE_CHK")
             Ctl(Of ComboBox)(screen, "FARE_GRP_GB").SelectedValue = "FG03"
-            Click(screen, "btnSave")
-            run.Pump()
+            run.Click(screen, "btnSave")
             Assert.Equal("Operation completed successfully.", run.Messages.Last())
             Assert.Equal("GR2612001", Ctl(Of TextBox)(screen, "INV_GRP_NO").Text)
             Dim gv As GridView = View(screen, "WG_AIR")
@@ -286,7 +210,7 @@ Public Class StlInvTests
             Assert.True(IsDBNull(Stored("INVOICE", "IV2612002")("INV_GRP_NO")))
 
             run.ClickCell(grid, 0, "CHK")
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSave")
             Assert.Equal("Group invoice data that already exists." & vbNewLine & "Please you have to delete and re-worked.", run.Messages.Last())
         End Using
     End Sub
@@ -297,13 +221,12 @@ Public Class StlInvTests
             Dim screen As StlInv02P = Search02P(run, "AIR", "20261101")
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG_AIR")
             run.ClickCell(grid, 1, "CHK")
-            Click(screen, "btnDelete")
+            run.Click(screen, "btnDelete")
             run.ClickCell(grid, 1, "CHK")
             run.ClickCell(grid, 0, "CHK")
             run.Answers.Enqueue(DialogResult.No)
-            Click(screen, "btnDelete")
-            Click(screen, "btnDelete")
-            run.Pump()
+            run.Click(screen, "btnDelete")
+            run.Click(screen, "btnDelete")
             Assert.Equal({"Do you want to delete?", "Group invoice does not exist.", "Do you want to delete?", "Do you want to delete?",
                           "Operation completed successfully."}, run.Messages)
             Assert.True(IsDBNull(Stored("INVOICE", "IV2611001")("INV_GRP_NO")))
@@ -319,12 +242,11 @@ Public Class StlInvTests
             Dim remark As TextBox = Ctl(Of TextBox)(screen, "TAX_RMK")
             run.ClickCell(grid, 1, "INV_NO")
             Assert.Equal("", remark.Text)
-            Click(screen, "btnRemarkUpdate")
+            run.Click(screen, "btnRemarkUpdate")
             run.ClickCell(grid, 0, "INV_NO")
             Assert.Equal("Group billing Hanil Display Nov 2026", remark.Text)
             remark.Text = "Tax invoice per group" & vbCrLf & "Nov 2026"
-            Click(screen, "btnRemarkUpdate")
-            run.Pump()
+            run.Click(screen, "btnRemarkUpdate")
             Assert.Equal({"Change the Tax-Remark does not exist.", "Operation completed successfully."}, run.Messages)
             Assert.Equal("Tax invoice per group" & vbLf & "Nov 2026", Stored("INVOICE", "IV2611002")("TAX_RMK"))
             Assert.Equal("Tax invoice per group" & vbCrLf & "Nov 2026", remark.Text)
@@ -359,16 +281,9 @@ Public Class StlInvTests
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL_TAX").Checked = True
             Assert.Equal({"True", "True", "True", "True"}, Column(gv, "FARE_CHK"))
 
-            Dim cells As DataGridView = CType(grid.Controls(0), DataGridView)
-            Dim colour As Drawing.Color
-            AddHandler cells.CellFormatting, Sub(s, e) colour = e.CellStyle.ForeColor
-            Dim plColour = Function(row As Integer)
-                               Dim value = cells.Rows(row).Cells("PL_CONFIRM_NM").FormattedValue
-                               Return colour
-                           End Function
-            Assert.Equal({Drawing.Color.Red, Drawing.Color.Blue}, {plColour(0), plColour(1)})
+            Assert.Equal({Drawing.Color.Red, Drawing.Color.Blue}, {CellForeColor(grid, 0, "PL_CONFIRM_NM"), CellForeColor(grid, 1, "PL_CONFIRM_NM")})
 
-            Click(screen, "btnTax") ' hands on to TaxCst01M, not part of this program
+            run.Click(screen, "btnTax") ' hands on to TaxCst01M, not part of this program
             Assert.Same(screen, run.Main.ActiveMdiChild)
             Assert.Equal(2, run.Messages.Count)
         End Using
@@ -379,7 +294,7 @@ Public Class StlInvTests
         Using run As New ProgramRun()
             Dim server As New CALRENOR.Biz.StlInv02P()
             Dim ticked = Function(invs() As String)
-                             Dim ds As DataSet = Req("REQ_SVC", "AIR")
+                             Dim ds As DataSet = Request("REQ_SVC", "AIR")
                              Dim t As DataTable = ds.Tables.Add("WG_AIR")
                              t.Columns.Add("INV_NO") : t.Columns.Add("CURR_CD") : t.Columns.Add("FARE_GRP_GB") : t.Columns.Add("CHK", GetType(Boolean))
                              t.Rows.Add("IV2612006", "KRW", "", True).AcceptChanges() ' unchanged: not ticked on the screen
@@ -388,26 +303,26 @@ Public Class StlInvTests
                              Next
                              Return ds
                          End Function
-            Assert.Equal("ERROR:Please select at least one fare!", Status(server.Save("Q", ticked({}))))
-            Assert.Equal("ERROR:Slip-no or Tax-no exist. Process canceled!", Status(server.Save("Q", ticked({"IV2612003"}))))
-            Assert.Equal("ERROR:Customer exists more than one. Processing canceled!", Status(server.Save("Q", ticked({"IV2612007", "IV2612001"}))))
-            Assert.Equal("ERROR:PL-Confirm 'NO' base cannot generate the Group Invoice.", Status(server.Save("Q", ticked({"IV2612002"}))))
-            Assert.StartsWith("ERROR:Group invoice data that already exists.", Status(server.Save("Q", ticked({"IV2611001"}))))
+            Assert.Equal("ERROR: Please select at least one fare!", Status(server.Save("Q", ticked({}))))
+            Assert.Equal("ERROR: Slip-no or Tax-no exist. Process canceled!", Status(server.Save("Q", ticked({"IV2612003"}))))
+            Assert.Equal("ERROR: Customer exists more than one. Processing canceled!", Status(server.Save("Q", ticked({"IV2612007", "IV2612001"}))))
+            Assert.Equal("ERROR: PL-Confirm 'NO' base cannot generate the Group Invoice.", Status(server.Save("Q", ticked({"IV2612002"}))))
+            Assert.StartsWith("ERROR: Group invoice data that already exists.", Status(server.Save("Q", ticked({"IV2611001"}))))
             Assert.Equal("GR2612001", server.Save("Q", ticked({"IV2612001"})).Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode"))
             Assert.Equal("GR2612002", server.Save("Q", ticked({"IV2612007"})).Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode"))
-            Assert.Equal("ERROR:Group invoice does not exist.", Status(server.Delete("D", ticked({"IV2612006"}))))
-            Assert.Equal("ERROR:Slip-no or Tax-no exist. Process canceled!", Status(server.Delete("D", ticked({"IV2603001"}))))
-            Assert.Equal("SUCCESS:Operation completed successfully.", Status(server.Delete("D", ticked({"IV2612001"}))))
-            Assert.Equal("ERROR:Group invoice does not exist.", Status(server.UpdateRemark("GR2612001", "x")))
+            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.Delete("D", ticked({"IV2612006"}))))
+            Assert.Equal("ERROR: Slip-no or Tax-no exist. Process canceled!", Status(server.Delete("D", ticked({"IV2603001"}))))
+            Assert.Equal("SUCCESS: Operation completed successfully.", Status(server.Delete("D", ticked({"IV2612001"}))))
+            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.UpdateRemark("GR2612001", "x")))
 
-            Dim list As DataTable = server.Search(Req("REQ_SVC", "SEA", "FR_YMD", "20251001", "TO_YMD", "20261214", "SLIP_YN", "Y",
+            Dim list As DataTable = server.Search(Request("REQ_SVC", "SEA", "FR_YMD", "20251001", "TO_YMD", "20261214", "SLIP_YN", "Y",
                                                       "OTH1", "THC", "OTH2", "WFG", "OTH3", "DOC", "OTH4", "CFS", "OTH5", "CTX")).Tables("Data.WG_AIR")
             Dim line = Function(r As DataRow) String.Join(" ", {"INV_NO", "CURR_CD", "ETD_ETA", "PORT_CD", "FRT_AMT", "OTH1_AMT", "OTH2_AMT", "OTH3_AMT", "OTH4_AMT", "OTH_AMT", "VAT_AMT", "TOT_LOC_AMT"}.Select(Function(n) Convert.ToString(If(TypeOf r(n) Is Decimal, CDec(r(n)).ToString("0.##"), r(n)))))
             Assert.Equal({"IV2510001 USD 20251018 DEHAM 2400 0 0 0 0 0 0 3240000", "IV2510001 KRW 20251018 DEHAM 0 360000 0 50000 0 0 41000 451000",
                           "IV2607001 KRW 20260713 CNSHA 0 50400 0 50000 105000 0 20540 225940", "IV2607001 USD 20260713 CNSHA 168 0 0 0 0 0 0 233520",
                           "IV2612003 EUR 20261202 DEHAM 1100 120 0 0 0 20 0 1860000"}, list.Rows.Cast(Of DataRow)().Select(line))
-            Assert.Equal({"IV2611002", "IV2611002"}, server.Search(Req("REQ_SVC", "SEA", "PRE_SLIP_YYMM", "202611", "SLIP_YN", "N", "TAX_YN", "N")).Tables("Data.WG_AIR").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("INV_NO"))))
-            Assert.Equal("ERROR:Invoice Date OR Tax Issue Month is required!", Status(server.Search(Req("REQ_SVC", "SEA"))))
+            Assert.Equal({"IV2611002", "IV2611002"}, Rows(server.Search(Request("REQ_SVC", "SEA", "PRE_SLIP_YYMM", "202611", "SLIP_YN", "N", "TAX_YN", "N")).Tables("Data.WG_AIR"), "INV_NO"))
+            Assert.Equal("ERROR: Invoice Date OR Tax Issue Month is required!", Status(server.Search(Request("REQ_SVC", "SEA"))))
         End Using
     End Sub
 #End Region
@@ -416,7 +331,7 @@ Public Class StlInvTests
     <Fact>
     Public Sub Inv31M_Search_ShowsTheInvoiceItsLinesAndTotals()
         Using run As New ProgramRun()
-            Dim screen As StlInv31M = Search31M(run, "SEA", "IV2612001")
+            Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "SEA", "IV2612001")
             Assert.Equal({"IV2612001"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal({"IV2612001", "Hanil Electronics Co., Ltd.", "C001-02", "Lee Jiyoung", "20261209", "202612", "YES", "2 x 40HC", "5,547,600.00", "4,020.00"},
                          Texts(screen, "INV_NO", "CUST_NM", "CUST_PIC_CD", "CUST_PIC_NM", "INV_YMD", "PRE_SLIP_YYMM", "PL_CONFIRM_NM", "RMK", "T_FARE_LOC_AMT", "T_FARE_AMT"))
@@ -427,8 +342,7 @@ Public Class StlInvTests
 
             screen.S_REQ_SVC.SelectedValue = "AIR"
             screen.S_INV_NO.Text = ""
-            Click(screen, "btnSearch")
-            run.Pump()
+            run.Click(screen, "btnSearch")
             Assert.Equal({"IV2603001", "IV2611001", "IV2612006", "IV2612002", "IV2612007"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal("IV2603001", Ctl(Of TextBox)(screen, "INV_NO").Text)
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 3, "INV_NO")
@@ -449,7 +363,7 @@ Public Class StlInvTests
     <Fact>
     Public Sub Inv31M_ItemName_OneNameKeepsToOneCurrency()
         Using run As New ProgramRun()
-            Dim screen As StlInv31M = Search31M(run, "AIR", "IV2612002") ' lines 54-56 KRW, 57 USD (FG02), 62 KRW without a name
+            Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "AIR", "IV2612002") ' lines 54-56 KRW, 57 USD (FG02), 62 KRW without a name
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG2")
             Dim fareGroup As ComboBox = Ctl(Of ComboBox)(screen, "FARE_GRP_GB")
             run.ClickCell(grid, 4, "FARE_CHK")
@@ -462,7 +376,7 @@ Public Class StlInvTests
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL").Checked = True ' every line of two currencies: refused
             fareGroup.SelectedValue = "FG05"
 
-            screen = Search31M(run, "AIR", "IV2612006") ' every line of one currency: named
+            screen = Search31M(Of StlInv31M)(run, "AIR", "IV2612006") ' every line of one currency: named
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL").Checked = False
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL").Checked = True
             fareGroup.SelectedValue = "FG03"
@@ -474,21 +388,20 @@ Public Class StlInvTests
     <Fact>
     Public Sub Inv31M_Save_KeepsExactlyTheTickedLinesWithTheirItemNames()
         Using run As New ProgramRun()
-            Dim screen As StlInv31M = Search31M(run, "SEA", "IV2612003")
-            Click(screen, "btnSave")
+            Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "SEA", "IV2612003")
+            run.Click(screen, "btnSave")
             Assert.Equal({"Slip No is already exits!"}, run.Messages)
 
-            screen = Search31M(run, "SEA", "IV2612001")
+            screen = Search31M(Of StlInv31M)(run, "SEA", "IV2612001")
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG2")
             Ctl(Of DateBox)(screen, "INV_YMD").Text = Now.ToString("yyyyMMdd")
             Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text = Now.ToString("yyyyMM")
             Ctl(Of TextBox)(screen, "RMK").Text = "2 x 40HC, CFS added"
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSave")
             run.ClickCell(grid, 3, "FARE_CHK")
             Ctl(Of ComboBox)(screen, "FARE_GRP_GB").SelectedValue = "FG03"
             run.ClickCell(grid, 2, "CHK")
-            Click(screen, "btnSave")
-            run.Pump()
+            run.Click(screen, "btnSave")
             Assert.Equal({"Slip No is already exits!", "Do you want to save?", "Item Name for Tax Invoice does not exist!", "Do you want to save?",
                           "Operation completed successfully."}, run.Messages)
             Assert.Equal({"43", "44", "51", "45"}, Column(View(screen, "WG2"), "FARE_SEQ"))
@@ -503,11 +416,10 @@ Public Class StlInvTests
     <Fact>
     Public Sub Inv31M_Delete_RemovesTheInvoiceAndFreesItsLines()
         Using run As New ProgramRun()
-            Dim screen As StlInv31M = Search31M(run, "AIR", "IV2612006")
-            Click(screen, "btnDelete")
-            screen = Search31M(run, "AIR", "IV2612002")
-            Click(screen, "btnDelete")
-            run.Pump()
+            Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "AIR", "IV2612006")
+            run.Click(screen, "btnDelete")
+            screen = Search31M(Of StlInv31M)(run, "AIR", "IV2612002")
+            run.Click(screen, "btnDelete")
             Assert.Equal({"PL-Confirm 'YES' can not be deleted.", "Do you want to delete?", "Operation completed successfully."}, run.Messages)
             Assert.Null(Stored("INVOICE", "IV2612002"))
             Assert.True(IsDBNull(Stored("FARE", 54)("INV_NO")))
@@ -520,14 +432,13 @@ Public Class StlInvTests
     Public Sub Inv31M_RemarkUpdate_StoresPicBankAndRemarks()
         Using run As New ProgramRun()
             Dim screen As StlInv31M = run.Open(Of StlInv31M)()
-            Click(screen, "btnRemarkUpdate")
-            screen = Search31M(run, "AIR", "IV2612006")
+            run.Click(screen, "btnRemarkUpdate")
+            screen = Search31M(Of StlInv31M)(run, "AIR", "IV2612006")
             Ctl(Of CodeBox)(screen, "CUST_PIC_CD").Text = "C003-01"
             Ctl(Of TextBox)(screen, "BANK_INFO").Text = "Woori Bank 1002-300-445566"
             Ctl(Of TextBox)(screen, "TAX_RMK").Text = "Air export Dec"
             Ctl(Of TextBox)(screen, "RMK").Text = "Line one" & vbCrLf & "Line two"
-            Click(screen, "btnRemarkUpdate")
-            run.Pump()
+            run.Click(screen, "btnRemarkUpdate")
             Assert.Equal({"INVOICE does not exist.", "Operation completed successfully."}, run.Messages)
             Dim inv As DataRow = Stored("INVOICE", "IV2612006")
             Assert.Equal({"C003-01", "Woori Bank 1002-300-445566", "Air export Dec", "Line one" & vbLf & "Line two"}, {inv("CUST_PIC_CD"), inv("BANK_INFO"), inv("TAX_RMK"), inv("RMK")})
@@ -539,12 +450,11 @@ Public Class StlInvTests
     Public Sub Inv31M_Print_OneCurrencyForeignCurrencyAndSeveral()
         Using run As New ProgramRun()
             Dim screen As StlInv31M = run.Open(Of StlInv31M)()
-            Click(screen, "btnPrint")
+            run.Click(screen, "btnPrint")
             Assert.Equal({"Please search Invoice"}, run.Messages)
             For Each inv In {"AIR IV2612006", "SEA IV2612001", "AIR IV2612002"}
-                screen = Search31M(run, inv.Split(" "c)(0), inv.Split(" "c)(1))
-                Click(screen, "btnPrint")
-                run.Pump()
+                screen = Search31M(Of StlInv31M)(run, inv.Split(" "c)(0), inv.Split(" "c)(1))
+                run.Click(screen, "btnPrint")
             Next
             Dim p = Function(i As Integer, name As String) Convert.ToString(run.Previews(i).Parameters(name).Value)
             Dim names As String() = {"ROWCOUNT", "AMT", "AMT1", "TOT_AMT", "TOT_AMT1", "SAY"}

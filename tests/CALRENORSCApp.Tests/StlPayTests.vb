@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Reflection
 Imports CALRENOR.SC.UI.SCControls
 Imports DevExpress.XtraGrid.Views.Grid
 
@@ -7,69 +5,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class StlPayTests
 
 #Region "Helpers"
-    Private Shared Function Ctl(Of T As Control)(ByVal view As Control, ByVal name As String) As T
-        Return CType(ProgramRun.AllControls(view).First(Function(c) c.Name = name), T)
-    End Function
-
-    Private Shared Function View(ByVal screen As Control, ByVal grid As String) As GridView
-        Return CType(Ctl(Of WebGrid)(screen, grid).MainView, GridView)
-    End Function
-
-    Private Shared Function Column(ByVal v As GridView, ByVal field As String) As List(Of String)
-        Return Enumerable.Range(0, v.RowCount).Select(Function(i) Convert.ToString(v.GetRowCellValue(i, field))).ToList()
-    End Function
-
-    Private Shared Sub Click(ByVal screen As Control, ByVal button As String)
-        Ctl(Of Button)(screen, button).PerformClick()
-    End Sub
-
-    ''' <summary>A stored row of the data file as saved (read back from the file).</summary>
-    Private Shared Function Stored(ByVal table As String, ByVal key As Object) As DataRow
-        CALRENOR.Biz.DataStore.Reload()
-        Return CALRENOR.Biz.DataStore.Data.Tables(table).Rows.Find(key)
-    End Function
-
-    ''' <summary>A request as ConvertToDataset makes it: table "Data", one row of name/value pairs.</summary>
-    Private Shared Function Req(ParamArray pairs() As String) As DataSet
-        Dim ds As New DataSet
-        Dim t As DataTable = ds.Tables.Add("Data")
-        For i As Integer = 0 To pairs.Length - 1 Step 2
-            t.Columns.Add(pairs(i))
-        Next
-        t.Rows.Add(Enumerable.Range(0, pairs.Length \ 2).Select(Function(i) CObj(pairs(2 * i + 1))).ToArray())
-        Return ds
-    End Function
-
-    Private Shared Function Status(ByVal reply As DataSet) As String
-        Dim kv As DataRow = reply.Tables("KEY_VALUE_PAIRS").Rows(0)
-        Return kv("Status") & ":" & kv("StatusMessage")
-    End Function
-
-    Private Shared Function Rows(ByVal table As DataTable, ByVal field As String) As List(Of String)
-        Return table.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(field))).ToList()
-    End Function
-
-    Private Shared Function SheetRows(ByVal file As String) As Integer
-        Using stream As New FileStream(file, FileMode.Open, FileAccess.Read)
-            Return New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0).PhysicalNumberOfRows
-        End Using
-    End Function
-
-    ''' <summary>StlPay31M searched on a payment number (service, payment no), as the other screens hand it on.</summary>
-    Private Shared Function OpenPayment(ByVal run As ProgramRun, ByVal svc As String, ByVal invNo As String) As StlPay31M
-        Dim screen As StlPay31M = run.Open(Of StlPay31M)()
-        screen.S_REQ_SVC.SelectedValue = svc
-        screen.S_INV_NO.Text = invNo
-        screen.SearchData()
-        run.Pump()
-        Return screen
-    End Function
-
     Private Shared Function OpenList(ByVal run As ProgramRun) As StlPay02P
-        Dim screen As StlPay02P = run.Open(Of StlPay02P)()
-        Ctl(Of DateBox)(screen, "FR_YMD").Text = "20261201"
-        Ctl(Of DateBox)(screen, "TO_YMD").Text = "20261214"
-        Return screen
+        Return run.Open(Of StlPay02P)("FR_YMD", "20261201", "TO_YMD", "20261214")
     End Function
 #End Region
 
@@ -77,15 +14,12 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay01L_Search_ListsTheOfficesPaymentsAndTotalsThem()
         Using run As New ProgramRun()
-            Dim screen As StlPay01L = run.Open(Of StlPay01L)()
-            Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
-            Ctl(Of DateBox)(screen, "DATE_TO").Text = "20261214"
-            Click(screen, "btnSearch")
-            run.Pump()
+            Dim screen As StlPay01L = run.Open(Of StlPay01L)("DATE_FROM", "20261201", "DATE_TO", "20261214")
+            run.Click(screen, "btnSearch")
             Dim gv As GridView = View(screen, "WG1")
             Assert.Equal({"PY2612005", "PY2612001", "PY2612002", "PY2612006", "PY2612003"}, Column(gv, "INV_NO"))
             Assert.Equal({"522000", "4195200", "3508825", "625600", "260000"}, Column(gv, "FARE_LOC_AMT"))
-            Assert.Equal(9111625.0, CDbl(Ctl(Of NumericTextBox)(screen, "T_FARE_LOC_AMT").Text))
+            Assert.Equal(9111625.0, Number(screen, "T_FARE_LOC_AMT"))
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -93,16 +27,11 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay01L_Excel_WritesTheGrid()
         Using run As New ProgramRun()
-            Dim screen As StlPay01L = run.Open(Of StlPay01L)()
-            Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
-            Click(screen, "btnSearch")
-            run.Pump()
-            run.SaveAs = Path.Combine(Path.GetTempPath(), "pay01l-" & Guid.NewGuid().ToString("N") & ".xls")
-            Click(screen, "btnExcel")
-            run.Pump(1000)
+            Dim screen As StlPay01L = run.Open(Of StlPay01L)("DATE_FROM", "20261201")
+            run.Click(screen, "btnSearch")
+            Dim sheet = run.SaveExcel(screen, ".xls")
             Assert.Equal({"Save complete."}, run.Messages)
-            Assert.Equal(1 + 5, SheetRows(run.SaveAs))
-            File.Delete(run.SaveAs)
+            Assert.Equal(1 + 5, sheet.PhysicalNumberOfRows)
         End Using
     End Sub
 
@@ -111,14 +40,11 @@ Public Class StlPayTests
         Using run As New ProgramRun()
             Dim screen As StlPay01L = run.Open(Of StlPay01L)()
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
-            Dim cells As DataGridView = CType(grid.Controls(0), DataGridView) ' double-click below the (no) rows
-            GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cells, {New MouseEventArgs(MouseButtons.Left, 2, 20, cells.Height \ 2, 0)})
-            run.Pump()
+            run.ClickCell(grid, -1, "", True) ' a double-click below the (no) rows
             Assert.Equal({"No Data."}, run.Messages)
 
             Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
-            Click(screen, "btnSearch")
-            run.Pump()
+            run.Click(screen, "btnSearch")
             run.ClickCell(grid, 1, "INV_NO", True)
             Dim pay As StlPay31M = Assert.IsType(Of StlPay31M)(run.Main.ActiveMdiChild)
             Assert.Equal("SEA", pay.S_REQ_SVC.SelectedValue)
@@ -140,14 +66,14 @@ Public Class StlPayTests
     Public Sub Pay01L_Server_FiltersByEveryCriterion()
         Using run As New ProgramRun()
             Dim server As New CALRENOR.Biz.StlPay01L()
-            Dim search = Function(office As String, pairs() As String) Rows(server.Search(office, Req(pairs)).Tables("Data.WG1"), "INV_NO")
+            Dim search = Function(office As String, pairs() As String) Rows(server.Search(office, Request(pairs)).Tables("Data.WG1"), "INV_NO")
             Assert.Equal({"PY2612004"}, search("JAX", {"DATE_FROM", "20261201"}))
             Assert.Equal({"PY2612005", "PY2612002"}, search("SEL", {"DATE_FROM", "20261201", "SVC_TYPE", "AIR"}))
             Assert.Equal({"PY2607001"}, search("SEL", {"ORGN_HBL_NO", "SSS2607"}))
             Assert.Equal({"PY2611001", "PY2611002"}, search("SEL", {"PRE_SLIP_YYMM", "202611"}))
             Assert.Equal({"PY2612001", "PY2612006"}, search("SEL", {"MBL_NO", "HDMU5111222", "POD_CD", "USLAX"}))
             Assert.Equal({"PY2612006"}, search("SEL", {"CUST_CD", "P002", "DATE_FROM", "20261201", "DATE_TO", "20261212", "PTN_INV_NO", "HJT"}))
-            Dim row As DataRow = server.Search("SEL", Req("INV_NO", "PY2612003")).Tables("Data.WG1").Rows(0)
+            Dim row As DataRow = server.Search("SEL", Request("INV_NO", "PY2612003")).Tables("Data.WG1").Rows(0)
             Assert.True(IsDBNull(row("SLIP_NO")))
             Assert.Equal({"TX2612002", "SEA", "H", "ETG2611088"}, {"TAX_BILL_NO", "SVC_TYPE", "MBL_HBL_TYPE", "ORGN_HBL_NO"}.Select(Function(n) CStr(row(n))))
         End Using
@@ -164,7 +90,7 @@ Public Class StlPayTests
             Assert.True(CType(Ctl(Of WebGrid)(screen, "WG1").DataSource, DataTable).Columns.Contains("CHK_ALL"))
             Assert.Equal(Now.ToString("yyyyMM") & "01", Ctl(Of DateBox)(screen, "FR_YMD").Text)
             Assert.Equal(Now.ToString("yyyyMMdd"), Ctl(Of DateBox)(screen, "TO_YMD").Text)
-            Assert.Equal({"AIR", "E", "M", "N", "D"}, {"REQ_SVC", "EX_IM_TYPE", "MBL_HBL_TYPE", "SLIP_YN", "DETAIL_SUMMARY"}.Select(Function(n) CStr(Ctl(Of ComboBox)(screen, n).SelectedValue)))
+            Assert.Equal({"AIR", "E", "M", "N", "D"}, SelectedValues(screen, "REQ_SVC", "EX_IM_TYPE", "MBL_HBL_TYPE", "SLIP_YN", "DETAIL_SUMMARY"))
             Assert.True(Ctl(Of WebGrid)(screen, "WG1").Visible)
             Assert.False(Ctl(Of WebGrid)(screen, "WG2").Visible)
         End Using
@@ -175,20 +101,20 @@ Public Class StlPayTests
         Using run As New ProgramRun()
             Dim screen As StlPay02P = OpenList(run)
             Ctl(Of DateBox)(screen, "FR_YMD").Text = ""
-            Click(screen, "btnSearch")
+            run.Click(screen, "btnSearch")
             Assert.Equal({"Payment Date OR Tax Issue Month is required!"}, run.Messages)
 
             Ctl(Of DateBox)(screen, "FR_YMD").Text = "20261201"
-            Click(screen, "btnSearch")
+            run.Click(screen, "btnSearch")
             Dim gv As GridView = View(screen, "WG1")
             Assert.Equal({"PY2612005", "PY2612002"}, Column(gv, "INV_NO"))
             Assert.Equal({"True", "True"}, Column(gv, "CHK_ALL"))
-            Dim totals = Function() {"T_FRT_LOC_AMT", "T_OTH_AMT", "T_VAT_AMT", "T_AMT", "TF_AMT"}.Select(Function(n) CDbl(Ctl(Of NumericTextBox)(screen, n).Text)).ToArray()
+            Dim totals = Function() {"T_FRT_LOC_AMT", "T_OTH_AMT", "T_VAT_AMT", "T_AMT", "TF_AMT"}.Select(Function(n) Number(screen, n)).ToArray()
             Assert.Equal({3204150.0, 826675.0, 0.0, 4030825.0, 0.0}, totals())
 
             Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "SEA"
             Ctl(Of ComboBox)(screen, "DETAIL_SUMMARY").SelectedValue = "S"
-            Click(screen, "btnSearch")
+            run.Click(screen, "btnSearch")
             Assert.False(Ctl(Of WebGrid)(screen, "WG1").Visible)
             Assert.True(Ctl(Of WebGrid)(screen, "WG2").Visible)
             Assert.Equal({"P003", "P002"}, Column(View(screen, "WG2"), "CUST_CD"))
@@ -204,10 +130,10 @@ Public Class StlPayTests
     Public Sub Pay02P_Print_DetailAndSummaryLayouts()
         Using run As New ProgramRun()
             Dim screen As StlPay02P = OpenList(run)
-            Click(screen, "btnPrint")
+            run.Click(screen, "btnPrint")
             run.Pump(800)
             Ctl(Of ComboBox)(screen, "DETAIL_SUMMARY").SelectedValue = "S"
-            Click(screen, "btnPrint")
+            run.Click(screen, "btnPrint")
             run.Pump(800)
             Assert.Equal(2, run.Previews.Count)
             Dim detail = run.Previews(0), summary = run.Previews(1)
@@ -225,13 +151,10 @@ Public Class StlPayTests
     Public Sub Pay02P_Excel_WritesWG1()
         Using run As New ProgramRun()
             Dim screen As StlPay02P = OpenList(run)
-            Click(screen, "btnSearch")
-            run.SaveAs = Path.Combine(Path.GetTempPath(), "pay02p-" & Guid.NewGuid().ToString("N") & ".xls")
-            Click(screen, "btnExcel")
-            run.Pump(1000)
+            run.Click(screen, "btnSearch")
+            Dim sheet = run.SaveExcel(screen, ".xls")
             Assert.Equal({"Save complete."}, run.Messages)
-            Assert.Equal(1 + 2, SheetRows(run.SaveAs))
-            File.Delete(run.SaveAs)
+            Assert.Equal(1 + 2, sheet.PhysicalNumberOfRows)
         End Using
     End Sub
 
@@ -239,23 +162,23 @@ Public Class StlPayTests
     Public Sub Pay02P_GroupNoCreateAndDelete()
         Using run As New ProgramRun()
             Dim screen As StlPay02P = OpenList(run)
-            Click(screen, "btnSearch")
-            Click(screen, "btnDelete")
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSearch")
+            run.Click(screen, "btnDelete")
+            run.Click(screen, "btnSave")
             Assert.Equal({"Do you want to delete?", "Group invoice does not exist.", "PL-Confirm 'NO' base cannot generate the Group Invoice."}, run.Messages)
 
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 1, "CHK_ALL") ' untick PY2612002 (PL-Confirm NO)
-            Click(screen, "btnSave")
+            run.Click(screen, "btnSave")
             Dim groupNo As String = Ctl(Of TextBox)(screen, "INV_GRP_NO").Text
             Assert.StartsWith("GR" & Today.ToString("yyMM"), groupNo)
             Assert.Equal(groupNo, Stored("INVOICE", "PY2612005")("INV_GRP_NO"))
             Assert.True(IsDBNull(Stored("INVOICE", "PY2612002")("INV_GRP_NO")))
             Assert.Equal({"PY2612005"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal({groupNo}, Column(View(screen, "WG1"), "INV_GRP_NO"))
-            Click(screen, "btnBuyingSlip") ' BuySlp31M: not part of this program
+            run.Click(screen, "btnBuyingSlip") ' BuySlp31M: not part of this program
             Assert.Same(screen, run.Main.ActiveMdiChild)
 
-            Click(screen, "btnDelete")
+            run.Click(screen, "btnDelete")
             Assert.Equal("Operation completed successfully.", run.Messages.Last())
             Assert.True(IsDBNull(Stored("INVOICE", "PY2612005")("INV_GRP_NO")))
             Assert.Equal(0, View(screen, "WG1").RowCount)
@@ -266,7 +189,7 @@ Public Class StlPayTests
     Public Sub Pay02P_DoubleClick_OpensThePaymentAndShowsPlConfirm()
         Using run As New ProgramRun()
             Dim screen As StlPay02P = OpenList(run)
-            Click(screen, "btnSearch")
+            run.Click(screen, "btnSearch")
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
             run.ClickCell(grid, 0, "MNGT_NO", True) ' AIR master B/L screen: not part of this program
             Assert.Same(screen, run.Main.ActiveMdiChild)
@@ -276,14 +199,7 @@ Public Class StlPayTests
             Assert.Equal("PY2612002", Ctl(Of TextBox)(pay, "INV_NO").Text)
             Assert.Equal("AIR", pay.S_REQ_SVC.SelectedValue)
 
-            Dim cells As DataGridView = CType(grid.Controls(0), DataGridView)
-            Dim colors = Enumerable.Range(0, 2).Select(Function(i)
-                                                          Dim cell = cells.Rows(i).Cells("PL_CONFIRM_NM")
-                                                          Dim args() As Object = {cell.Value, i, cell.InheritedStyle.Clone(), Nothing, Nothing, DataGridViewDataErrorContexts.Formatting}
-                                                          GetType(DataGridViewCell).GetMethod("GetFormattedValue", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cell, args)
-                                                          Return CType(args(2), DataGridViewCellStyle).ForeColor
-                                                      End Function).ToList()
-            Assert.Equal({System.Drawing.Color.Red, System.Drawing.Color.Blue}, colors)
+            Assert.Equal({System.Drawing.Color.Red, System.Drawing.Color.Blue}, {CellForeColor(grid, 0, "PL_CONFIRM_NM"), CellForeColor(grid, 1, "PL_CONFIRM_NM")})
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -292,13 +208,13 @@ Public Class StlPayTests
     Public Sub Pay02P_Server_FiltersComputesAndRefuses()
         Using run As New ProgramRun()
             Dim server As New CALRENOR.Biz.StlPay02P()
-            Dim invNos = Function(pairs() As String) Rows(server.Search(Req(pairs)).Tables("Data.WG1"), "INV_NO")
+            Dim invNos = Function(pairs() As String) Rows(server.Search(Request(pairs)).Tables("Data.WG1"), "INV_NO")
             Assert.Equal({"PY2612005", "PY2612001", "PY2612002", "PY2612006", "PY2612003"}, invNos({"FR_YMD", "20261201", "TO_YMD", "20261214", "SLIP_YN", "N"}))
             Assert.Equal({"PY2611002"}, invNos({"PRE_SLIP_YYMM", "202611", "SLIP_YN", "Y"}))
             Assert.Equal({"PY2612001"}, invNos({"PRE_SLIP_YYMM", "202612", "CUST_TYPE", "C", "REQ_SVC", "SEA"}))
             Assert.Equal({"PY2612003"}, invNos({"PRE_SLIP_YYMM", "202612", "MNGT_NO", "SELI2612", "MBL_HBL_TYPE", "H", "EX_IM_TYPE", "I"}))
 
-            Dim reply As DataSet = server.Search(Req("INV_NO", "PY2612006"))
+            Dim reply As DataSet = server.Search(Request("INV_NO", "PY2612006"))
             Dim row As DataRow = reply.Tables("Data.WG1").Rows(0)
             Assert.Equal({"M", "HDMU5111222", "20261208", "USLAX", "YES", "40HC"}, {"MH_TYPE", "MNGT_NO", "ETD_ETA", "PORT_CD", "PL_CONFIRM_NM", "CNTR_TYPE"}.Select(Function(n) CStr(row(n))))
             Assert.Equal({0D, 625600D, 0D, 46000D, 671600D, 120D}, {"FRT_LOC_AMT", "OTH_AMT", "WFG_AMT", "VAT_AMT", "TOT_LOC_AMT", "TOT_AMT"}.Select(Function(n) CDec(row(n))))
@@ -306,17 +222,17 @@ Public Class StlPayTests
             Assert.Equal(671600D, reply.Tables("Data.WG2").Rows(0)("TOT_LOC_AMT"))
 
             Dim ticked = Function(invNo() As String)
-                             Dim ds As DataSet = Req("INV_GRP_NO", "")
+                             Dim ds As DataSet = Request("INV_GRP_NO", "")
                              Dim wg1 As DataTable = ds.Tables.Add("WG1")
                              wg1.Columns.Add("INV_NO") : wg1.Columns.Add("INV_GRP_NO") : wg1.Columns.Add("CHK_ALL", GetType(Boolean))
                              For Each n In invNo : wg1.Rows.Add(n, DBNull.Value, True) : Next
                              Return ds
                          End Function
-            Assert.Equal("ERROR:Slip no or Tax no exist. Process canceled!", Status(server.Save(ticked({"PY2611002"}))))
-            Assert.Equal("ERROR:Customer exists more than one. Processing canceled!", Status(server.Save(ticked({"PY2612001", "PY2612006"}))))
-            Assert.Equal("ERROR:Please select at least one fare!", Status(server.Save(ticked(New String() {}))))
-            Assert.Equal("ERROR:Slip no or Tax no exist. Process canceled!", Status(server.Delete(ticked({"PY2603001"}))))
-            Assert.Equal("ERROR:Group invoice does not exist.", Status(server.Delete(ticked({"PY2612001"}))))
+            Assert.Equal("ERROR: Slip no or Tax no exist. Process canceled!", Status(server.Save(ticked({"PY2611002"}))))
+            Assert.Equal("ERROR: Customer exists more than one. Processing canceled!", Status(server.Save(ticked({"PY2612001", "PY2612006"}))))
+            Assert.Equal("ERROR: Please select at least one fare!", Status(server.Save(ticked(New String() {}))))
+            Assert.Equal("ERROR: Slip no or Tax no exist. Process canceled!", Status(server.Delete(ticked({"PY2603001"}))))
+            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.Delete(ticked({"PY2612001"}))))
         End Using
     End Sub
 #End Region
@@ -325,17 +241,14 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay31M_Search_ShowsPaymentsOfTheBlAndTheirLines()
         Using run As New ProgramRun()
-            Dim screen As StlPay31M = run.Open(Of StlPay31M)()
-            screen.S_REQ_SVC.SelectedValue = "SEA"
-            screen.S_MBL_NO.Text = "HDMU5111222"
-            Click(screen, "btnSearch")
-            run.Pump()
+            Dim screen As StlPay31M = run.Open(Of StlPay31M)("S_REQ_SVC", "SEA", "S_MBL_NO", "HDMU5111222")
+            run.Click(screen, "btnSearch")
             Assert.Equal({"PY2612001", "PY2612006", ""}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal({"P003", "P002", "P002"}, Column(View(screen, "WG1"), "CUST_CD"))
             Dim wg2 As GridView = View(screen, "WG2")
             Assert.Equal({"OFT", "THC"}, Column(wg2, "FARE_CD"))
             Assert.Equal({"True", "True"}, Column(wg2, "CHK"))
-            Dim shown = Function() {"INV_NO", "CUST_NM", "PL_CONFIRM_NM", "T_FARE_AMT", "T_FARE_LOC_AMT", "T_VAT_AMT", "DEPT_CD"}.Select(Function(n) Ctl(Of Control)(screen, n).Text).ToArray()
+            Dim shown = Function() Texts(screen, "INV_NO", "CUST_NM", "PL_CONFIRM_NM", "T_FARE_AMT", "T_FARE_LOC_AMT", "T_VAT_AMT", "DEPT_CD")
             Assert.Equal({"PY2612001", "HMM Co., Ltd.", "YES", "3,040.00", "4,195,200.00", "4,195,200.00", "D100"}, shown())
             Assert.Equal(System.Drawing.Color.Red, Ctl(Of TextBox)(screen, "PL_CONFIRM_NM").ForeColor)
 
@@ -346,7 +259,7 @@ Public Class StlPayTests
             Assert.Equal({"True", "False"}, Column(wg2, "CHK"))
 
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 2, "CUST_CD") ' buy lines on no payment yet
-            Assert.Equal({"", "SELS2612001", Today.ToString("yyyyMMdd")}, {"INV_NO", "HBL_NO", "INV_YMD"}.Select(Function(n) Ctl(Of Control)(screen, n).Text))
+            Assert.Equal({"", "SELS2612001", Today.ToString("yyyyMMdd")}, Texts(screen, "INV_NO", "HBL_NO", "INV_YMD"))
             Assert.Equal({"TRK"}, Column(wg2, "FARE_CD"))
             Assert.Empty(run.Messages)
         End Using
@@ -355,17 +268,15 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay31M_Save_KeepsExactlyTheTickedLines()
         Using run As New ProgramRun()
-            Dim screen As StlPay31M = OpenPayment(run, "SEA", "PY2510001")
-            Click(screen, "btnSave")
+            Dim screen As StlPay31M = Search31M(Of StlPay31M)(run, "SEA", "PY2510001")
+            run.Click(screen, "btnSave")
             Assert.Equal({"Slip No is already exist! (SL2510002)"}, run.Messages)
 
             screen.S_INV_NO.Text = "PY2612006"
-            Click(screen, "btnSearch")
-            run.Pump()
+            run.Click(screen, "btnSearch")
             Ctl(Of TextBox)(screen, "PTN_INV_NO").Text = "HJT-2612-0499"
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG2"), 1, "CHK") ' untick the USD line
-            Click(screen, "btnSave")
-            run.Pump()
+            run.Click(screen, "btnSave")
             Assert.Equal({"Do you want to save?", "Operation completed successfully."}, run.Messages.Skip(1))
             Assert.Equal("PY2612006", Stored("FARE", 301)("INV_NO"))
             Assert.True(IsDBNull(Stored("FARE", 302)("INV_NO")))
@@ -378,9 +289,8 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay31M_Delete_RemovesThePaymentAndFreesItsLines()
         Using run As New ProgramRun()
-            Dim screen As StlPay31M = OpenPayment(run, "AIR", "PY2612002")
-            Click(screen, "btnDelete")
-            run.Pump()
+            Dim screen As StlPay31M = Search31M(Of StlPay31M)(run, "AIR", "PY2612002")
+            run.Click(screen, "btnDelete")
             Assert.Equal({"Operation completed successfully."}, run.Messages)
             Assert.Null(Stored("INVOICE", "PY2612002"))
             Assert.True(IsDBNull(Stored("FARE", 58)("INV_NO")) AndAlso IsDBNull(Stored("FARE", 59)("INV_NO")))
@@ -393,11 +303,11 @@ Public Class StlPayTests
     Public Sub Pay31M_Print_LocalForeignAndSeveralCurrencies()
         Using run As New ProgramRun()
             Dim screen As StlPay31M = run.Open(Of StlPay31M)()
-            Click(screen, "btnPrint")
+            run.Click(screen, "btnPrint")
             Assert.Equal({"Please search Payment"}, run.Messages)
             For Each payment In {({"AIR", "PY2612005"}), ({"SEA", "PY2612001"}), ({"SEA", "PY2612006"})}
-                OpenPayment(run, payment(0), payment(1))
-                Click(screen, "btnPrint")
+                Search31M(Of StlPay31M)(run, payment(0), payment(1))
+                run.Click(screen, "btnPrint")
                 run.Pump(800)
             Next
             Assert.Equal(3, run.Previews.Count)
@@ -416,11 +326,11 @@ Public Class StlPayTests
         Using run As New ProgramRun()
             Dim server As New CALRENOR.Biz.StlPay31M()
             Dim detail As DataSet = server.Search_Detail("HDMU5111222", "SR2612001", "SELS2612001", "SEA", "", "P002")
-            Dim request As DataSet = Req("INV_NO", "", "INV_YMD", "20261214", "PRE_SLIP_YYMM", "202612", "PAY_CURR", "L", "ADD_YN", "N")
+            Dim saveRequest As DataSet = Request("INV_NO", "", "INV_YMD", "20261214", "PRE_SLIP_YYMM", "202612", "PAY_CURR", "L", "ADD_YN", "N")
             Dim lines As DataTable = detail.Tables("Data.WG2").Copy()
             lines.TableName = "WG2"
-            request.Tables.Add(lines)
-            Dim reply As DataSet = server.Save("U", request)
+            saveRequest.Tables.Add(lines)
+            Dim reply As DataSet = server.Save("U", saveRequest)
             Dim invNo As String = reply.Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode")
             Assert.Equal("PY" & Today.ToString("yyMM") & "007", invNo)
             Assert.Equal(invNo, reply.Tables("SearchResult.Data").Rows(0)("INV_NO"))
@@ -429,10 +339,10 @@ Public Class StlPayTests
             Assert.Equal(invNo, Stored("FARE", 52)("INV_NO"))
             Assert.Equal({invNo}, Rows(server.Search("SEA", "", "", "SELS2612001", "").Tables("Data.WG1"), "INV_NO"))
 
-            Assert.Equal("ERROR:Freight Trucking Charge is on payment " & invNo & ".", Status(server.SaveChk("U", request)))
-            Assert.Equal("ERROR:Slip No is already exist!", Status(server.Delete(Req("INV_NO", "PY2611002"))))
-            Assert.Equal("ERROR:PL-Confirm 'YES' can not be deleted.", Status(server.Delete(Req("INV_NO", "PY2612005"))))
-            Assert.Equal("ERROR:Payment PY0000000 does not exist.", Status(server.Print("PY0000000", "")))
+            Assert.Equal("ERROR: Freight Trucking Charge is on payment " & invNo & ".", Status(server.SaveChk("U", saveRequest)))
+            Assert.Equal("ERROR: Slip No is already exist!", Status(server.Delete(Request("INV_NO", "PY2611002"))))
+            Assert.Equal("ERROR: PL-Confirm 'YES' can not be deleted.", Status(server.Delete(Request("INV_NO", "PY2612005"))))
+            Assert.Equal("ERROR: Payment PY0000000 does not exist.", Status(server.Print("PY0000000", "")))
         End Using
     End Sub
 #End Region
