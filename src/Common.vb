@@ -1,5 +1,4 @@
 Imports System.Configuration
-Imports System.IO
 
 ''' <summary>
 ''' Shared helpers of the screens: where the report layouts are, and the reply reshaped for a report.
