@@ -105,17 +105,9 @@ Namespace CALRENOR.SC.UI
 
         ' False (after a message) when a control whose RequiredFor names the action ("Save", "Delete", "Print") is empty.
         Public Function ValidateActionDataLogic(action As ActionTypes) As Boolean
-            For Each c In AllControls(Me)
-                Dim d = TryCast(c, IDataControl)
-                If d Is Nothing OrElse String.IsNullOrEmpty(d.RequiredFor) Then Continue For
-                Dim actions = d.RequiredFor.Split({","c, ";"c, "|"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
-                If actions.Any(Function(a) a.Equals(action.ToString(), StringComparison.OrdinalIgnoreCase)) AndAlso d.GetValue() = "" Then
-                    MsgBox(c.Name & " is required.")
-                    FocusControl(c)
-                    Return False
-                End If
-            Next
-            Return True
+            Return ValidateRequiredData(AllControls(Me).Where(
+                Function(c) TypeOf c Is IDataControl AndAlso If(CType(c, IDataControl).RequiredFor, "").Split({","c, ";"c, "|"c, " "c}, StringSplitOptions.RemoveEmptyEntries).
+                    Any(Function(a) a.Equals(action.ToString(), StringComparison.OrdinalIgnoreCase))).ToArray())
         End Function
 
         ' Every control of the form, depth first; input controls and grids are not entered.
