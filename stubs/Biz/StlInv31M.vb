@@ -1,10 +1,7 @@
 ' Stand-in for the business server's StlInv31M (invoice management: header, lines, remarks, print).
 Namespace CALRENOR.Biz
 
-    ''' <summary>
-    ''' One invoice of the signed-in office: its header, and its lines together with the lines of the same B/L and customer
-    ''' that are on no document yet, so that a save keeps on the invoice exactly the lines the user ticked.
-    ''' </summary>
+    ''' <summary>One invoice of the signed-in office: its header and its lines; a save keeps on the invoice exactly the lines the user ticked.</summary>
     Public Class StlInv31M
 
         ''' <summary>{service, MBL, S/R, HBL, invoice no} (parts of numbers match) -> Data.WG1; AMOUNT = local total with VAT.</summary>
@@ -38,7 +35,7 @@ Namespace CALRENOR.Biz
             Dim wg2 As DataTable = NewTable("Data.WG2", "INV_NO,MNGT_NO,FARE_GRP_GB,FARE_GRP_GB_NM,FARE_CD,FARE_NM,CURR_CD,REQ_SVC,TAX_BILL_NO,SR_NO,FARE_RMK," &
                 "ORGN_HBL_NO,PERF_YMD,EX_IM_TYPE,MBL_HBL_TYPE", "PKG,UNIT_PRC,EXRT,FARE_AMT,FARE_LOC_AMT,FARE_VAT_AMT")
             wg2.Columns.Add("FARE_SEQ", GetType(Integer))
-            For Each f As DataRow In Lines(inv("INV_NO")).Concat(FreeLines(inv))
+            For Each f As DataRow In Lines(inv("INV_NO"))
                 Dim row As DataRow = wg2.NewRow()
                 CopyFields(inv, row)
                 CopyFields(f, row)
@@ -69,7 +66,7 @@ Namespace CALRENOR.Biz
             For Each r As DataRow In request.Tables("WG2").Rows
                 If r.RowState = DataRowState.Deleted OrElse (r.Table.Columns.Contains("CHK") AndAlso Txt(r("CHK")) <> "True") Then Continue For
                 Dim f As DataRow = FareLine(r("FARE_SEQ"))
-                If f Is Nothing OrElse Not (Txt(f("INV_NO")) = Txt(inv("INV_NO")) OrElse FreeLines(inv).Contains(f)) Then Return Fail("Check the Freight!")
+                If f Is Nothing OrElse Txt(f("INV_NO")) <> Txt(inv("INV_NO")) Then Return Fail("Check the Freight!")
                 picked(f) = Txt(r("FARE_GRP_GB"))
             Next
             If picked.Count = 0 Then Return Fail("Check the Freight!")
@@ -130,13 +127,6 @@ Namespace CALRENOR.Biz
                 cntr.Rows.Add(Txt(c("CNTR_NO")), Txt(c("CNTR_TYPE")))
             Next
             Return Ok(head, fare, cntr)
-        End Function
-
-        ''' <summary>Sell lines of the invoice's B/L and customer that are on no document yet.</summary>
-        Private Function FreeLines(ByVal inv As DataRow) As List(Of DataRow)
-            Return Data.Tables("FARE").Rows.Cast(Of DataRow)().Where(Function(f) IsDBNull(f("INV_NO")) AndAlso Txt(f("KIND")) = "AR" AndAlso
-                Txt(f("SELL_BUY_TYPE")) = "S" AndAlso Txt(f("REQ_SVC")) = Txt(inv("REQ_SVC")) AndAlso Txt(f("MBL_NO")) = Txt(inv("MBL_NO")) AndAlso
-                Txt(f("HBL_NO")) = Txt(inv("HBL_NO")) AndAlso Txt(f("CUST_CD")) = Txt(inv("CUST_CD"))).OrderBy(Function(f) CInt(f("FARE_SEQ"))).ToList()
         End Function
 
     End Class

@@ -66,7 +66,7 @@ Public Class StlInvTests
             Dim inv As StlInv31M = Assert.IsType(Of StlInv31M)(run.Main.ActiveMdiChild)
             Assert.Equal("SEA", inv.S_REQ_SVC.SelectedValue)
             Assert.Equal({"IV2612001", "C001"}, Texts(inv, "INV_NO", "CUST_CD"))
-            Assert.Equal(4, View(inv, "WG2").RowCount)
+            Assert.Equal(3, View(inv, "WG2").RowCount)
 
             ClientSessionOfficeInfo.CustomsCode = "WJAX" ' hands on to screens outside this program
             Try
@@ -333,12 +333,12 @@ Public Class StlInvTests
         Using run As New ProgramRun()
             Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "SEA", "IV2612001")
             Assert.Equal({"IV2612001"}, Column(View(screen, "WG1"), "INV_NO"))
-            Assert.Equal({"IV2612001", "Hanil Electronics Co., Ltd.", "C001-02", "Lee Jiyoung", "20261209", "202612", "YES", "2 x 40HC", "5,547,600.00", "4,020.00"},
+            Assert.Equal({"IV2612001", "Hanil Electronics Co., Ltd.", "C001-02", "Lee Jiyoung", "20261209", "202612", "YES", "2 x 40HC", "5,409,600.00", "3,920.00"},
                          Texts(screen, "INV_NO", "CUST_NM", "CUST_PIC_CD", "CUST_PIC_NM", "INV_YMD", "PRE_SLIP_YYMM", "PL_CONFIRM_NM", "RMK", "T_FARE_LOC_AMT", "T_FARE_AMT"))
             Dim lines As GridView = View(screen, "WG2")
-            Assert.Equal({"43", "44", "45", "51"}, Column(lines, "FARE_SEQ")) ' the invoice's lines, then the B/L's line on no document yet
-            Assert.Equal({"True", "True", "True", "True"}, Column(lines, "CHK"))
-            Assert.Equal({"FG01", "FG04", "FG05", ""}, Column(lines, "FARE_GRP_GB"))
+            Assert.Equal({"43", "44", "45"}, Column(lines, "FARE_SEQ"))
+            Assert.Equal({"True", "True", "True"}, Column(lines, "CHK"))
+            Assert.Equal({"FG01", "FG04", "FG05"}, Column(lines, "FARE_GRP_GB"))
 
             screen.S_REQ_SVC.SelectedValue = "AIR"
             screen.S_INV_NO.Text = ""
@@ -346,8 +346,8 @@ Public Class StlInvTests
             Assert.Equal({"IV2603001", "IV2611001", "IV2612006", "IV2612002", "IV2612007"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal("IV2603001", Ctl(Of TextBox)(screen, "INV_NO").Text)
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 3, "INV_NO")
-            Assert.Equal({"IV2612002", "NO", "4,321,854.00"}, Texts(screen, "INV_NO", "PL_CONFIRM_NM", "T_FARE_LOC_AMT"))
-            Assert.Equal({"54", "55", "56", "57", "62"}, Column(lines, "FARE_SEQ"))
+            Assert.Equal({"IV2612002", "NO", "4,283,354.00"}, Texts(screen, "INV_NO", "PL_CONFIRM_NM", "T_FARE_LOC_AMT"))
+            Assert.Equal({"54", "55", "56", "57"}, Column(lines, "FARE_SEQ"))
 
             Dim billing As ComboBox = Ctl(Of ComboBox)(screen, "BILG_TYPE")
             billing.SelectedValue = "ETC"
@@ -355,7 +355,7 @@ Public Class StlInvTests
             billing.SelectedValue = "NOR"
             Assert.False(Ctl(Of ComboBox)(screen, "BILG_RSN_CD").Enabled)
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL").Checked = True
-            Assert.Equal({"True", "True", "True", "True", "True"}, Column(lines, "FARE_CHK"))
+            Assert.Equal({"True", "True", "True", "True"}, Column(lines, "FARE_CHK"))
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -363,16 +363,17 @@ Public Class StlInvTests
     <Fact>
     Public Sub Inv31M_ItemName_OneNameKeepsToOneCurrency()
         Using run As New ProgramRun()
-            Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "AIR", "IV2612002") ' lines 54-56 KRW, 57 USD (FG02), 62 KRW without a name
+            Dim screen As StlInv31M = Search31M(Of StlInv31M)(run, "AIR", "IV2612002") ' lines 54, 55 KRW (FG02), 56 KRW (FG03), 57 USD (FG02)
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG2")
             Dim fareGroup As ComboBox = Ctl(Of ComboBox)(screen, "FARE_GRP_GB")
-            run.ClickCell(grid, 4, "FARE_CHK")
+            run.ClickCell(grid, 2, "FARE_CHK")
             fareGroup.SelectedValue = "FG02"
             Assert.Equal({"Currency exists more than one. Processing canceled!"}, run.Messages)
-            run.ClickCell(grid, 4, "FARE_CHK")
+            Assert.Equal({"FG02", "FG02", "", "FG02"}, Column(View(screen, "WG2"), "FARE_GRP_GB"))
+            run.ClickCell(grid, 2, "FARE_CHK")
             fareGroup.SelectedValue = "FG03"
-            Assert.Equal({"FG02", "FG02", "FG03", "FG02", "FG03"}, Column(View(screen, "WG2"), "FARE_GRP_GB"))
-            Assert.Equal("Handling Charge", View(screen, "WG2").GetRowCellValue(4, "FARE_GRP_GB_NM"))
+            Assert.Equal({"FG02", "FG02", "FG03", "FG02"}, Column(View(screen, "WG2"), "FARE_GRP_GB"))
+            Assert.Equal("Handling Charge", View(screen, "WG2").GetRowCellValue(2, "FARE_GRP_GB_NM"))
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL").Checked = True ' every line of two currencies: refused
             fareGroup.SelectedValue = "FG05"
 
@@ -381,7 +382,7 @@ Public Class StlInvTests
             Ctl(Of DevExpress.XtraEditors.CheckEdit)(screen, "CHK_ALL").Checked = True
             fareGroup.SelectedValue = "FG03"
             Assert.Equal({"FG03", "FG03", "FG03"}, Column(View(screen, "WG2"), "FARE_GRP_GB"))
-            Assert.Equal({"Currency exists more than one. Processing canceled!", "Currency exists more than one. Processing canceled! ==> 5"}, run.Messages)
+            Assert.Equal({"Currency exists more than one. Processing canceled!", "Currency exists more than one. Processing canceled! ==> 4"}, run.Messages)
         End Using
     End Sub
 
@@ -396,20 +397,20 @@ Public Class StlInvTests
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG2")
             Ctl(Of DateBox)(screen, "INV_YMD").Text = Now.ToString("yyyyMMdd")
             Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text = Now.ToString("yyyyMM")
-            Ctl(Of TextBox)(screen, "RMK").Text = "2 x 40HC, CFS added"
-            run.Click(screen, "btnSave")
-            run.ClickCell(grid, 3, "FARE_CHK")
+            Ctl(Of TextBox)(screen, "RMK").Text = "2 x 40HC, revised"
+            run.Click(screen, "btnSave") ' unchanged lines
+            Dim inv As DataRow = Stored("INVOICE", "IV2612001")
+            Assert.Equal({Now.ToString("yyyyMMdd"), Now.ToString("yyyyMM"), "2 x 40HC, revised"}, {inv("INV_YMD"), inv("PRE_SLIP_YYMM"), inv("RMK")})
+            Assert.Equal("IV2612001", Stored("FARE", 45)("INV_NO"))
+
+            run.ClickCell(grid, 1, "FARE_CHK")
             Ctl(Of ComboBox)(screen, "FARE_GRP_GB").SelectedValue = "FG03"
             run.ClickCell(grid, 2, "CHK")
             run.Click(screen, "btnSave")
-            Assert.Equal({"Slip No is already exits!", "Do you want to save?", "Item Name for Tax Invoice does not exist!", "Do you want to save?",
+            Assert.Equal({"Slip No is already exits!", "Do you want to save?", "Operation completed successfully.", "Do you want to save?",
                           "Operation completed successfully."}, run.Messages)
-            Assert.Equal({"43", "44", "51", "45"}, Column(View(screen, "WG2"), "FARE_SEQ"))
-            Assert.Equal({"FG01", "FG04", "FG03", "FG05"}, Column(View(screen, "WG2"), "FARE_GRP_GB"))
-            Assert.Equal("IV2612001", Stored("FARE", 51)("INV_NO"))
+            Assert.Equal({"IV2612001", "FG03"}, {Stored("FARE", 44)("INV_NO"), Stored("FARE", 44)("FARE_GRP_GB")})
             Assert.True(IsDBNull(Stored("FARE", 45)("INV_NO")))
-            Dim inv As DataRow = Stored("INVOICE", "IV2612001")
-            Assert.Equal({Now.ToString("yyyyMMdd"), Now.ToString("yyyyMM"), "2 x 40HC, CFS added"}, {inv("INV_YMD"), inv("PRE_SLIP_YYMM"), inv("RMK")})
         End Using
     End Sub
 
@@ -459,9 +460,9 @@ Public Class StlInvTests
             Dim p = Function(i As Integer, name As String) Convert.ToString(run.Previews(i).Parameters(name).Value)
             Dim names As String() = {"ROWCOUNT", "AMT", "AMT1", "TOT_AMT", "TOT_AMT1", "SAY"}
             Assert.Equal({"1", "KRW", "663,000.00", "", "", "SIX HUNDRED SIXTY THREE THOUSAND ONLY"}, names.Select(Function(n) p(0, n)))
-            Assert.Equal({"1", "USD", "4,020.00", "Total(KRW)", "5,547,600.00", "FOUR THOUSAND TWENTY ONLY"}, names.Select(Function(n) p(1, n)))
+            Assert.Equal({"1", "USD", "3,920.00", "Total(KRW)", "5,409,600.00", "THREE THOUSAND NINE HUNDRED TWENTY ONLY"}, names.Select(Function(n) p(1, n)))
             Assert.Equal("HDMU3344556 / 40HC     HDMU3344561 / 40HC", p(1, "CNTR"))
-            Assert.Equal({"2", "KRW" & vbCrLf & "USD", "4,195,675.00" & vbCrLf & "84.55", "Total(KRW)", "4,321,854.00", ""}, names.Select(Function(n) p(2, n)))
+            Assert.Equal({"2", "KRW" & vbCrLf & "USD", "4,160,675.00" & vbCrLf & "84.55", "Total(KRW)", "4,283,354.00", ""}, names.Select(Function(n) p(2, n)))
             Assert.Null(run.Previews(2).Parameters("CNTR"))
             Assert.Equal(3, CType(run.Previews(1).DataSource, DataSet).Tables("FARE").Rows.Count)
             Assert.Single(run.Messages)
