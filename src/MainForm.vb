@@ -35,8 +35,10 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Opens the screen of this program whose class has the given name (an open one is brought forward unless
-    ''' the mode allows a new window), shows it and returns it; Nothing for a screen that is not part of this program.
+    ''' Opens the screen of this program whose class has the given name, shows it and returns it; Nothing for a screen
+    ''' that is not part of this program. Normal brings an open MDI child of that screen forward, AllowOpenNewWindow
+    ''' opens a new MDI child, and Popup opens a new window of its own each time, owned by the main window but not one
+    ''' of its MDI children (so a later Normal navigation never lands in it).
     ''' </summary>
     Public Function NavigateTo(ByVal name As String, ByVal mode As NavigatedWindowModes, ByVal flag As Boolean) As Object Implements IMainForm.NavigateTo
         Dim screenType As Type = Nothing
@@ -45,7 +47,7 @@ Public Class MainForm
         Next
         If screenType Is Nothing Then Return Nothing
 
-        If mode <> NavigatedWindowModes.AllowOpenNewWindow Then
+        If mode = NavigatedWindowModes.Normal Then
             For Each child As Form In MdiChildren
                 If child.GetType() Is screenType Then
                     child.Activate()
@@ -55,7 +57,7 @@ Public Class MainForm
         End If
 
         Dim view As Form = CType(Activator.CreateInstance(screenType), Form)
-        view.MdiParent = Me
+        If mode = NavigatedWindowModes.Popup Then view.Owner = Me Else view.MdiParent = Me
         view.Show()
         view.Activate()
         Return view

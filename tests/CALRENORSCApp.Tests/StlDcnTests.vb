@@ -54,22 +54,23 @@ Public Class StlDcnTests
     End Sub
 
     <Fact>
-    Public Sub StlDcn01L_DoubleClick_OpensTheNoteOrTheWjaxScreen()
+    Public Sub StlDcn01L_DoubleClick_OpensTheNoteInAWindowOfItsOwn()
         Using run As New ProgramRun()
             Dim screen As StlDcn01L = run.Open(Of StlDcn01L)()
-            ClientSessionOfficeInfo.CustomsCode = "WJAX"
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), -1, "", True) ' the empty grid
             Assert.Equal({"No Data."}, run.Messages)
+            Dim statement As StlDcn02P = Search02P(run, "20261201", "20261231")
+            run.ClickCell(Ctl(Of WebGrid)(statement, "WG1"), 1, "INV_NO", True) ' DC2612002 in the D/C Note Management screen
             Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
             run.Click(screen, "btnSearch")
-            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 0, "INV_NO", True)
-            Assert.Single(run.Main.MdiChildren) ' StlDcn01M is not a screen of this program
-            ClientSessionOfficeInfo.CustomsCode = ""
             run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 2, "INV_NO", True)
-            Dim note As StlDcn31M = run.Main.MdiChildren.OfType(Of StlDcn31M)().Single()
+            Dim note As StlDcn31M = run.Main.OwnedForms.OfType(Of StlDcn31M)().Single()
+            Assert.Null(note.MdiParent)
             Assert.Equal("SEA", note.S_REQ_SVC.SelectedValue)
             Assert.Equal("DC2612005", Ctl(Of TextBox)(note, "INV_NO").Text)
             Assert.Equal(3, View(note, "WG2").RowCount)
+            run.ClickCell(Ctl(Of WebGrid)(statement, "WG1"), 1, "INV_NO", True)
+            Assert.Equal({"DC2612002"}, Column(View(run.Main.MdiChildren.OfType(Of StlDcn31M)().Single(), "WG1"), "INV_NO"))
             Assert.Equal({"No Data."}, run.Messages)
         End Using
     End Sub
