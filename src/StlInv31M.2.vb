@@ -393,6 +393,9 @@ Partial Public Class StlInv31M
                 Exit Sub
             End If
 
+            Dim firstCurr As String = Nothing
+            Dim mixedCurr As Boolean = False
+
             For h As Integer = 0 To bgv2.RowCount - 1
 
                 If bgv2.GetRowCellValue(h, "FARE_CHK") = True Then
@@ -401,11 +404,13 @@ Partial Public Class StlInv31M
                         currChk += 1
 
                     End If
+                    If firstCurr Is Nothing Then firstCurr = bgv2.GetRowCellValue(h, "CURR_CD").ToString
+                    If bgv2.GetRowCellValue(h, "CURR_CD").ToString <> firstCurr Then mixedCurr = True
                 End If
 
             Next
 
-            If currChk = bgv2.RowCount AndAlso Enumerable.Range(0, bgv2.RowCount).Select(Function(h) bgv2.GetRowCellValue(h, "CURR_CD").ToString).Distinct().Count() > 1 Then
+            If currChk = bgv2.RowCount AndAlso mixedCurr Then
                 MsgBox("Currency exists more than one. Processing canceled! ==> " & currChk)
                 Exit Sub
             Else

@@ -89,7 +89,7 @@ Namespace CALRENOR.Biz
             Columns(ds, "CONTAINER", "S", "MBL_NO,HBL_NO,CNTR_NO,CNTR_TYPE")
 
             Columns(ds, "CODE", "S", "CODE_TYPE,CODE,NAME,OFFICE_CD,COUNTRY_CD,CUST_CD,TYPE,SEA_AIR,GRP_CD,DEPT_CD,EMAIL")
-            Columns(ds, "CODE", "S", "CURR_CD,CUSTOMS_CD,USE_VAT,VAT_RATE")    ' offices
+            Columns(ds, "CODE", "S", "CURR_CD")    ' offices
             Key(ds, "CODE", "CODE_TYPE,CODE")
         End Sub
 
