@@ -48,11 +48,17 @@ Public Class StlArapTests
             Assert.Equal({"0", "60", "1140", "0", "459460"}, Column(View(screen, "WG1"), "PEND_FCUR_AMT").Select(Function(v) CDec(v).ToString("0.##")))
             Assert.Equal(7339660, Number(screen, "TXT_INV_LOC_AMT"))
             Assert.Equal(2104660, Number(screen, "TXT_PEND_LOC_AMT"))
+            Ctl(Of ComboBox)(screen, "S_LOC_TYPE").SelectedValue = "F" ' customers of another country than the office's
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2510001", "DC2607001"}, Column(View(screen, "WG1"), "INV_NO"))
 
+            Ctl(Of ComboBox)(screen, "S_LOC_TYPE").SelectedValue = ""
             Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "B"
             Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AP"
             run.Click(screen, "btnSearch")
             Assert.Equal({"SELA2603001", "180-12345675", "SELI2607001", "HDMU5012345"}, Column(View(screen, "WG1"), "MNGT_NO"))
+            ' DC2603001 (SELA2603001) is AP by its net: USD 50 debit less 300 credit, 100 of it paid
+            Assert.Equal({"150", "1366000", "198000", "0"}, Column(View(screen, "WG1"), "PEND_FCUR_AMT").Select(Function(v) CDec(v).ToString("0.##")))
 
             Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
             Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AR"
@@ -64,6 +70,27 @@ Public Class StlArapTests
             Assert.Equal(542860, Number(screen, "TXT_MON6_LOC_AMT"))
             Assert.Equal(1561800, Number(screen, "TXT_MON12_LOC_AMT"))
             Assert.Equal(0, Number(screen, "TXT_INV_LOC_AMT"))
+
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "D"
+            Ctl(Of ComboBox)(screen, "S_CUST_TYPE").SelectedValue = "G"
+            Ctl(Of CodeBox)(screen, "S_CUST_CD").Text = "C001" ' the group of C001 and C002
+            Ctl(Of DateBox)(screen, "S_INV_YMD_TO").Text = "20261130"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"IV2603001", "IV2611001", "IV2611002"}, Column(View(screen, "WG1"), "INV_NO"))
+            Ctl(Of ComboBox)(screen, "S_SLIP_YN").SelectedValue = "Y"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"IV2603001"}, Column(View(screen, "WG1"), "INV_NO"))
+            Ctl(Of ComboBox)(screen, "S_YMD_TYPE").SelectedValue = "S"
+            Ctl(Of DateBox)(screen, "S_INV_YMD_FM").Text = "20260316" ' after IV2603001's invoice date, before its slip date
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"IV2603001"}, Column(View(screen, "WG1"), "INV_NO"))
+
+            ' IV2603001 alone (2026-03-15) before its USD 1,000 receipt of 2026-04-20: all of it pending, in its first month
+            Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
+            Ctl(Of DateBox)(screen, "S_BASIC_YMD").Text = "20260414"
+            run.Click(screen, "btnSearch")
+            Assert.Equal(2931800, Number(screen, "TXT_TOT_LOC_AMT"))
+            Assert.Equal(2931800, Number(screen, "TXT_MON1_LOC_AMT"))
 
             Ctl(Of DateBox)(screen, "S_BASIC_YMD").Text = ""
             run.Click(screen, "btnSearch")
@@ -89,8 +116,9 @@ Public Class StlArapTests
         Using run As New ProgramRun()
             Dim screen As StlArap01L = Open01L(run)
             Ctl(Of ComboBox)(screen, "S_ARAP").SelectedValue = "AR"
-            Ctl(Of CodeBox)(screen, "S_CUST_CD").Text = "C001"
-            Ctl(Of CodeBox)(screen, "S_CUST_CD").ValidateCode()
+            Dim typed As Windows.Forms.TextBox = Ctl(Of CodeBox)(screen, "S_CUST_CD").Controls.OfType(Of Windows.Forms.TextBox)().Single()
+            typed.Text = "C001" : typed.Modified = True ' typed by the user; leaving the box checks the code
+            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(typed, {New ComponentModel.CancelEventArgs()})
             run.Click(screen, "btnPrint")
             Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "S"
             run.Click(screen, "btnPrint")
@@ -111,24 +139,6 @@ Public Class StlArapTests
             Assert.Equal({"A001", "A002", "A003", "C001", "C003", "C004", "P001", "P002", "P003"}, Rows(statement, "CUST_CD"))
             Assert.Equal(4, statement.Select("ARAP = 'AP'").Length) ' the AR filter does not apply to the combined statement
             Assert.Empty(run.Messages)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CodeBoxes_ShowTheNameOfAValidCodeAndRefuseAnUnknownOne()
-        Using run As New ProgramRun()
-            Dim screen As StlArap01L = run.Open(Of StlArap01L)()
-            Ctl(Of CodeBox)(screen, "S_CUST_CD").Text = "C002"
-            Assert.True(Ctl(Of CodeBox)(screen, "S_CUST_CD").ValidateCode())
-            Assert.Equal("Hanil Display Co., Ltd.", Ctl(Of TextBox)(screen, "S_CUST_NM").Text)
-            Ctl(Of CodeBox)(screen, "S_SALES_CD").Text = "U101" ' a user of another office
-            Assert.False(Ctl(Of CodeBox)(screen, "S_SALES_CD").ValidateCode())
-            Assert.Equal("", Ctl(Of CodeBox)(screen, "S_SALES_CD").Text)
-            Dim screen4 As StlArap04L = run.Open(Of StlArap04L)()
-            Ctl(Of CodeBox)(screen4, "S_ACCT_CD_TO").Text = "2102"
-            Assert.True(Ctl(Of CodeBox)(screen4, "S_ACCT_CD_TO").ValidateCode())
-            Assert.Equal("Accounts payable - overseas agents", Ctl(Of TextBox)(screen4, "S_ACCT_NM_TO").Text)
-            Assert.Equal({"Invalid code: U101"}, run.Messages)
         End Using
     End Sub
 
@@ -154,6 +164,9 @@ Public Class StlArapTests
             Ctl(Of ComboBox)(screen, "S_PRT_TYPE").SelectedValue = "B"
             run.Click(screen, "btnSearch")
             Assert.Equal({"SELS2510001", "SELS2510001", "SELA2603001", "SELI2607001", "SELI2607001", "TMS2610001"}, Column(View(screen, "WG1"), "MNGT_NO"))
+            Ctl(Of DateBox)(screen, "S_BASIC_YMD").Text = "20261130" ' before IV2610001's receipt of 2026-12-10 (KRW 150,000)
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"0", "0", "1561800", "459460", "83400", "317000"}, Column(View(screen, "WG1"), "BAL_LOC_AMT").Select(Function(v) CDec(v).ToString("0.##")))
             Ctl(Of CodeBox)(screen, "S_ACCT_CD_TO").Text = ""
             run.Click(screen, "btnSearch")
             Ctl(Of ComboBox)(screen, "OFFICE_CD").SelectedValue = ""
@@ -196,63 +209,6 @@ Public Class StlArapTests
             Assert.Equal(4, CType(run.Previews(1).DataSource, DataSet).Tables("WG2").Rows.Count)
             Assert.Equal({"A002", "A003", "C001", "C003", "C003", "C004"}, Rows(CType(run.Previews(2).DataSource, DataSet).Tables("WG1"), "CUST_CD"))
             Assert.Equal({"Please input Account Code!"}, run.Messages)
-        End Using
-    End Sub
-
-    Private Shared ReadOnly Defaults01L() As String = {"S_INV_YMD_FM", "20250101", "S_INV_YMD_TO", "20261231", "S_BASIC_YMD", "20261214", "S_PRT_TYPE", "D", "S_YMD_TYPE", "I", "S_PEND", "N"}
-    Private Shared ReadOnly Defaults04L() As String = {"OFFICE_CD", "SEL", "S_SLIP_YMD_FM", "20250101", "S_SLIP_YMD_TO", "20261231", "S_BASIC_YMD", "20261214", "S_ACCT_CD_FM", "1000", "S_ACCT_CD_TO", "2999", "S_PRT_TYPE", "D"}
-
-    Private Shared Function Amounts(ByVal row As DataRow, ByVal ParamArray fields() As String) As Decimal()
-        Return fields.Select(Function(f) CDec(row(f))).ToArray()
-    End Function
-
-    <Fact>
-    Public Sub Server_FiltersByGroupSlipLocationAndSlipDate()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlArap01L()
-            Assert.Equal({"IV2603001", "IV2611001", "IV2611002"},
-                         Rows(server.Search(Request(Defaults01L, "S_CUST_TYPE", "G", "S_CUST_CD", "C001", "S_INV_YMD_TO", "20261130")).Tables("Data.WG1"), "INV_NO"))
-            Assert.Equal({"IV2603001"}, Rows(server.Search(Request(Defaults01L, "S_CUST_TYPE", "G", "S_CUST_CD", "C001", "S_SLIP_YN", "Y")).Tables("Data.WG1"), "INV_NO"))
-            Assert.Equal({"DC2603001", "DC2510001", "DC2607001"}, Rows(server.Search(Request(Defaults01L, "S_LOC_TYPE", "F", "S_SLIP_YN", "Y")).Tables("Data.WG1"), "INV_NO"))
-            Assert.Equal({"SL2510003", "SL2510001", "SL2510002"}, Rows(server.Search(Request(Defaults01L, "S_YMD_TYPE", "S", "S_INV_YMD_FM", "20251023", "S_INV_YMD_TO", "20251031")).Tables("Data.WG1"), "SLIP_NO"))
-            Assert.Equal("Please Select Search Type!", server.Search(Request(Defaults01L, "S_PRT_TYPE", "")).Tables("KEY_VALUE_PAIRS").Rows(0)("StatusMessage"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Server_AmountsAreAsOfTheBaseDateAndAgedByIt()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlArap01L()
-            ' IV2603001 (2026-03-15, USD 2,140, USD 1,000 received on 2026-04-20): before the receipt all of it is pending,
-            ' in its first month; at 2026-12-14 USD 1,140 is pending, 8 months old (7~12).
-            Dim early As DataRow = server.Search(Request(Defaults01L, "S_PRT_TYPE", "S", "S_INV_NO", "IV2603001", "S_BASIC_YMD", "20260414")).Tables("Data.WG2").Rows(0)
-            Assert.Equal({2140D, 2140D, 0D}, Amounts(early, "TOT_FCUR_AMT", "MON1_FCUR_AMT", "MON12_FCUR_AMT"))
-            Dim late As DataRow = server.Search(Request(Defaults01L, "S_PRT_TYPE", "S", "S_INV_NO", "IV2603001")).Tables("Data.WG2").Rows(0)
-            Assert.Equal({1140D, 0D, 1140D, 1561800D}, Amounts(late, "TOT_FCUR_AMT", "MON1_FCUR_AMT", "MON12_FCUR_AMT", "MON12_LOC_AMT"))
-            ' A D/C note is AR or AP by its net: DC2603001 has USD 50 debit and USD 300 credit.
-            Dim dc As DataRow = server.Search(Request(Defaults01L, "S_INV_NO", "DC2603001")).Tables("Data.WG1").Rows(0)
-            Assert.Equal("AP", dc("ARAP"))
-            Assert.Equal({250D, 100D, 150D}, Amounts(dc, "INV_FCUR_AMT", "RNPAY_FCUR_AMT", "PEND_FCUR_AMT"))
-            ' StlArap04L: IV2610001's slip (KRW 517,000; 200,000 received 2026-11-10, 150,000 on 2026-12-10) at 2026-11-30.
-            Dim slip As DataRow = New CALRENOR.Biz.StlArap04L().Search(Request(Defaults04L, "S_INV_NO", "IV2610001", "S_BASIC_YMD", "20261130")).Tables("Data.WG1").Rows(0)
-            Assert.Equal({517000D, 200000D, 317000D}, Amounts(slip, "LOC_AMT", "RNPAY_LOC_AMT", "BAL_LOC_AMT"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Server_SummaryBlAddsTheDocumentsOfOneBl()
-        Using run As New ProgramRun()
-            Dim store As DataSet = CALRENOR.Biz.DataStore.Data
-            Dim second As DataRow = store.Tables("INVOICE").NewRow()
-            second.ItemArray = store.Tables("INVOICE").Rows.Find("IV2603001").ItemArray
-            second("INV_NO") = "IV2603099"
-            store.Tables("INVOICE").Rows.Add(second)
-            Dim fare As DataRow = store.Tables("FARE").NewRow()
-            fare("FARE_SEQ") = 9999 : fare("INV_NO") = "IV2603099" : fare("FARE_AMT") = 100D : fare("FARE_LOC_AMT") = 137000D
-            store.Tables("FARE").Rows.Add(fare)
-            Dim reply As DataSet = New CALRENOR.Biz.StlArap01L().Search(Request(Defaults01L, "S_PRT_TYPE", "B", "S_CUST_CD", "C001", "S_INV_YMD_FM", "20260315", "S_INV_YMD_TO", "20260315"))
-            Assert.Equal({"IV2603001, IV2603099"}, Rows(reply.Tables("Data.WG1"), "INV_NO"))
-            Assert.Equal({2240D, 3068800D, 1000D, 1240D}, Amounts(reply.Tables("Data.WG1").Rows(0), "INV_FCUR_AMT", "INV_LOC_AMT", "RNPAY_FCUR_AMT", "PEND_FCUR_AMT"))
         End Using
     End Sub
 

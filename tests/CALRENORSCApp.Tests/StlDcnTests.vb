@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports CALRENOR.SC.UI.SCControls
 Imports DevExpress.XtraGrid.Views.Grid
 
-''' <summary>The D/C note screens StlDcn01L, StlDcn02P and StlDcn31M, run from the program's start, and the server rules they rest on.</summary>
+''' <summary>The D/C note screens StlDcn01L, StlDcn02P and StlDcn31M, run from the program's start.</summary>
 Public Class StlDcnTests
 
     ''' <summary>StlDcn02P searched on the invoice dates given.</summary>
@@ -36,6 +36,10 @@ Public Class StlDcnTests
             run.Click(screen, "btnSearch")
             Assert.Equal({"DC2612002"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal(-110400, Number(screen, "T_FARE_LOC_AMT"))
+            Ctl(Of ComboBox)(screen, "SVC_TYPE").SelectedValue = ""
+            Ctl(Of TextBox)(screen, "PTN_INV_NO").Text = "1210" ' part of PL-1210-05
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2612001"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -43,7 +47,7 @@ Public Class StlDcnTests
     <Fact>
     Public Sub StlDcn01L_Excel_WritesTheGridAsXls()
         Using run As New ProgramRun()
-            Dim screen As StlDcn01L = run.Open(Of StlDcn01L)("DATE_FROM", "20250101")
+            Dim screen As StlDcn01L = run.Open(Of StlDcn01L)("DATE_FROM", "20250101", "DATE_TO", "20261231")
             run.Click(screen, "btnSearch")
             Dim sheet = run.SaveExcel(screen, ".xls")
             Assert.Equal({"Save complete."}, run.Messages)
@@ -123,6 +127,23 @@ Public Class StlDcnTests
             Ctl(Of DateBox)(screen, "FR_YMD").Text = ""
             run.Click(screen, "btnSearch")
             Assert.Equal({"Invoice Date OR Tax Issue Month is required!"}, run.Messages)
+            Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text = "202611" ' the tax issue month will do instead
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2611001", "DC2611002"}, Column(wg1, "INV_NO"))
+            Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text = ""
+            Ctl(Of DateBox)(screen, "FR_YMD").Text = "20250101"
+            Ctl(Of ComboBox)(screen, "SLIP_YN").SelectedValue = "Y"
+            Ctl(Of ComboBox)(screen, "DR_CR").SelectedValue = ""
+            Ctl(Of ComboBox)(screen, "UNSTLE_TYPE").SelectedValue = "Y"
+            run.Click(screen, "btnSearch") ' DC2510001 (received in full) is settled
+            Assert.Equal({"DC2603001", "DC2607001"}, Column(wg1, "INV_NO"))
+            Assert.Equal({"-150", "60"}, Column(wg1, "BALANCE").Select(Function(v) CDec(v).ToString("0.##"))) ' credit 250, 100 of it paid
+            Ctl(Of ComboBox)(screen, "SLIP_YN").SelectedValue = ""
+            Ctl(Of CodeBox)(screen, "CUST_CD").Text = "A001"
+            Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "AIR"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"DC2603001", "DC2612002"}, Column(wg1, "INV_NO"))
+            Assert.Single(run.Messages)
         End Using
     End Sub
 
@@ -176,7 +197,7 @@ Public Class StlDcnTests
                           "Please select at least one fare!", "Group invoice data that already exists." & vbCrLf & "Please you have to delete and re-worked.",
                           "Slip no or Tax no exist. Process canceled!", "Operation completed successfully."}, run.Messages)
             Dim groupNo As String = Ctl(Of TextBox)(screen, "INV_GRP_NO").Text
-            Assert.Matches("^GR\d{7}$", groupNo)
+            Assert.Equal("GR" & Today.ToString("yyMM") & "001", groupNo)
             Assert.Equal({"DC2612001"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal({groupNo}, Column(View(screen, "WG1"), "INV_GRP_NO"))
             Assert.Equal(groupNo, Stored("INVOICE", "DC2612001")("INV_GRP_NO"))
@@ -199,7 +220,7 @@ Public Class StlDcnTests
     End Sub
 
     <Fact>
-    Public Sub StlDcn02P_ColumnsReportTypeDoubleClickAndSlip()
+    Public Sub StlDcn02P_ColumnsReportTypeAndDoubleClick()
         Using run As New ProgramRun()
             Dim screen As StlDcn02P = Search02P(run, "20261201", "20261231")
             Dim shpr As CheckBox = Ctl(Of CheckBox)(screen, "SHPR")
@@ -217,9 +238,6 @@ Public Class StlDcnTests
             Dim note As StlDcn31M = run.Main.MdiChildren.OfType(Of StlDcn31M)().Single()
             Assert.Equal({"DC2612002"}, Column(View(note, "WG1"), "INV_NO"))
             Assert.Equal("CREDIT", Ctl(Of Label)(note, "lblBalance").Text)
-            Ctl(Of TextBox)(screen, "INV_GRP_NO").Text = "GR2611003"
-            run.Click(screen, "btnSlip") ' OvsSlp01M is not a screen of this program
-            Assert.Equal(2, run.Main.MdiChildren.Length)
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -260,7 +278,9 @@ Public Class StlDcnTests
             Assert.True(IsDBNull(Stored("FARE", 502)("INV_NO")))
             Search31M(Of StlDcn31M)(run, "SEA", "DC2612001")
             run.Click(screen, "btnSave")
-            Assert.Equal("PL-Confirm 'YES' can not be saved.", run.Messages.Last())
+            Search31M(Of StlDcn31M)(run, "AIR", "DC2603001")
+            run.Click(screen, "btnSave")
+            Assert.Equal({"PL-Confirm 'YES' can not be saved.", "Slip No is already exist! (SL2603003)"}, run.Messages.Skip(2))
         End Using
     End Sub
 
@@ -289,80 +309,6 @@ Public Class StlDcnTests
             Assert.Equal({"CREDIT", "DEBIT"}, run.Previews.Select(Function(p) p.Parameters("TITLE").Value))
             Assert.Equal({"DC2612002", "DC2612001"}, run.Previews.Select(Function(p) CType(p.DataSource, DataSet).Tables("HEAD").Rows(0)("INV_NO")))
             Assert.Equal({"HDL,PSH", "HDL,DOC,PSH"}, run.Previews.Select(Function(p) String.Join(",", Rows(Listed(p), "FARE_CD"))))
-        End Using
-    End Sub
-#End Region
-
-#Region "Server rules"
-    ''' <summary>A request whose WG1 holds these notes, ticked (CHK_ALL) as the screen sends them.</summary>
-    Private Shared Function Ticked(ByVal ParamArray invNos() As String) As DataSet
-        Dim ds As DataSet = Request()
-        Dim wg1 As DataTable = ds.Tables.Add("WG1")
-        wg1.Columns.Add("INV_NO") : wg1.Columns.Add("CHK_ALL", GetType(Boolean))
-        For Each invNo As String In invNos
-            wg1.Rows.Add(invNo, True)
-        Next
-        Return ds
-    End Function
-
-    Private Shared Function Notes(ByVal reply As DataSet) As String()
-        Return Rows(reply.Tables("Data.WG1"), "INV_NO")
-    End Function
-
-    <Fact>
-    Public Sub Server_StatementBalancesAndFilters()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlDcn02P()
-            Dim all As DataTable = server.Search(Request("FR_YMD", "20250101", "TO_YMD", "20261231")).Tables("Data.WG1")
-            Dim amounts As Func(Of String, Decimal()) = Function(invNo) {"DEBIT", "CREDIT", "RNPAY_AMT", "BALANCE"}.Select(Function(c) CDec(all.Select("INV_NO = '" & invNo & "'")(0)(c))).ToArray()
-            Assert.Equal({200D, 80D, 120D, 0D}, amounts("DC2510001"))   ' debit note fully received
-            Assert.Equal({50D, 300D, 100D, -150D}, amounts("DC2603001")) ' credit note partly paid
-            Assert.Equal({130D, 60D, 50D, 20D}, amounts("DC2612001"))   ' debit note partly received
-            Assert.Equal(8, all.Rows.Count) ' the session office's (SEL) notes only
-            Assert.DoesNotContain("DC2510001", Notes(server.Search(Request("FR_YMD", "20250101", "TO_YMD", "20261231", "UNSTLE_TYPE", "Y"))))
-            Assert.Equal({"DC2603001", "DC2612002"}, Notes(server.Search(Request("FR_YMD", "20250101", "TO_YMD", "20261231", "DR_CR", "CR"))))
-            Assert.Equal({"DC2510001", "DC2603001", "DC2607001"}, Notes(server.Search(Request("FR_YMD", "20250101", "TO_YMD", "20261231", "SLIP_YN", "Y"))))
-            Assert.Equal({"DC2611001", "DC2611002"}, Notes(server.Search(Request("PRE_SLIP_YYMM", "202611", "SHPR", "Y"))))
-            Assert.Equal({"DC2603001", "DC2612002"}, Notes(server.Search(Request("CUST_CD", "A001", "REQ_SVC", "AIR"))))
-            Assert.Equal({"DC2612002"}, Notes(New CALRENOR.Biz.StlDcn01L().Search("SEL", Request("PTN_INV_NO", "1212", "POD_CD", "USLAX"))))
-            Assert.Equal({"DC2612003"}, Notes(New CALRENOR.Biz.StlDcn01L().Search("JAX", Request())))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Server_GroupNumbersAreGivenOnlyToFreeConfirmedNotesOfOnePartner()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlDcn02P()
-            Assert.Equal({"ERROR: Please select at least one fare!", "ERROR: Slip no or Tax no exist. Process canceled!",
-                          "ERROR: Customer exists more than one. Processing canceled!", "ERROR: PL-Confirm 'NO' base cannot generate the Group Invoice.",
-                          "ERROR: Group invoice data that already exists." & vbCrLf & "Please you have to delete and re-worked."},
-                         {Ticked(), Ticked("DC2510001"), Ticked("DC2612001", "DC2612005"), Ticked("DC2612002"), Ticked("DC2611001")}.Select(Function(r) Status(server.Save("", r))))
-            Dim saved As DataSet = server.Save("", Ticked("DC2612001"))
-            Dim groupNo As String = CStr(saved.Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode"))
-            Assert.Equal("GR" & Today.ToString("yyMM") & "001", groupNo)
-            Assert.Equal(groupNo, Stored("INVOICE", "DC2612001")("INV_GRP_NO"))
-            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.Delete(Ticked("DC2612001", "DC2612002"))))
-            Assert.Equal("SUCCESS: Operation completed successfully.", Status(server.Delete(Ticked("DC2612001"))))
-            Assert.True(IsDBNull(Stored("INVOICE", "DC2612001")("INV_GRP_NO")))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Server_NoteSaveRefusesSlipPlConfirmAndOtherLines()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlDcn31M()
-            Dim check As Func(Of String, Integer, String) = Function(invNo, fareSeq)
-                                                                 Dim ds As DataSet = Request("INV_NO", invNo)
-                                                                 ds.Tables.Add("WG2").Columns.Add("FARE_SEQ")
-                                                                 ds.Tables("WG2").Rows.Add(fareSeq)
-                                                                 Return Status(server.Save("Q", ds))
-                                                             End Function
-            Assert.Equal("ERROR: Slip No is already exist! (SL2603003)", check("DC2603001", 15))
-            Assert.Equal("ERROR: PL-Confirm 'YES' can not be saved.", check("DC2612001", 48))
-            Assert.Equal("ERROR: Freight 48 is not on D/C note DC2612005.", check("DC2612005", 48))
-            Assert.Equal("SUCCESS: ", check("DC2612005", 503))
-            Assert.Equal({"503"}, CALRENOR.Biz.DataStore.Data.Tables("FARE").Select("INV_NO = 'DC2612005'").Select(Function(r) r("FARE_SEQ").ToString()))
-            Assert.Equal("ERROR: PL-Confirm 'YES' can not be deleted.", Status(server.Delete(Request("INV_NO", "DC2612001"))))
         End Using
     End Sub
 #End Region

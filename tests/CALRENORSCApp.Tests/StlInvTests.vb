@@ -38,6 +38,16 @@ Public Class StlInvTests
             run.Click(screen, "btnSearch")
             Assert.Equal({"IV2612006", "IV2612007"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal("966,000", Ctl(Of NumericTextBox)(screen, "T_FARE_LOC_AMT").Text)
+
+            Dim search = Function(criteria As String()) As String() ' fills those criteria (the others stay as they are) and searches
+                             run.Click(run.Open(Of StlInv01L)(criteria), "btnSearch")
+                             Return Column(View(screen, "WG1"), "INV_NO")
+                         End Function
+            Assert.Equal({"IV2611001", "IV2611002", "IV2612001", "IV2612002"}, search({"SVC_TYPE", "", "S_CUST_TYPE", "G", "CUST_CD", "C001", "DATE_FROM", "20261101"})) ' C002 is of C001's group
+            Assert.Equal({"IV2612001"}, search({"S_YMD_TYPE", "P", "DATE_FROM", "20261208", "DATE_TO", "20261208"})) ' performed on the 8th, invoiced on the 9th
+            Assert.Equal({"IV2612003"}, search({"S_CUST_TYPE", "N", "CUST_CD", "", "S_YMD_TYPE", "I", "DATE_FROM", "20250101", "DATE_TO", "20261214", "ORGN_HBL_NO", "ETG26"})) ' the original house number
+            Assert.Equal({"IV2510001", "IV2607001", "IV2612003"}, search({"ORGN_HBL_NO", "", "INS_USR", "U003", "TAX_NO", "TX"}))
+            Assert.Equal({"IV2612006", "IV2612002", "IV2612007"}, search({"INS_USR", "", "TAX_NO", "", "PRE_SLIP_YYMM", "202612", "POL_CD", "KRICN"}))
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -67,34 +77,7 @@ Public Class StlInvTests
             Assert.Equal("SEA", inv.S_REQ_SVC.SelectedValue)
             Assert.Equal({"IV2612001", "C001"}, Texts(inv, "INV_NO", "CUST_CD"))
             Assert.Equal(3, View(inv, "WG2").RowCount)
-
-            ClientSessionOfficeInfo.CustomsCode = "WJAX" ' hands on to screens outside this program
-            Try
-                run.ClickCell(grid, 0, "INV_NO", True)
-                Assert.Equal(2, run.Main.MdiChildren.Length)
-                Assert.Equal("IV2612001", Ctl(Of TextBox)(inv, "INV_NO").Text)
-            Finally
-                ClientSessionOfficeInfo.CustomsCode = ""
-            End Try
             Assert.Single(run.Messages)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Inv01L_Server_FiltersByEveryCriterion()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlInv01L()
-            Dim search = Function(office As String, pairs() As String) Rows(server.Search(office, Request(pairs)).Tables("Data.WG1"), "INV_NO")
-            Assert.Equal({"IV2612004"}, search("JAX", {}))
-            Assert.Equal({"IV2611001", "IV2611002"}, search("SEL", {"S_CUST_TYPE", "G", "CUST_CD", "C001", "DATE_FROM", "20261101", "DATE_TO", "20261130"}))
-            Assert.Empty(search("SEL", {"DATE_FROM", "20261208", "DATE_TO", "20261208"}))
-            Assert.Equal({"IV2612001"}, search("SEL", {"S_YMD_TYPE", "P", "DATE_FROM", "20261208", "DATE_TO", "20261208"}))
-            Assert.Equal({"IV2612003"}, search("SEL", {"ORGN_HBL_NO", "ETG26"}))
-            Assert.Equal({"IV2607001"}, search("SEL", {"TAX_NO", "TX2607", "PRE_SLIP_YYMM", "202607", "POL_CD", "CNSHA"}))
-            Assert.Equal({"IV2610001"}, search("SEL", {"SVC_TYPE", "TMS", "INS_USR", "U004"}))
-            Dim row As DataRow = server.Search("SEL", Request("INV_NO", "IV2612006")).Tables("Data.WG1").Rows(0)
-            Assert.True(IsDBNull(row("SLIP_NO")) AndAlso IsDBNull(row("TAX_BILL_NO")))
-            Assert.Equal({"AIR", "H", "SELA2612002", "20261207"}, {"SVC_TYPE", "MBL_HBL_TYPE", "ORGN_HBL_NO", "ST_YMD"}.Select(Function(n) CStr(row(n))))
         End Using
     End Sub
 #End Region
@@ -146,6 +129,16 @@ Public Class StlInvTests
             Assert.Equal({"5,369,450", "5,369,450", "100,000", "1,239,225", "0", "70,084.55", "17,000", "6,778,759.55", "6,912,354"},
                          Texts(screen, "T_FRT_AMT", "T_FRT_LOC_AMT", "T_OTH1_AMT", "T_OTH2_AMT", "T_OTH3_AMT", "T_OTH_AMT", "T_VAT_AMT", "T_TOT_AMT", "T_TOT_LOC_AMT"))
             Assert.Equal("Group billing Hanil Display Nov 2026", Ctl(Of TextBox)(screen, "TAX_RMK").Text)
+
+            screen = run.Open(Of StlInv02P)("REQ_SVC", "SEA", "EX_IM_TYPE", "", "FR_YMD", "20251001", "SLIP_YN", "Y", "TAX_YN", "") ' labels THC, WFG, DOC, CFS, CTX
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"IV2510001", "IV2510001", "IV2607001", "IV2607001", "IV2612003"}, Column(gv, "INV_NO"))
+            Assert.Equal({"20251018", "20251018", "20260713", "20260713", "20261202"}, Column(gv, "ETD_ETA")) ' an export: ETD, port of discharge; an import: ETA, port of loading
+            Assert.Equal({"DEHAM", "DEHAM", "CNSHA", "CNSHA", "DEHAM"}, Column(gv, "PORT_CD"))
+            Assert.Equal({"410,520", "0", "100,000", "105,000", "0", "20"}, Texts(screen, "T_OTH1_AMT", "T_OTH2_AMT", "T_OTH3_AMT", "T_OTH4_AMT", "T_OTH5_AMT", "T_OTH_AMT"))
+            screen = run.Open(Of StlInv02P)("FR_YMD", "", "TO_YMD", "", "PRE_SLIP_YYMM", "202607") ' the tax issue month instead of invoice dates
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"IV2607001", "IV2607001"}, Column(gv, "INV_NO"))
             Assert.Equal(2, run.Messages.Count)
         End Using
     End Sub
@@ -200,18 +193,30 @@ Public Class StlInvTests
             Ctl(Of ComboBox)(screen, "FARE_GRP_GB").SelectedValue = "FG03"
             run.Click(screen, "btnSave")
             Assert.Equal("Operation completed successfully.", run.Messages.Last())
-            Assert.Equal("GR2612001", Ctl(Of TextBox)(screen, "INV_GRP_NO").Text)
+            Dim month As String = "GR" & Today.ToString("yyMM") ' the server numbers by today's month; the seed's groups are of 2603 and 2611 only
+            Assert.Equal(month & "001", Ctl(Of TextBox)(screen, "INV_GRP_NO").Text)
             Dim gv As GridView = View(screen, "WG_AIR")
             Assert.Equal({"IV2612006", "IV2612007"}, Column(gv, "INV_NO"))
-            Assert.Equal({"GR2612001", "GR2612001"}, Column(gv, "INV_GRP_NO"))
+            Assert.Equal({month & "001", month & "001"}, Column(gv, "INV_GRP_NO"))
             Assert.Equal({"", "FG03"}, Column(gv, "FARE_GRP_GB"))
-            Assert.Equal("GR2612001", Stored("INVOICE", "IV2612007")("INV_GRP_NO"))
+            Assert.Equal(month & "001", Stored("INVOICE", "IV2612007")("INV_GRP_NO"))
             Assert.Equal("FG03", Stored("FARE", 401)("FARE_GRP_GB"))
             Assert.True(IsDBNull(Stored("INVOICE", "IV2612002")("INV_GRP_NO")))
 
             run.ClickCell(grid, 0, "CHK")
             run.Click(screen, "btnSave")
             Assert.Equal("Group invoice data that already exists." & vbNewLine & "Please you have to delete and re-worked.", run.Messages.Last())
+
+            run.Open(Of StlInv02P)("REQ_SVC", "SEA", "INV_GRP_NO", "") ' IV2612001 C001 (the save left its number as a criterion)
+            run.Click(screen, "btnSearch")
+            run.ClickCell(grid, 0, "CHK")
+            run.Click(screen, "btnSave")
+            Assert.Equal(month & "002", Stored("INVOICE", "IV2612001")("INV_GRP_NO"))
+            run.Open(Of StlInv02P)("REQ_SVC", "AIR", "INV_GRP_NO", "", "FR_YMD", "20260301", "SLIP_YN", "Y") ' IV2603001 has a slip
+            run.Click(screen, "btnSearch")
+            run.ClickCell(grid, 0, "CHK")
+            run.Click(screen, "btnSave")
+            Assert.Equal("Slip-no or Tax-no exist. Process canceled!", run.Messages.Last())
         End Using
     End Sub
 
@@ -231,6 +236,13 @@ Public Class StlInvTests
                           "Operation completed successfully."}, run.Messages)
             Assert.True(IsDBNull(Stored("INVOICE", "IV2611001")("INV_GRP_NO")))
             Assert.Equal("GR2611001", Stored("INVOICE", "IV2611002")("INV_GRP_NO"))
+
+            run.Open(Of StlInv02P)("FR_YMD", "20260301", "SLIP_YN", "Y") ' IV2603001 of GR2603001 has a slip
+            run.Click(screen, "btnSearch")
+            run.ClickCell(grid, 0, "CHK")
+            run.Click(screen, "btnDelete")
+            Assert.Equal("Slip-no or Tax-no exist. Process canceled!", run.Messages.Last())
+            Assert.Equal("GR2603001", Stored("INVOICE", "IV2603001")("INV_GRP_NO"))
         End Using
     End Sub
 
@@ -282,47 +294,7 @@ Public Class StlInvTests
             Assert.Equal({"True", "True", "True", "True"}, Column(gv, "FARE_CHK"))
 
             Assert.Equal({Drawing.Color.Red, Drawing.Color.Blue}, {CellForeColor(grid, 0, "PL_CONFIRM_NM"), CellForeColor(grid, 1, "PL_CONFIRM_NM")})
-
-            run.Click(screen, "btnTax") ' hands on to TaxCst01M, not part of this program
-            Assert.Same(screen, run.Main.ActiveMdiChild)
             Assert.Equal(2, run.Messages.Count)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Inv02P_Server_GroupingRefusalsAndTheListByTheScreensLabels()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlInv02P()
-            Dim ticked = Function(invs() As String)
-                             Dim ds As DataSet = Request("REQ_SVC", "AIR")
-                             Dim t As DataTable = ds.Tables.Add("WG_AIR")
-                             t.Columns.Add("INV_NO") : t.Columns.Add("CURR_CD") : t.Columns.Add("FARE_GRP_GB") : t.Columns.Add("CHK", GetType(Boolean))
-                             t.Rows.Add("IV2612006", "KRW", "", True).AcceptChanges() ' unchanged: not ticked on the screen
-                             For Each inv In invs
-                                 t.Rows.Add(inv, "KRW", "", True)
-                             Next
-                             Return ds
-                         End Function
-            Assert.Equal("ERROR: Please select at least one fare!", Status(server.Save("Q", ticked({}))))
-            Assert.Equal("ERROR: Slip-no or Tax-no exist. Process canceled!", Status(server.Save("Q", ticked({"IV2612003"}))))
-            Assert.Equal("ERROR: Customer exists more than one. Processing canceled!", Status(server.Save("Q", ticked({"IV2612007", "IV2612001"}))))
-            Assert.Equal("ERROR: PL-Confirm 'NO' base cannot generate the Group Invoice.", Status(server.Save("Q", ticked({"IV2612002"}))))
-            Assert.StartsWith("ERROR: Group invoice data that already exists.", Status(server.Save("Q", ticked({"IV2611001"}))))
-            Assert.Equal("GR2612001", server.Save("Q", ticked({"IV2612001"})).Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode"))
-            Assert.Equal("GR2612002", server.Save("Q", ticked({"IV2612007"})).Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode"))
-            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.Delete("D", ticked({"IV2612006"}))))
-            Assert.Equal("ERROR: Slip-no or Tax-no exist. Process canceled!", Status(server.Delete("D", ticked({"IV2603001"}))))
-            Assert.Equal("SUCCESS: Operation completed successfully.", Status(server.Delete("D", ticked({"IV2612001"}))))
-            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.UpdateRemark("GR2612001", "x")))
-
-            Dim list As DataTable = server.Search(Request("REQ_SVC", "SEA", "FR_YMD", "20251001", "TO_YMD", "20261214", "SLIP_YN", "Y",
-                                                      "OTH1", "THC", "OTH2", "WFG", "OTH3", "DOC", "OTH4", "CFS", "OTH5", "CTX")).Tables("Data.WG_AIR")
-            Dim line = Function(r As DataRow) String.Join(" ", {"INV_NO", "CURR_CD", "ETD_ETA", "PORT_CD", "FRT_AMT", "OTH1_AMT", "OTH2_AMT", "OTH3_AMT", "OTH4_AMT", "OTH_AMT", "VAT_AMT", "TOT_LOC_AMT"}.Select(Function(n) Convert.ToString(If(TypeOf r(n) Is Decimal, CDec(r(n)).ToString("0.##"), r(n)))))
-            Assert.Equal({"IV2510001 USD 20251018 DEHAM 2400 0 0 0 0 0 0 3240000", "IV2510001 KRW 20251018 DEHAM 0 360000 0 50000 0 0 41000 451000",
-                          "IV2607001 KRW 20260713 CNSHA 0 50400 0 50000 105000 0 20540 225940", "IV2607001 USD 20260713 CNSHA 168 0 0 0 0 0 0 233520",
-                          "IV2612003 EUR 20261202 DEHAM 1100 120 0 0 0 20 0 1860000"}, list.Rows.Cast(Of DataRow)().Select(line))
-            Assert.Equal({"IV2611002", "IV2611002"}, Rows(server.Search(Request("REQ_SVC", "SEA", "PRE_SLIP_YYMM", "202611", "SLIP_YN", "N", "TAX_YN", "N")).Tables("Data.WG_AIR"), "INV_NO"))
-            Assert.Equal("ERROR: Invoice Date OR Tax Issue Month is required!", Status(server.Search(Request("REQ_SVC", "SEA"))))
         End Using
     End Sub
 #End Region

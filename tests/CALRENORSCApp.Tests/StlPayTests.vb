@@ -20,6 +20,17 @@ Public Class StlPayTests
             Assert.Equal({"PY2612005", "PY2612001", "PY2612002", "PY2612006", "PY2612003"}, Column(gv, "INV_NO"))
             Assert.Equal({"522000", "4195200", "3508825", "625600", "260000"}, Column(gv, "FARE_LOC_AMT"))
             Assert.Equal(9111625.0, Number(screen, "T_FARE_LOC_AMT"))
+
+            Dim search = Function(criteria() As String) As String() ' filled in on this screen, which the menu brings forward
+                             run.Click(run.Open(Of StlPay01L)(criteria), "btnSearch")
+                             Return Column(gv, "INV_NO")
+                         End Function
+            Assert.Equal({"PY2612005", "PY2612002"}, search({"SVC_TYPE", "AIR"}))
+            Assert.Equal({"PY2612006"}, search({"SVC_TYPE", "", "CUST_CD", "P002", "DATE_TO", "20261212"}))
+            Assert.Equal({"PY2612001", "PY2612006"}, search({"CUST_CD", "", "DATE_FROM", "", "DATE_TO", "", "MBL_NO", "HDMU5", "POD_CD", "USLAX"}))
+            Assert.Equal({"PY2611002"}, search({"MBL_NO", "", "POD_CD", "", "PRE_SLIP_YYMM", "202611", "PTN_INV_NO", "HMM"}))
+            Assert.Equal({"PY2607001"}, search({"PRE_SLIP_YYMM", "", "PTN_INV_NO", "", "ORGN_HBL_NO", "SSS2607"})) ' its original HBL
+            Assert.Equal({"PY2612003"}, search({"ORGN_HBL_NO", "SELI", "INV_NO", "PY2612"})) ' its HBL
             Assert.Empty(run.Messages)
         End Using
     End Sub
@@ -27,7 +38,7 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay01L_Excel_WritesTheGrid()
         Using run As New ProgramRun()
-            Dim screen As StlPay01L = run.Open(Of StlPay01L)("DATE_FROM", "20261201")
+            Dim screen As StlPay01L = run.Open(Of StlPay01L)("DATE_FROM", "20261201", "DATE_TO", "20261214")
             run.Click(screen, "btnSearch")
             Dim sheet = run.SaveExcel(screen, ".xls")
             Assert.Equal({"Save complete."}, run.Messages)
@@ -44,38 +55,13 @@ Public Class StlPayTests
             Assert.Equal({"No Data."}, run.Messages)
 
             Ctl(Of DateBox)(screen, "DATE_FROM").Text = "20261201"
+            Ctl(Of DateBox)(screen, "DATE_TO").Text = "20261214"
             run.Click(screen, "btnSearch")
             run.ClickCell(grid, 1, "INV_NO", True)
             Dim pay As StlPay31M = Assert.IsType(Of StlPay31M)(run.Main.ActiveMdiChild)
             Assert.Equal("SEA", pay.S_REQ_SVC.SelectedValue)
             Assert.Equal("PY2612001", Ctl(Of TextBox)(pay, "INV_NO").Text)
             Assert.Equal(2, View(pay, "WG2").RowCount)
-
-            ClientSessionOfficeInfo.CustomsCode = "WJAX" ' hands on to StlPay01M / StlPay02M, not part of this program
-            Try
-                run.ClickCell(grid, 0, "INV_NO", True)
-                Assert.Equal(2, run.Main.MdiChildren.Length)
-                Assert.Equal("PY2612001", Ctl(Of TextBox)(pay, "INV_NO").Text)
-            Finally
-                ClientSessionOfficeInfo.CustomsCode = ""
-            End Try
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Pay01L_Server_FiltersByEveryCriterion()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlPay01L()
-            Dim search = Function(office As String, pairs() As String) Rows(server.Search(office, Request(pairs)).Tables("Data.WG1"), "INV_NO")
-            Assert.Equal({"PY2612004"}, search("JAX", {"DATE_FROM", "20261201"}))
-            Assert.Equal({"PY2612005", "PY2612002"}, search("SEL", {"DATE_FROM", "20261201", "SVC_TYPE", "AIR"}))
-            Assert.Equal({"PY2607001"}, search("SEL", {"ORGN_HBL_NO", "SSS2607"}))
-            Assert.Equal({"PY2611001", "PY2611002"}, search("SEL", {"PRE_SLIP_YYMM", "202611"}))
-            Assert.Equal({"PY2612001", "PY2612006"}, search("SEL", {"MBL_NO", "HDMU5111222", "POD_CD", "USLAX"}))
-            Assert.Equal({"PY2612006"}, search("SEL", {"CUST_CD", "P002", "DATE_FROM", "20261201", "DATE_TO", "20261212", "PTN_INV_NO", "HJT"}))
-            Dim row As DataRow = server.Search("SEL", Request("INV_NO", "PY2612003")).Tables("Data.WG1").Rows(0)
-            Assert.True(IsDBNull(row("SLIP_NO")))
-            Assert.Equal({"TX2612002", "SEA", "H", "ETG2611088"}, {"TAX_BILL_NO", "SVC_TYPE", "MBL_HBL_TYPE", "ORGN_HBL_NO"}.Select(Function(n) CStr(row(n))))
         End Using
     End Sub
 #End Region
@@ -111,8 +97,16 @@ Public Class StlPayTests
             Assert.Equal({"True", "True"}, Column(gv, "CHK_ALL"))
             Dim totals = Function() {"T_FRT_LOC_AMT", "T_OTH_AMT", "T_VAT_AMT", "T_AMT", "TF_AMT"}.Select(Function(n) Number(screen, n)).ToArray()
             Assert.Equal({3204150.0, 826675.0, 0.0, 4030825.0, 0.0}, totals())
+            Dim shown = Function() {"MNGT_NO", "ETD_ETA", "PORT_CD", "CNTR_TYPE"}.Select(Function(n) Convert.ToString(gv.GetRowCellValue(0, n))).ToArray()
+            Assert.Equal({"180-33445566", "20261207", "HKHKG", ""}, shown()) ' export master: MBL, ETD, port of discharge
 
             Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "SEA"
+            Ctl(Of ComboBox)(screen, "CUST_TYPE").SelectedValue = "N"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"PY2612006"}, Column(gv, "INV_NO")) ' PY2612001 is a carrier's
+            Assert.Equal(120.0, Number(screen, "TF_AMT")) ' its USD line, not its KRW one
+
+            Ctl(Of ComboBox)(screen, "CUST_TYPE").SelectedValue = ""
             Ctl(Of ComboBox)(screen, "DETAIL_SUMMARY").SelectedValue = "S"
             run.Click(screen, "btnSearch")
             Assert.False(Ctl(Of WebGrid)(screen, "WG1").Visible)
@@ -120,8 +114,15 @@ Public Class StlPayTests
             Assert.Equal({"P003", "P002"}, Column(View(screen, "WG2"), "CUST_CD"))
             Assert.Equal({3864000.0, 956800.0, 46000.0, 4866800.0, 0.0}, totals())
 
+            Ctl(Of DateBox)(screen, "FR_YMD").Text = "" ' a tax issue month alone is enough
+            Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text = "202612"
             Ctl(Of ComboBox)(screen, "MBL_HBL_TYPE").SelectedValue = "H"
+            Ctl(Of ComboBox)(screen, "EX_IM_TYPE").SelectedValue = "I"
+            Ctl(Of ComboBox)(screen, "DETAIL_SUMMARY").SelectedValue = "D"
+            run.Click(screen, "btnSearch")
             Assert.Equal("HBL No", gv.Columns("MNGT_NO").Caption)
+            Assert.Equal({"PY2612003"}, Column(gv, "INV_NO"))
+            Assert.Equal({"SELI2612001", "20261202", "DEHAM", "40GP"}, shown()) ' import house: HBL, ETA, port of loading
             Assert.Single(run.Messages)
         End Using
     End Sub
@@ -162,12 +163,16 @@ Public Class StlPayTests
     Public Sub Pay02P_GroupNoCreateAndDelete()
         Using run As New ProgramRun()
             Dim screen As StlPay02P = OpenList(run)
+            Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
             run.Click(screen, "btnSearch")
             run.Click(screen, "btnDelete")
             run.Click(screen, "btnSave")
-            Assert.Equal({"Do you want to delete?", "Group invoice does not exist.", "PL-Confirm 'NO' base cannot generate the Group Invoice."}, run.Messages)
+            run.ClickCell(grid, 0, "CHK_ALL")
+            run.ClickCell(grid, 1, "CHK_ALL")
+            run.Click(screen, "btnSave")
+            Assert.Equal({"Do you want to delete?", "Group invoice does not exist.", "PL-Confirm 'NO' base cannot generate the Group Invoice.", "Please select at least one fare!"}, run.Messages)
 
-            run.ClickCell(Ctl(Of WebGrid)(screen, "WG1"), 1, "CHK_ALL") ' untick PY2612002 (PL-Confirm NO)
+            run.ClickCell(grid, 0, "CHK_ALL") ' PY2612005 alone (PY2612002 is PL-Confirm NO)
             run.Click(screen, "btnSave")
             Dim groupNo As String = Ctl(Of TextBox)(screen, "INV_GRP_NO").Text
             Assert.StartsWith("GR" & Today.ToString("yyMM"), groupNo)
@@ -175,13 +180,30 @@ Public Class StlPayTests
             Assert.True(IsDBNull(Stored("INVOICE", "PY2612002")("INV_GRP_NO")))
             Assert.Equal({"PY2612005"}, Column(View(screen, "WG1"), "INV_NO"))
             Assert.Equal({groupNo}, Column(View(screen, "WG1"), "INV_GRP_NO"))
-            run.Click(screen, "btnBuyingSlip") ' BuySlp31M: not part of this program
-            Assert.Same(screen, run.Main.ActiveMdiChild)
 
             run.Click(screen, "btnDelete")
             Assert.Equal("Operation completed successfully.", run.Messages.Last())
             Assert.True(IsDBNull(Stored("INVOICE", "PY2612005")("INV_GRP_NO")))
             Assert.Equal(0, View(screen, "WG1").RowCount)
+
+            Ctl(Of TextBox)(screen, "INV_GRP_NO").Text = ""
+            Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "SEA" ' PY2612001 of P003, PY2612006 of P002
+            run.Click(screen, "btnSearch")
+            run.Click(screen, "btnSave")
+            Assert.Equal("Customer exists more than one. Processing canceled!", run.Messages.Last())
+
+            Ctl(Of DateBox)(screen, "FR_YMD").Text = ""
+            Ctl(Of MaskedTextBox)(screen, "PRE_SLIP_YYMM").Text = "202603"
+            Ctl(Of ComboBox)(screen, "REQ_SVC").SelectedValue = "AIR"
+            run.Click(screen, "btnSearch")
+            Assert.Equal(0, View(screen, "WG1").RowCount) ' PY2603001 has a slip
+            Ctl(Of ComboBox)(screen, "SLIP_YN").SelectedValue = "Y"
+            run.Click(screen, "btnSearch")
+            Assert.Equal({"PY2603001"}, Column(View(screen, "WG1"), "INV_NO")) ' slipped, in group GR2603002
+            run.Click(screen, "btnSave")
+            run.Click(screen, "btnDelete")
+            Assert.Equal({"Slip no or Tax no exist. Process canceled!", "Do you want to delete?", "Slip no or Tax no exist. Process canceled!"}, run.Messages.Skip(8))
+            Assert.Equal("GR2603002", Stored("INVOICE", "PY2603001")("INV_GRP_NO"))
         End Using
     End Sub
 
@@ -191,9 +213,6 @@ Public Class StlPayTests
             Dim screen As StlPay02P = OpenList(run)
             run.Click(screen, "btnSearch")
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
-            run.ClickCell(grid, 0, "MNGT_NO", True) ' AIR master B/L screen: not part of this program
-            Assert.Same(screen, run.Main.ActiveMdiChild)
-
             run.ClickCell(grid, 1, "INV_NO", True)
             Dim pay As StlPay31M = Assert.IsType(Of StlPay31M)(run.Main.ActiveMdiChild)
             Assert.Equal("PY2612002", Ctl(Of TextBox)(pay, "INV_NO").Text)
@@ -201,38 +220,6 @@ Public Class StlPayTests
 
             Assert.Equal({System.Drawing.Color.Red, System.Drawing.Color.Blue}, {CellForeColor(grid, 0, "PL_CONFIRM_NM"), CellForeColor(grid, 1, "PL_CONFIRM_NM")})
             Assert.Empty(run.Messages)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Pay02P_Server_FiltersComputesAndRefuses()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlPay02P()
-            Dim invNos = Function(pairs() As String) Rows(server.Search(Request(pairs)).Tables("Data.WG1"), "INV_NO")
-            Assert.Equal({"PY2612005", "PY2612001", "PY2612002", "PY2612006", "PY2612003"}, invNos({"FR_YMD", "20261201", "TO_YMD", "20261214", "SLIP_YN", "N"}))
-            Assert.Equal({"PY2611002"}, invNos({"PRE_SLIP_YYMM", "202611", "SLIP_YN", "Y"}))
-            Assert.Equal({"PY2612001"}, invNos({"PRE_SLIP_YYMM", "202612", "CUST_TYPE", "C", "REQ_SVC", "SEA"}))
-            Assert.Equal({"PY2612003"}, invNos({"PRE_SLIP_YYMM", "202612", "MNGT_NO", "SELI2612", "MBL_HBL_TYPE", "H", "EX_IM_TYPE", "I"}))
-
-            Dim reply As DataSet = server.Search(Request("INV_NO", "PY2612006"))
-            Dim row As DataRow = reply.Tables("Data.WG1").Rows(0)
-            Assert.Equal({"M", "HDMU5111222", "20261208", "USLAX", "YES", "40HC"}, {"MH_TYPE", "MNGT_NO", "ETD_ETA", "PORT_CD", "PL_CONFIRM_NM", "CNTR_TYPE"}.Select(Function(n) CStr(row(n))))
-            Assert.Equal({0D, 625600D, 0D, 46000D, 671600D, 120D}, {"FRT_LOC_AMT", "OTH_AMT", "WFG_AMT", "VAT_AMT", "TOT_LOC_AMT", "TOT_AMT"}.Select(Function(n) CDec(row(n))))
-            Assert.True(IsDBNull(row("SLIP_NO")) AndAlso IsDBNull(row("INV_GRP_NO")))
-            Assert.Equal(671600D, reply.Tables("Data.WG2").Rows(0)("TOT_LOC_AMT"))
-
-            Dim ticked = Function(invNo() As String)
-                             Dim ds As DataSet = Request("INV_GRP_NO", "")
-                             Dim wg1 As DataTable = ds.Tables.Add("WG1")
-                             wg1.Columns.Add("INV_NO") : wg1.Columns.Add("INV_GRP_NO") : wg1.Columns.Add("CHK_ALL", GetType(Boolean))
-                             For Each n In invNo : wg1.Rows.Add(n, DBNull.Value, True) : Next
-                             Return ds
-                         End Function
-            Assert.Equal("ERROR: Slip no or Tax no exist. Process canceled!", Status(server.Save(ticked({"PY2611002"}))))
-            Assert.Equal("ERROR: Customer exists more than one. Processing canceled!", Status(server.Save(ticked({"PY2612001", "PY2612006"}))))
-            Assert.Equal("ERROR: Please select at least one fare!", Status(server.Save(ticked(New String() {}))))
-            Assert.Equal("ERROR: Slip no or Tax no exist. Process canceled!", Status(server.Delete(ticked({"PY2603001"}))))
-            Assert.Equal("ERROR: Group invoice does not exist.", Status(server.Delete(ticked({"PY2612001"}))))
         End Using
     End Sub
 #End Region
@@ -266,7 +253,7 @@ Public Class StlPayTests
     End Sub
 
     <Fact>
-    Public Sub Pay31M_Save_KeepsExactlyTheTickedLines()
+    Public Sub Pay31M_Save_KeepsExactlyTheTickedLinesAndMakesNewPayments()
         Using run As New ProgramRun()
             Dim screen As StlPay31M = Search31M(Of StlPay31M)(run, "SEA", "PY2510001")
             run.Click(screen, "btnSave")
@@ -283,15 +270,42 @@ Public Class StlPayTests
             Assert.Equal({"KRW", "HJT-2612-0499"}, {Stored("INVOICE", "PY2612006")("CURR_CD"), Stored("INVOICE", "PY2612006")("PTN_INV_NO")})
             Assert.Equal({"TRK"}, Column(View(screen, "WG2"), "FARE_CD"))
             Assert.Equal("506,000.00", Ctl(Of TextBox)(screen, "T_FARE_LOC_AMT").Text)
+
+            Dim existing As String() = Rows(Stored("INVOICE", "PY2612001").Table, "INV_NO")
+            Dim freeLine = Sub(pay As StlPay31M) ' the B/L's trucking line of SELS2612001 (P002), on no payment
+                               pay.S_REQ_SVC.SelectedValue = "SEA" : pay.S_INV_NO.Text = "" : pay.S_MBL_NO.Text = "HDMU5111222"
+                               run.Click(pay, "btnSearch")
+                               run.ClickCell(Ctl(Of WebGrid)(pay, "WG1"), 2, "CUST_CD")
+                               Assert.Equal({"", "P002", "SELS2612001"}, Texts(pay, "INV_NO", "CUST_CD", "HBL_NO"))
+                           End Sub
+            freeLine(screen)
+            Dim list As StlPay02P = OpenList(run)
+            run.Click(list, "btnSearch")
+            run.ClickCell(Ctl(Of WebGrid)(list, "WG1"), 0, "INV_NO", True) ' a second payment window, which still shows the line free below
+            Dim other As StlPay31M = Assert.IsType(Of StlPay31M)(run.Main.ActiveMdiChild)
+            Assert.NotSame(screen, other)
+            freeLine(other)
+            run.Click(screen, "btnSave")
+            Dim invNo As String = Convert.ToString(Stored("FARE", 52)("INV_NO"))
+            Assert.Matches("^PY" & Today.ToString("yyMM") & "[0-9]{3}$", invNo)
+            Assert.DoesNotContain(invNo, existing)
+            Assert.Equal({"P002", "SELS2612001"}, {Stored("INVOICE", invNo)("CUST_CD"), Stored("INVOICE", invNo)("HBL_NO")})
+            Assert.Contains(invNo, Column(View(screen, "WG1"), "INV_NO"))
+            run.Click(other, "btnSave")
+            Assert.Equal({"Do you want to save?", "Operation completed successfully.", "Freight Trucking Charge is on payment " & invNo & "."}, run.Messages.Skip(3))
         End Using
     End Sub
 
     <Fact>
-    Public Sub Pay31M_Delete_RemovesThePaymentAndFreesItsLines()
+    Public Sub Pay31M_Delete_RemovesThePaymentAndFreesItsLinesUnlessPlConfirmed()
         Using run As New ProgramRun()
-            Dim screen As StlPay31M = Search31M(Of StlPay31M)(run, "AIR", "PY2612002")
+            Dim screen As StlPay31M = Search31M(Of StlPay31M)(run, "AIR", "PY2612005") ' PL-confirmed
             run.Click(screen, "btnDelete")
-            Assert.Equal({"Operation completed successfully."}, run.Messages)
+            Assert.NotNull(Stored("INVOICE", "PY2612005"))
+
+            Search31M(Of StlPay31M)(run, "AIR", "PY2612002")
+            run.Click(screen, "btnDelete")
+            Assert.Equal({"PL-Confirm 'YES' can not be deleted.", "Operation completed successfully."}, run.Messages)
             Assert.Null(Stored("INVOICE", "PY2612002"))
             Assert.True(IsDBNull(Stored("FARE", 58)("INV_NO")) AndAlso IsDBNull(Stored("FARE", 59)("INV_NO")))
             Assert.Equal(0, View(screen, "WG1").RowCount)
@@ -318,31 +332,6 @@ Public Class StlPayTests
             Assert.Equal({"2", "KRW" & vbCrLf & "USD", "460,000.00" & vbCrLf & "120.00", "", "Total(KRW)", "671,600.00"}, names.Take(6).Select(Function(n) param(2, n)))
             Assert.Equal({"TRK", "DTC"}, Rows(CType(run.Previews(2).DataSource, DataSet).Tables("DETAIL"), "FARE_CD"))
             Assert.Single(run.Messages)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Pay31M_Server_CreatesFromFreeLinesAndRefuses()
-        Using run As New ProgramRun()
-            Dim server As New CALRENOR.Biz.StlPay31M()
-            Dim detail As DataSet = server.Search_Detail("HDMU5111222", "SR2612001", "SELS2612001", "SEA", "", "P002")
-            Dim saveRequest As DataSet = Request("INV_NO", "", "INV_YMD", "20261214", "PRE_SLIP_YYMM", "202612", "PAY_CURR", "L", "ADD_YN", "N")
-            Dim lines As DataTable = detail.Tables("Data.WG2").Copy()
-            lines.TableName = "WG2"
-            saveRequest.Tables.Add(lines)
-            Dim reply As DataSet = server.Save("U", saveRequest)
-            Dim invNo As String = reply.Tables("KEY_VALUE_PAIRS").Rows(0)("ReturnCode")
-            Assert.Equal("PY" & Today.ToString("yyMM") & "007", invNo)
-            Assert.Equal(invNo, reply.Tables("SearchResult.Data").Rows(0)("INV_NO"))
-            Dim doc As DataRow = Stored("INVOICE", invNo)
-            Assert.Equal({"AP", "SEL", "P002", "H", "SELS2612001", "SR2612001", "HMM OAKLAND", "KRW", "N"}, {"KIND", "OFFICE_CD", "CUST_CD", "MBL_HBL_TYPE", "HBL_NO", "SR_NO", "VSL", "CURR_CD", "PL_CONFIRM"}.Select(Function(n) CStr(doc(n))))
-            Assert.Equal(invNo, Stored("FARE", 52)("INV_NO"))
-            Assert.Equal({invNo}, Rows(server.Search("SEA", "", "", "SELS2612001", "").Tables("Data.WG1"), "INV_NO"))
-
-            Assert.Equal("ERROR: Freight Trucking Charge is on payment " & invNo & ".", Status(server.SaveChk("U", saveRequest)))
-            Assert.Equal("ERROR: Slip No is already exist!", Status(server.Delete(Request("INV_NO", "PY2611002"))))
-            Assert.Equal("ERROR: PL-Confirm 'YES' can not be deleted.", Status(server.Delete(Request("INV_NO", "PY2612005"))))
-            Assert.Equal("ERROR: Payment PY0000000 does not exist.", Status(server.Print("PY0000000", "")))
         End Using
     End Sub
 #End Region

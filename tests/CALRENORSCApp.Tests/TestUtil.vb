@@ -125,7 +125,7 @@ Public Class ProgramRun
 
 End Class
 
-''' <summary>What the tests read from the screens and the server's data, and the requests they send to the server.</summary>
+''' <summary>What the tests read from the screens and the server's data.</summary>
 Public Module ScreenHelpers
 
     ''' <summary>The control of the screen with that name.</summary>
@@ -175,32 +175,6 @@ Public Module ScreenHelpers
     Public Function Stored(ByVal table As String, ByVal key As Object) As DataRow
         CALRENOR.Biz.DataStore.Reload()
         Return CALRENOR.Biz.DataStore.Data.Tables(table).Rows.Find(key)
-    End Function
-
-    ''' <summary>A request as ConvertToDataset makes it: table "Data", one row of control values (name, value, name, value ...);
-    ''' a later value of a name replaces an earlier one.</summary>
-    Public Function Request(ByVal ParamArray pairs() As String) As DataSet
-        Dim ds As New DataSet()
-        Dim data As DataTable = ds.Tables.Add("Data")
-        For i As Integer = 0 To pairs.Length - 1 Step 2
-            If Not data.Columns.Contains(pairs(i)) Then data.Columns.Add(pairs(i))
-        Next
-        Dim row As DataRow = data.Rows.Add()
-        For i As Integer = 0 To pairs.Length - 1 Step 2
-            row(pairs(i)) = pairs(i + 1)
-        Next
-        Return ds
-    End Function
-
-    ''' <summary>A request of the defaults (name, value ...) and then the values given, which replace defaults of the same name.</summary>
-    Public Function Request(ByVal defaults() As String, ByVal ParamArray values() As String) As DataSet
-        Return Request(defaults.Concat(values).ToArray())
-    End Function
-
-    ''' <summary>The reply's status and message, as "Status: StatusMessage".</summary>
-    Public Function Status(ByVal reply As DataSet) As String
-        Dim row As DataRow = reply.Tables("KEY_VALUE_PAIRS").Rows(0)
-        Return row("Status") & ": " & row("StatusMessage")
     End Function
 
     ''' <summary>A document screen (StlDcn31M, StlInv31M, StlPay31M) searched on service and document number, as the list screens hand it on.</summary>
