@@ -378,7 +378,7 @@ Namespace CALRENOR.Biz
             Return Txt(reply.Tables("KEY_VALUE_PAIRS").Rows(0)("Status")) = "SUCCESS"
         End Function
 
-        ''' <summary>The end of a management Save (StlDcn31M, StlPay31M): the ticked lines become exactly the document's lines; saves;
+        ''' <summary>The end of a management Save (StlDcn31M, StlInv31M, StlPay31M): the ticked lines become exactly the document's lines; saves;
         ''' the reply carries the number as ReturnCode and in table SearchResult.Data.</summary>
         Public Function SaveLines(ByVal doc As DataRow, ByVal ticked As List(Of DataRow)) As DataSet
             For Each line As DataRow In Lines(doc("INV_NO")).Except(ticked)

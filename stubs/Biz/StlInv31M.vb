@@ -70,18 +70,13 @@ Namespace CALRENOR.Biz
                 picked(f) = Txt(r("FARE_GRP_GB"))
             Next
             If picked.Count = 0 Then Return Fail("Check the Freight!")
-            For Each f As DataRow In Lines(inv("INV_NO")).Except(picked.Keys)
-                f("INV_NO") = DBNull.Value
-            Next
             For Each p In picked
-                p.Key("INV_NO") = inv("INV_NO")
                 p.Key("FARE_GRP_GB") = NullIfEmpty(p.Value)
             Next
             For Each name As String In "CUST_PIC_CD,INV_YMD,PRE_SLIP_YYMM,ADD_YN,DEPT_CD,BANK_INFO,TAX_RMK,RMK,BILG_TYPE,BILG_RSN_CD,OPT_ITEM3,OPT_ITEM4,CI_NO".Split(","c)
                 inv(name) = NullIfEmpty(Arg(request, name).Replace(vbCrLf, vbLf))
             Next
-            DataStore.Save()
-            Return Reply("SUCCESS", "", Txt(inv("INV_NO")))
+            Return SaveLines(inv, picked.Keys.ToList())
         End Function
 
         ''' <summary>Deletes the invoice (request "Data" INV_NO); its lines go back to no document.</summary>
