@@ -122,9 +122,8 @@ Partial Public Class StlPay02P
             For i As Integer = 0 To GV1.RowCount - 1
                 FRT_LOC_AMT += GV1.GetRowCellValue(i, "FRT_LOC_AMT")
                 OTH_AMT += GV1.GetRowCellValue(i, "OTH_AMT")
-                ' Prefixing "0" makes a blank VAT count as zero; for example "12.5" becomes
-                ' "012.5", which adds 12.5.
-                VAT_AMT += "0" & GV1.GetRowCellValue(i, "VAT_AMT")
+                ' A blank VAT counts as zero; any other value, negative ones included, is added as is.
+                VAT_AMT += If(Convert.ToString(GV1.GetRowCellValue(i, "VAT_AMT")) = "", 0, GV1.GetRowCellValue(i, "VAT_AMT"))
                 TOT_LOC_AMT += GV1.GetRowCellValue(i, "TOT_LOC_AMT")
                 TOT_AMT += GV1.GetRowCellValue(i, "TOT_AMT")
             Next
