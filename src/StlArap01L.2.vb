@@ -59,8 +59,10 @@ Partial Public Class StlArap01L
             report.DataSource = Common.AdaptDataSourceForReport(ds)
 
             If Not report Is Nothing Then
-                Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-                printTool.ShowPreviewDialog()
+                Using printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+                    printTool.ShowPreviewDialog()
+                End Using
+                report.Dispose()
             End If
         End If
     End Sub

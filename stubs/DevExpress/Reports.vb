@@ -52,6 +52,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class ReportPrintTool
+        Implements IDisposable
         Private ReadOnly _report As XtraReport
         Public Property AutoShowParametersPanel As Boolean = True
         Public Sub New(report As XtraReport)
@@ -68,6 +69,10 @@ Namespace DevExpress.XtraReports.UI
                 f.Controls.Add(rows) : f.Controls.Add(params)
                 f.ShowDialog()
             End Using
+        End Sub
+
+        ' The preview window is disposed when it closes, so there is nothing left to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 End Namespace
