@@ -126,7 +126,7 @@ Partial Public Class StlArap01L
             tInvFcurAmt += CDbl(GV1.GetRowCellValue(i, "INV_FCUR_AMT"))
             ' Only INV_LOC_AMT treats DBNull as 0. The other columns go straight through CDbl and
             ' must hold a number.
-            tInvLocAmt += IIf(IsDBNull(GV1.GetRowCellValue(i, "INV_LOC_AMT")), 0, CDbl(GV1.GetRowCellValue(i, "INV_LOC_AMT")))
+            tInvLocAmt += If(IsDBNull(GV1.GetRowCellValue(i, "INV_LOC_AMT")), 0, CDbl(GV1.GetRowCellValue(i, "INV_LOC_AMT")))
             tRnpayFcurAmt += CDbl(GV1.GetRowCellValue(i, "RNPAY_FCUR_AMT"))
             tRnpayLocAmt += CDbl(GV1.GetRowCellValue(i, "RNPAY_LOC_AMT"))
             tPendFcurAmt += CDbl(GV1.GetRowCellValue(i, "PEND_FCUR_AMT"))
@@ -159,7 +159,7 @@ Partial Public Class StlArap01L
         For i As Integer = 0 To GV2.RowCount - 1
             tTotFcurAmt += CDbl(GV2.GetRowCellValue(i, "TOT_FCUR_AMT"))
             ' As above, only TOT_LOC_AMT treats DBNull as 0.
-            tTotLocAmt += IIf(IsDBNull(GV2.GetRowCellValue(i, "TOT_LOC_AMT")), 0, CDbl(GV2.GetRowCellValue(i, "TOT_LOC_AMT")))
+            tTotLocAmt += If(IsDBNull(GV2.GetRowCellValue(i, "TOT_LOC_AMT")), 0, CDbl(GV2.GetRowCellValue(i, "TOT_LOC_AMT")))
             tMon1FcurAmt += CDbl(GV2.GetRowCellValue(i, "MON1_FCUR_AMT"))
             tMon1LocAmt += CDbl(GV2.GetRowCellValue(i, "MON1_LOC_AMT"))
             tMon3FcurAmt += CDbl(GV2.GetRowCellValue(i, "MON3_FCUR_AMT"))
@@ -255,7 +255,7 @@ Partial Public Class StlArap01L
 
     ''' <summary>
     ''' Builds the Print request from the form parameters plus the date result. When the status is
-    ''' not SUCCESS, nothing is printed and no message is shown.
+    ''' not SUCCESS, nothing is printed and the status message is shown.
     ''' </summary>
     Private Sub print_Summary(ByVal sender As Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
 
@@ -276,6 +276,8 @@ Partial Public Class StlArap01L
                 MsgBox(ex.Message)
                 Return
             End Try
+        Else
+            MsgBox(row("StatusMessage"))
         End If
 
     End Sub
