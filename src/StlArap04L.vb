@@ -72,6 +72,10 @@ Partial Public Class StlArap04L
 
     Private Sub searchData_OnCompleted(ByVal sender As Object, _
                                        ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim dsResult As DataSet = e.Result
         Dim dtResult As DataTable
         ' WG1 is emptied before the status is checked, so a failed search leaves it blank rather

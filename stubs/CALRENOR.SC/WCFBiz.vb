@@ -52,9 +52,11 @@ End Namespace
 
 Namespace CALRENOR.SC.WCF.SRBiz
     Public Class MethodCallCompletedEventArgs
-        Inherits EventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
         Public ReadOnly Property Result As DataSet
+        ' The in-process call has no transport, so Error is always Nothing.
         Public Sub New(result As DataSet)
+            MyBase.New(Nothing, False, Nothing)
             Me.Result = result
         End Sub
     End Class
