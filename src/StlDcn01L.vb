@@ -72,11 +72,15 @@ Public Class StlDcn01L
     End Sub
 
     Private Sub searchData_OnCompleted(ByVal sender As Object, ByVal e As SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result : Dim dr As DataRow
 
-        ' The grid and local total are cleared before the status is checked, so a failed search
+        ' The grid and totals are cleared before the status is checked, so a failed search
         ' leaves an empty grid. WG1.DataSource must already be a DataTable.
-        T_FARE_LOC_AMT.Text = "" : CType(WG1.DataSource, DataTable).Rows.Clear()
+        T_FARE_AMT.Text = "" : T_FARE_LOC_AMT.Text = "" : CType(WG1.DataSource, DataTable).Rows.Clear()
         ' The result must hold a KEY_VALUE_PAIRS table with at least one row carrying Status and
         ' StatusMessage.
         dr = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
