@@ -78,7 +78,7 @@ Partial Public Class StlDcn02P
                     End If
                     ' A row that already has a group number must be ungrouped before it can be
                     ' grouped again.
-                    If (Not IsDBNull(GV1.GetRowCellValue(i, "INV_GRP_NO"))) Or GV1.GetRowCellValue(i, "INV_GRP_NO").ToString <> "" Then
+                    If (Not IsDBNull(GV1.GetRowCellValue(i, "INV_GRP_NO"))) AndAlso GV1.GetRowCellValue(i, "INV_GRP_NO").ToString <> "" Then
                         tot_grpno = tot_grpno + 1
                         Exit For
                     End If
