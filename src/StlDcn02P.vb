@@ -47,6 +47,10 @@ Partial Public Class StlDcn02P
     Private Sub print_OnCompleted(sender As Object, e As MethodCallCompletedEventArgs)
         Dim ds As DataSet = e.Result
         Dim dr As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
+        If dr("Status") <> "SUCCESS" Then
+            MsgBox(dr("StatusMessage"))
+            Exit Sub
+        End If
         Dim report As New DevExpress.XtraReports.UI.XtraReport
         ' Only "D" selects the detail layout. Every other report type value loads the summary
         ' layout.
