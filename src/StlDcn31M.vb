@@ -17,6 +17,10 @@ Partial Public Class StlDcn31M
         End Try
     End Sub
     Private Sub printData_OnCompleted(ByVal sender As Object, ByVal e As SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim resultSet As DataSet = e.Result
         Dim kvpTable As DataTable = resultSet.Tables("KEY_VALUE_PAIRS")
         Dim kvp As DataRow = kvpTable.Rows(0)
@@ -33,6 +37,8 @@ Partial Public Class StlDcn31M
                 If S_REQ_SVC.SelectedValue = "SEA" Then
                     report.LoadLayout(Common.ReportPath + "STL\StlDcn31M_S.repx")
                 Else
+                    MsgBox("Service is required!")
+                    Return
                 End If
             End If
 
@@ -66,6 +72,10 @@ Partial Public Class StlDcn31M
     ''' Status and StatusMessage are read.
     ''' </summary>
     Private Sub searchData_OnCompleted(ByVal sender As Object, ByVal e As SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim resultSet As DataSet = e.Result
         Dim kvpTable As DataTable = resultSet.Tables("KEY_VALUE_PAIRS")
         Dim kvp As DataRow = kvpTable.Rows(0)
@@ -257,7 +267,6 @@ Partial Public Class StlDcn31M
             Return
         End If
 
-        Me.DataState = UI.DataStates.Browse
     End Sub
     Private Sub Save_Data()
 
@@ -347,6 +356,7 @@ Partial Public Class StlDcn31M
         ' After a successful save the returned data is bound and the list is searched again to
         ' refresh it.
         Me.BindToDataset(resultToDataSet, "SearchResult.Data")
+        Me.DataState = UI.DataStates.Browse
         MsgBox("Operation completed successfully.")
         SearchData()
     End Sub
