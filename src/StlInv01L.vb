@@ -64,6 +64,7 @@ Public Class StlInv01L
     End Sub
 
     Private Sub searchOnCompleted(ByVal sender As Object, ByVal e As WCF.SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message) : DataState = DataStates.Browsing : Exit Sub
         Dim rtnSet As DataSet = e.Result                        '서버 사이드에서 전송된 DataSet 수신
         ' The grid and total are cleared before the status check, so a failed search still leaves
         ' the screen empty rather than showing the previous results.
