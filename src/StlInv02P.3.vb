@@ -159,8 +159,8 @@ Partial Public Class StlInv02P
     Private Sub setDefaultValues()
         'Print Type
         If ClientSessionOfficeInfo.CustomsCode = "SMCI" Then
-            ' Only this customs code gets the Vendor and LGD print layouts. PRINT_TYPE's default
-            ' "V" appears only in this list.
+            ' Only this customs code gets the Vendor and LGD print layouts. PRINT_TYPE defaults to
+            ' the first value of its list.
             PRINT_TYPE.ItemTextList = "Vendor,LGD,Summary"
             PRINT_TYPE.ItemValueList = "V,L,S"
         Else
@@ -194,7 +194,7 @@ Partial Public Class StlInv02P
         OTH2.DefVal = "FSC"
 
         'Print Type
-        PRINT_TYPE.DefVal = "V"
+        PRINT_TYPE.DefVal = PRINT_TYPE.ItemValueList.Split(","c)(0)
 
         'Insert User
         INS_USR.DataParams = String.Format("Office:'{0}'", ClientSessionInfo.OfficeCode)
@@ -441,10 +441,10 @@ Partial Public Class StlInv02P
         End If
 
         ' This runs on any click in the grid, so the remark box always follows the focused row.
-        TAX_RMK.Text = bgv_AIR.GetRowCellValue(bgv_AIR.FocusedRowHandle, "TAX_RMK").ToString
+        TAX_RMK.Text = Convert.ToString(bgv_AIR.GetRowCellValue(bgv_AIR.FocusedRowHandle, "TAX_RMK"))
         ' A multiline text box shows a line break only for CRLF, so bare LF breaks in the stored
         ' remark are widened. UpdateRemark sends back the text in this CRLF form.
-        TAX_RMK.Text = TAX_RMK.Text.Replace(vbLf, vbNewLine)
+        TAX_RMK.Text = TAX_RMK.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbNewLine)
     End Sub
 
     Private Sub CHK_ALL_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_ALL.CheckedChanged
