@@ -115,10 +115,13 @@ Partial Public Class StlInv31M
             Dim formName As String = ""
             Dim rptStl As New DevExpress.XtraReports.UI.XtraReport
 
-            If S_REQ_SVC.SelectedValue = "AIR" Then
+            If REQ_SVC.Text = "AIR" Then
                 rptStl.LoadLayout(Common.ReportPath + "STL\StlInv31M_A.repx")
-            ElseIf S_REQ_SVC.SelectedValue = "SEA" Then
+            ElseIf REQ_SVC.Text = "SEA" Then
                 rptStl.LoadLayout(Common.ReportPath + "STL\StlInv31M_S.repx")
+            Else
+                MsgBox("No print layout for service " & REQ_SVC.Text)
+                Exit Sub
             End If
 
 
@@ -284,7 +287,7 @@ Partial Public Class StlInv31M
         T_FARE_AMT.Text = sumFare
         T_FARE_LOC_AMT.Text = sumFareL
 
-        ' T_VAT_AMT receives the sum of FARE_LOC_AMT, not FARE_VAT_AMT.
+        ' T_VAT_AMT, labelled "Except VAT", receives the local amount without VAT: the sum of FARE_LOC_AMT.
         T_VAT_AMT.Text = sumVat
         ' Example: a KRW row with local amount 50,000 and VAT 5,000, plus a USD row with local
         ' amount 130,000, gives a local total of 185,000. The foreign-row local amount is 130,000,
