@@ -52,6 +52,12 @@ Partial Public Class StlPay01L
 
     Private Sub searchData_OnCompleted(ByVal sender As Object, ByVal e As WCF.SRBiz.MethodCallCompletedEventArgs)
 
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Me.DataState = DataStates.Browsing
+            Exit Sub
+        End If
+
         Dim ds As DataSet = e.Result
         Dim sib As DataRow
         Me.T_FARE_LOC_AMT.Text = ""
