@@ -264,7 +264,7 @@ Partial Public Class StlPay02P
         ' Only AIR and SEA rows route to bill or invoice screens. Rows with any other service only
         ' reach the slip check below.
         Dim ReqSvc As Object = GV1.GetRowCellValue(GV1.FocusedRowHandle, "REQ_SVC")
-        If ReqSvc = "AIR" Then
+        If GV1.FocusedColumn IsNot GV1.Columns("SLIP_NO") AndAlso ReqSvc = "AIR" Then
             ' A double-click on the MNGT_NO column opens the bill screen chosen by MH_TYPE. Any
             ' other column opens the invoice when INV_NO is set, and otherwise opens a different
             ' bill screen.
@@ -285,12 +285,12 @@ Partial Public Class StlPay02P
                     End If
                 End If
             End If
-        ElseIf ReqSvc = "SEA" Then
+        ElseIf GV1.FocusedColumn IsNot GV1.Columns("SLIP_NO") AndAlso ReqSvc = "SEA" Then
             If GV1.FocusedColumn Is GV1.Columns("MNGT_NO") Then
                 If GV1.GetRowCellValue(GV1.FocusedRowHandle, "MH_TYPE") = "M" Then
                     Me.targetM_onLoad("SeaMbl31M", GV1.GetRowCellValue(GV1.FocusedRowHandle, "MNGT_NO"))
                 ElseIf GV1.GetRowCellValue(GV1.FocusedRowHandle, "MH_TYPE") = "H" Then
-                    Me.targetM_onLoad("SeaHbl31M", GV1.GetRowCellValue(GV1.FocusedRowHandle, "MNGT_NO"))
+                    Me.targetH_onLoad("SeaHbl31M", GV1.GetRowCellValue(GV1.FocusedRowHandle, "MNGT_NO"))
                 End If
             Else
                 If (GV1.GetRowCellValue(GV1.FocusedRowHandle, "INV_NO") <> "") Then
@@ -304,8 +304,8 @@ Partial Public Class StlPay02P
                 End If
             End If
         End If
-        ' This check runs whatever the service is. For AIR or SEA rows the slip column is not
-        ' MNGT_NO, so the branch above has already opened an invoice or bill screen as well.
+        ' This check runs whatever the service is. The branches above skip the slip column, so
+        ' only the slip screen opens for it.
         If GV1.FocusedColumn Is GV1.Columns("SLIP_NO") Then
             Me.targetSP_onLoad("SlpMgt01M", GV1.GetRowCellValue(GV1.FocusedRowHandle, "SLIP_NO"))
         End If
