@@ -41,7 +41,7 @@ Partial Public Class StlPay31M
             Dim ArrayCurr() As String
             Dim ArrayUnique() As String
             Dim rowCount As Integer = 0
-            Dim RcountC As Integer = 0
+            Dim RcountC As Integer = -1
             For i = 0 To bgv2.RowCount - 1
                 ' The duplicate check is a substring test against the accumulated "CODE/" string,
                 ' not an exact match per code.
@@ -77,7 +77,7 @@ Partial Public Class StlPay31M
                         Exit For
                     End If
                 Next
-                Dim k As Integer = 1
+                Dim k As Integer = If(RcountC < 0, 0, 1)
                 For i = 0 To ArrayCurr.Length - 2
                     If i <> RcountC Then
                         If i = ArrayCurr.Length - 2 Then
@@ -350,10 +350,6 @@ Partial Public Class StlPay31M
             MsgBox(previewDr("StatusMessage"))
             Exit Sub
         End If
-
-        ' This runs whenever SaveChk succeeds, even if save_Data returned early on a "No" answer
-        ' or a failed check.
-        DataState = DataStates.Normal
 
     End Sub
     Private Sub save_Data()
