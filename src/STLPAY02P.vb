@@ -40,6 +40,10 @@ Partial Public Class StlPay02P
     ''' says SUCCESS.
     ''' </summary>
     Private Sub print_Oncompleted(ByVal sender As System.Object, ByVal e As MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         Dim kvp As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
         If kvp("Status") <> "SUCCESS" Then

@@ -13,6 +13,10 @@ Partial Public Class StlArap01L
     Inherits CALRENOR.SC.UI.SCView
 
     Sub print_OnCompleted(ByVal sender As Object, ByVal e As SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         Dim drKeys As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
 

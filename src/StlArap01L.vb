@@ -88,6 +88,10 @@ Partial Public Class StlArap01L
 
     Private Sub searchData_OnCompleted(ByVal sender As Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
 
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim result As DataSet = e.Result
         ' Rows are cleared before the status is checked, so a failed search leaves the detail grid
         ' empty.
@@ -259,6 +263,10 @@ Partial Public Class StlArap01L
     ''' </summary>
     Private Sub print_Summary(ByVal sender As Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
 
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim result As DataSet = e.Result
         Dim TmpResult As DataSet = ConvertToDataset()
 

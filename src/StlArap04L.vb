@@ -154,6 +154,10 @@ Partial Public Class StlArap04L
     ''' (D, B) or summary (S) layout. A refused print shows the server's message.
     ''' </summary>
     Sub print_OnCompleted(ByVal sender As Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         Dim drKeys As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
 

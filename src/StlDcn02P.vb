@@ -45,6 +45,10 @@ Partial Public Class StlDcn02P
     ''' throws.
     ''' </summary>
     Private Sub print_OnCompleted(sender As Object, e As MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         Dim dr As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
         If dr("Status") <> "SUCCESS" Then
@@ -106,6 +110,10 @@ Partial Public Class StlDcn02P
     End Sub
 
     Private Sub search_OnCompleted(sender As Object, e As MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         Dim dr As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
         ' Only a "SUCCESS" status binds the result. Any other status leaves the grids empty and

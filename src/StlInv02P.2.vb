@@ -40,6 +40,10 @@ Partial Public Class StlInv02P
     End Sub
 
     Private Sub print_OnCompled(ByVal sender As Object, ByVal e As MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         ' The first KEY_VALUE_PAIRS row carries Status and StatusMessage for the whole call.
         Dim kvp As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)

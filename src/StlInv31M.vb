@@ -21,6 +21,10 @@ Partial Public Class StlInv31M
         End Try
     End Sub
     Private Sub PrintOnCompleted(ByVal sender As Object, ByVal e As SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim result As DataSet = e.Result
 
         Dim statusRow As DataRow = result.Tables("KEY_VALUE_PAIRS").Rows(0)
@@ -199,6 +203,10 @@ Partial Public Class StlInv31M
     End Sub
     Private Sub searchOnCompleted(ByVal sender As Object, ByVal e As SRBiz.MethodCallCompletedEventArgs)
 
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim result As DataSet = e.Result
 
         Me.ClearView(AppliedRangeTypes.Range1, S_HBL_NO, S_INV_NO, S_MBL_NO, S_REQ_SVC, S_SR_NO)

@@ -29,6 +29,10 @@ Partial Public Class StlPay31M
     End Sub
 
     Private Sub printOnCompleted(ByVal sender As System.Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         Dim dr As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
 
@@ -199,6 +203,10 @@ Partial Public Class StlPay31M
     End Sub
     Private Sub searchOnCompleted(ByVal sender As Object, ByVal e As CALRENOR.SC.WCF.SRBiz.MethodCallCompletedEventArgs)
 
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Return
+        End If
         Dim ds As DataSet = e.Result
         ' The view is cleared before the status is checked, so a failed search leaves the screen
         ' empty.
