@@ -64,8 +64,10 @@ Partial Public Class StlPay02P
         report.Parameters("PERIOD").Value = dateFormat(FR_YMD.Text) + " ~ " + dateFormat(TO_YMD.Text)
         report.Parameters("TITLE").Value = "Payment List(" + REQ_SVC.Text + ")"
         report.DataSource = AdaptDataSourceForReport(ds)
-        Dim printTool As New ReportPrintTool(report)
-        printTool.ShowPreviewDialog()
+        Using printTool As New ReportPrintTool(report)
+            printTool.ShowPreviewDialog()
+        End Using
+        report.Dispose()
     End Sub
     ''' <summary>
     ''' Either a full payment date range or a tax issue month is enough to search; a month alone

@@ -184,8 +184,10 @@ Partial Public Class StlArap04L
             report.RequestParameters = False
             report.DataSource = Common.AdaptDataSourceForReport(ds)
 
-            Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-            printTool.ShowPreviewDialog()
+            Using printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+                printTool.ShowPreviewDialog()
+            End Using
+            report.Dispose()
         Else
             MsgBox(drKeys("StatusMessage"))
         End If

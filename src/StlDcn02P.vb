@@ -67,8 +67,10 @@ Partial Public Class StlDcn02P
         ' report parameters.
         report.RequestParameters = False
         report.DataSource = Common.AdaptDataSourceForReport(ds)
-        Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-        printTool.ShowPreviewDialog()
+        Using printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+            printTool.ShowPreviewDialog()
+        End Using
+        report.Dispose()
     End Sub
 #End Region
 

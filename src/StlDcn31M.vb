@@ -47,9 +47,11 @@ Partial Public Class StlDcn31M
             ' The title is the DEBIT or CREDIT text set when the detail was loaded.
             report.Parameters("TITLE").Value = lblBalance.Text
             report.DataSource = Common.AdaptDataSourceForReport(resultSet)
-            Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-            printTool.AutoShowParametersPanel = False
-            printTool.ShowPreviewDialog()
+            Using printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+                printTool.AutoShowParametersPanel = False
+                printTool.ShowPreviewDialog()
+            End Using
+            report.Dispose()
         Else
             MsgBox(kvp("StatusMessage"))
         End If

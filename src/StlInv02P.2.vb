@@ -69,8 +69,10 @@ Partial Public Class StlInv02P
             rpt.DataSource = Common.AdaptDataSourceForReport(ds)
             ' Stops the preview from prompting for parameter values that were already set.
             rpt.RequestParameters = False
-            Dim pt As ReportPrintTool = New ReportPrintTool(rpt)
-            pt.ShowPreviewDialog()
+            Using pt As ReportPrintTool = New ReportPrintTool(rpt)
+                pt.ShowPreviewDialog()
+            End Using
+            rpt.Dispose()
         Else
             MsgBox(kvp("StatusMessage"))
             Exit Sub

@@ -175,10 +175,12 @@ Partial Public Class StlInv31M
 
 
             rptStl.DataSource = Common.AdaptDataSourceForReport(result)
-            Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(rptStl)
-            printTool.AutoShowParametersPanel = False
+            Using printTool As New DevExpress.XtraReports.UI.ReportPrintTool(rptStl)
+                printTool.AutoShowParametersPanel = False
 
-            printTool.ShowPreviewDialog()
+                printTool.ShowPreviewDialog()
+            End Using
+            rptStl.Dispose()
 
 
         Else

@@ -174,11 +174,13 @@ Partial Public Class StlPay31M
 
             xtraReport.DataSource = Common.AdaptDataSourceForReport(ds)
 
-            Dim tool As New ReportPrintTool(xtraReport)
+            Using tool As New ReportPrintTool(xtraReport)
 
-            tool.AutoShowParametersPanel = False
+                tool.AutoShowParametersPanel = False
 
-            tool.ShowPreviewDialog()
+                tool.ShowPreviewDialog()
+            End Using
+            xtraReport.Dispose()
 
         Else
             MsgBox(dr("StatusMessage"))
