@@ -20,8 +20,8 @@ Partial Public Class StlArap01L
         Dim ds As DataSet = e.Result
         Dim drKeys As DataRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
 
-        ' Only a SUCCESS status opens a preview. Any other status shows nothing, and the first row
-        ' of KEY_VALUE_PAIRS must exist.
+        ' Only a SUCCESS status opens a preview. Any other status shows its message, and the first
+        ' row of KEY_VALUE_PAIRS must exist.
         If drKeys("Status") = "SUCCESS" Then
             Dim report As New DevExpress.XtraReports.UI.XtraReport
 
@@ -68,6 +68,8 @@ Partial Public Class StlArap01L
                 End Using
                 report.Dispose()
             End If
+        Else
+            MsgBox(drKeys("StatusMessage"))
         End If
     End Sub
 
