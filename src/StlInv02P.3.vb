@@ -65,9 +65,8 @@ Partial Public Class StlInv02P
                     Exit For
                 End If
 
-                ' Any non-null INV_GRP_NO counts as already grouped, including an empty string. Or
-                ' evaluates both sides.
-                If Not IsDBNull(bgv_AIR.GetRowCellValue(i, "INV_GRP_NO")) Or bgv_AIR.GetRowCellValue(i, "INV_GRP_NO").ToString <> "" Then
+                ' A row that already has a group number (neither null nor empty) must be ungrouped first.
+                If Not IsDBNull(bgv_AIR.GetRowCellValue(i, "INV_GRP_NO")) AndAlso bgv_AIR.GetRowCellValue(i, "INV_GRP_NO").ToString <> "" Then
                     dCntDup = dCntDup + 1
                     Exit For
                 End If
