@@ -30,14 +30,14 @@ Partial Public Class StlDcn31M
 
             Dim report As New DevExpress.XtraReports.UI.XtraReport
 
-            ' The layout follows the search service: AIR and SEA each have their own layout file.
-            If S_REQ_SVC.SelectedValue = "AIR" Then
+            ' The layout follows the loaded note's service: AIR and SEA each have their own layout file.
+            If REQ_SVC.Text = "AIR" Then
                 report.LoadLayout(Common.ReportPath + "STL\StlDcn31M_A.repx")
             Else
-                If S_REQ_SVC.SelectedValue = "SEA" Then
+                If REQ_SVC.Text = "SEA" Then
                     report.LoadLayout(Common.ReportPath + "STL\StlDcn31M_S.repx")
                 Else
-                    MsgBox("Service is required!")
+                    MsgBox("No print layout for service " & REQ_SVC.Text)
                     Return
                 End If
             End If

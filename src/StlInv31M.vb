@@ -155,7 +155,7 @@ Partial Public Class StlInv31M
                 rptStl.Parameters("TOT_AMT").Value = "Total(" + ClientSessionOfficeInfo.CurrencyCode + ")"
                 rptStl.Parameters("TOT_AMT1").Value = T_FARE_LOC_AMT.Text
             End If
-            If S_REQ_SVC.SelectedValue = "SEA" Then
+            If REQ_SVC.Text = "SEA" Then
                 If result.Tables.Contains("Data.CONTAINER") Then
                     Cntr_nm = ""
                     For h As Integer = 0 To result.Tables("Data.CONTAINER").Rows.Count - 1

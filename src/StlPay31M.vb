@@ -155,14 +155,14 @@ Partial Public Class StlPay31M
 
             ' Only AIR and SEA fill the transport fields. Any other service leaves these report
             ' parameters at their layout defaults.
-            If S_REQ_SVC.SelectedValue = "AIR" Then
+            If REQ_SVC.Text = "AIR" Then
                 xtraReport.Parameters("FLIGHT_NO").Value = "Flight No"
                 ' Only the first HEAD row is used for vessel, voyage, weight and measure.
                 xtraReport.Parameters("VSL_VOY").Value = ds.Tables("Data.HEAD").Rows(0)("VSL")
                 xtraReport.Parameters("VOL_MSR").Value = "Vol. Weight"
                 xtraReport.Parameters("VOL_MSR1").Value = ds.Tables("Data.HEAD").Rows(0)("CHB_WGT")
                 xtraReport.Parameters("VOL_MSR2").Value = "KG"
-            ElseIf S_REQ_SVC.SelectedValue = "SEA" Then
+            ElseIf REQ_SVC.Text = "SEA" Then
                 xtraReport.Parameters("FLIGHT_NO").Value = "VSL/VOY"
                 xtraReport.Parameters("VSL_VOY").Value = ds.Tables("Data.HEAD").Rows(0)("VSL") & " / " & ds.Tables("Data.HEAD").Rows(0)("VOY")
                 xtraReport.Parameters("VOL_MSR").Value = "Measure"
