@@ -150,9 +150,9 @@ Partial Public Class StlDcn31M
         End If
         ' The service text uses bare line feeds. The text boxes need CR LF to show the line
         ' breaks.
-        BANK_INFO.Text = BANK_INFO.Text.Replace(vbLf, vbCrLf)
+        BANK_INFO.Text = BANK_INFO.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
 
-        RMK.Text = RMK.Text.Replace(vbLf, vbCrLf)
+        RMK.Text = RMK.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
 
         Dim INV_AMT As Double = 0
         Dim INV_LOC_AMT As Double = 0

@@ -175,7 +175,7 @@ Partial Public Class StlInv02P
             Me.TAX_RMK.Text = Me.bgv_AIR.GetRowCellValue(0, "TAX_RMK").ToString
             ' Multiline Windows Forms text boxes break lines only on CRLF. Bare LF from the data
             ' would show on one line.
-            Me.TAX_RMK.Text = Me.TAX_RMK.Text.Replace(vbLf, vbCrLf)
+            Me.TAX_RMK.Text = Me.TAX_RMK.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         End If
 
     End Sub

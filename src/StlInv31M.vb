@@ -270,9 +270,9 @@ Partial Public Class StlInv31M
         End If
         ' Multiline Windows Forms text boxes need CRLF. Text arriving with bare LF breaks would
         ' show on one line.
-        BANK_INFO.Text = BANK_INFO.Text.Replace(vbLf, vbCrLf)
-        RMK.Text = RMK.Text.Replace(vbLf, vbCrLf)
-        TAX_RMK.Text = TAX_RMK.Text.Replace(vbLf, vbCrLf)
+        BANK_INFO.Text = BANK_INFO.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
+        RMK.Text = RMK.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
+        TAX_RMK.Text = TAX_RMK.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         If OPT_ITEM3.Text = "" Then
             DivLgdInfo.Visible = False
         Else

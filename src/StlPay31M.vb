@@ -272,7 +272,7 @@ Partial Public Class StlPay31M
         End If
         ' Line feeds from the back end are widened to CRLF so the multiline text box shows the
         ' breaks.
-        RMK.Text = RMK.Text.Replace(vbLf, vbCrLf)
+        RMK.Text = RMK.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         Dim Ctotal As Double = 0
         Dim Vtotal As Double = 0
         Dim Ltotal As Double = 0
