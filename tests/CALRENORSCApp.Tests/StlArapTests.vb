@@ -139,6 +139,10 @@ Public Class StlArapTests
             Assert.Equal({"A001", "A002", "A003", "C001", "C003", "C004", "P001", "P002", "P003"}, Rows(statement, "CUST_CD"))
             Assert.Equal(4, statement.Select("ARAP = 'AP'").Length) ' the AR filter does not apply to the combined statement
             Assert.Empty(run.Messages)
+            Ctl(Of Control)(screen, "S_INV_YMD_FM").Text = ""
+            run.Click(screen, "btnPrint")
+            Assert.Equal({"Please input Date!"}, run.Messages)
+            Assert.Equal(3, run.Previews.Count)
         End Using
     End Sub
 

@@ -303,6 +303,7 @@ Public Class StlDcnTests
     Public Sub StlDcn31M_Print_PreviewsTheServicesLayoutTitledDebitOrCredit()
         Using run As New ProgramRun()
             Dim screen As StlDcn31M = Search31M(Of StlDcn31M)(run, "AIR", "DC2612002")
+            screen.S_REQ_SVC.SelectedValue = "TMS" ' the layout follows the loaded note, not the search box
             run.Click(screen, "btnPrint")
             Search31M(Of StlDcn31M)(run, "SEA", "DC2612001")
             run.Click(screen, "btnPrint")

@@ -427,6 +427,7 @@ Public Class StlInvTests
             Assert.Equal({"Please search Invoice"}, run.Messages)
             For Each inv In {"AIR IV2612006", "SEA IV2612001", "AIR IV2612002"}
                 screen = Search31M(Of StlInv31M)(run, inv.Split(" "c)(0), inv.Split(" "c)(1))
+                screen.S_REQ_SVC.SelectedValue = "TMS" ' the layout follows the loaded invoice, not the search box
                 run.Click(screen, "btnPrint")
             Next
             Dim p = Function(i As Integer, name As String) Convert.ToString(run.Previews(i).Parameters(name).Value)

@@ -210,9 +210,13 @@ Public Class StlPayTests
     <Fact>
     Public Sub Pay02P_DoubleClick_OpensThePaymentAndShowsPlConfirm()
         Using run As New ProgramRun()
-            Dim screen As StlPay02P = OpenList(run)
+            Dim screen As StlPay02P = run.Open(Of StlPay02P)("FR_YMD", "20260301", "TO_YMD", "20260331", "SLIP_YN", "Y")
             run.Click(screen, "btnSearch")
             Dim grid As WebGrid = Ctl(Of WebGrid)(screen, "WG1")
+            run.ClickCell(grid, 0, "SLIP_NO", True) ' PY2603001's slip opens the slip screen only, which is not part of this program
+            Assert.Same(screen, run.Main.ActiveMdiChild)
+            run.Open(Of StlPay02P)("FR_YMD", "20261201", "TO_YMD", "20261214", "SLIP_YN", "N")
+            run.Click(screen, "btnSearch")
             run.ClickCell(grid, 1, "INV_NO", True)
             Dim pay As StlPay31M = Assert.IsType(Of StlPay31M)(run.Main.ActiveMdiChild)
             Assert.Equal("PY2612002", Ctl(Of TextBox)(pay, "INV_NO").Text)
@@ -321,6 +325,7 @@ Public Class StlPayTests
             Assert.Equal({"Please search Payment"}, run.Messages)
             For Each payment In {({"AIR", "PY2612005"}), ({"SEA", "PY2612001"}), ({"SEA", "PY2612006"})}
                 Search31M(Of StlPay31M)(run, payment(0), payment(1))
+                screen.S_REQ_SVC.SelectedValue = "TMS" ' the transport fields follow the loaded payment, not the search box
                 run.Click(screen, "btnPrint")
                 run.Pump(800)
             Next
