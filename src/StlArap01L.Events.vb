@@ -73,12 +73,12 @@ Partial Public Class StlArap01L
         End If
     End Sub
 
-    Private Sub StlDcn01L_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StlArap01L_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         setDefaultValues()
     End Sub
 
-    Private Sub btnExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcel.Click
 
         ExcelData()
     End Sub
@@ -114,9 +114,5 @@ Partial Public Class StlArap01L
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
         PrintData()
-    End Sub
-
-    Private Sub btnExcel_Click_1(sender As Object, e As EventArgs) Handles btnExcel.Click
-        ExcelData()
     End Sub
 End Class

@@ -193,7 +193,7 @@ Partial Public Class StlArap04L
         End If
     End Sub
 
-    Private Sub StlDcn01L_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StlArap04L_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         setDefaultValues()
     End Sub
 

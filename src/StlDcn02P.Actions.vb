@@ -283,7 +283,7 @@ Partial Public Class StlDcn02P
     End Sub
     Public Sub UpdateRemark()
     End Sub
-    Private Sub StlInv02P_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub StlDcn02P_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call setDefaultValues()
     End Sub
     Private Sub btnSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnSearch.Click

@@ -31,15 +31,15 @@ Partial Public Class StlInv02P
         args(0) = Me.ConvertToDataset
 
         Try
-            ' The report is built in print_OnCompled once the call completes. This Catch only
+            ' The report is built in print_OnCompleted once the call completes. This Catch only
             ' covers exceptions thrown while starting the call.
-            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlInv02P", "Print", args, AddressOf print_OnCompled)
+            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlInv02P", "Print", args, AddressOf print_OnCompleted)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
-    Private Sub print_OnCompled(ByVal sender As Object, ByVal e As MethodCallCompletedEventArgs)
+    Private Sub print_OnCompleted(ByVal sender As Object, ByVal e As MethodCallCompletedEventArgs)
         If e.Error IsNot Nothing Then
             MsgBox(e.Error.Message)
             Return

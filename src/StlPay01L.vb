@@ -155,7 +155,7 @@ Partial Public Class StlPay01L
 
 #End Region
 
-    Private Sub StlDcn01L_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub StlPay01L_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         setDefaultValues()
     End Sub
 

@@ -130,7 +130,7 @@ Partial Public Class StlPay02P
         Me.FR_YMD.Focus()
     End Sub
 
-    Private Sub StlInv02P_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub StlPay02P_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         setDefaultValues()
     End Sub
 
