@@ -9,9 +9,8 @@ Partial Public Class StlDcn31M
         If Not Me.ValidateRequiredData(New Control() {Me.INV_NO}) Then Return
         ' Printing needs only the trimmed invoice number.
         Dim args As Object() = New Object() {Trim(INV_NO.Text)}
-        Dim printData_OnCompleted As EventHandler(Of SRBiz.MethodCallCompletedEventArgs) = AddressOf Me.printData_OnCompleted
         Try
-            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlDcn31M", "Print", args, printData_OnCompleted)
+            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlDcn31M", "Print", args, AddressOf Me.printData_OnCompleted)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -26,8 +25,6 @@ Partial Public Class StlDcn31M
         Dim kvp As DataRow = kvpTable.Rows(0)
 
         If kvp("Status") = "SUCCESS" Then
-            Dim _Format As String = ""
-
             Dim report As New DevExpress.XtraReports.UI.XtraReport
 
             ' The layout follows the loaded note's service: AIR and SEA each have their own layout file.
@@ -62,9 +59,8 @@ Partial Public Class StlDcn31M
         ' The argument order is service, MBL, SR, HBL, then invoice number. Blank text boxes are
         ' sent as they are.
         Dim args As Object() = New Object() {S_REQ_SVC.SelectedValue, S_MBL_NO.Text, S_SR_NO.Text, S_HBL_NO.Text, S_INV_NO.Text}
-        Dim searchData_OnCompleted As EventHandler(Of SRBiz.MethodCallCompletedEventArgs) = AddressOf Me.searchData_OnCompleted
         Try
-            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlDcn31M", "Search", args, searchData_OnCompleted)
+            WCFBiz.Instance.MethodCallAsync("CALRENOR.Biz.StlDcn31M", "Search", args, AddressOf Me.searchData_OnCompleted)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -357,8 +357,6 @@ Partial Public Class StlInv31M
 
     Private Sub FARE_GRP_GB_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FARE_GRP_GB.SelectedIndexChanged
         Dim currency As Integer
-        Dim allCur As Double = 0.0
-        Dim Ncurrency As String = ""
         Dim currChk As Integer = 0
         Dim curr As String = FARE_GRP_GB.SelectedValue
 

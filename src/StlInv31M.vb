@@ -116,7 +116,6 @@ Partial Public Class StlInv31M
                 Next
             End If
 
-            Dim formName As String = ""
             Dim rptStl As New DevExpress.XtraReports.UI.XtraReport
 
             If REQ_SVC.Text = "AIR" Then

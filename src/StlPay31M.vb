@@ -120,9 +120,7 @@ Partial Public Class StlPay31M
                 Next i
             End If
 
-            Dim xtraReport As XtraReport = Nothing
-            Dim reportName As String = ""
-            xtraReport = New XtraReport()
+            Dim xtraReport As New XtraReport()
 
             xtraReport.LoadLayout(Common.ReportPath + "STL\StlPay31M.repx")
 
