@@ -39,7 +39,7 @@ Partial Public Class StlInv31M
             Dim totalcurrency As String = ""
             Dim OverseaCurr As String = ""
             Dim Rcount As Integer = 0
-            Dim otherPosi As Integer = -1
+            Dim localIndex As Integer = -1
             For i As Integer = 0 To bgv2.RowCount - 1
                 If CurrencyList.Contains(bgv2.GetRowCellValue(i, "CURR_CD").ToString) = False Then
                     CurrencyList += bgv2.GetRowCellValue(i, "CURR_CD") & "/"
@@ -70,25 +70,25 @@ Partial Public Class StlInv31M
                     If COUNTARR(i) = ClientSessionOfficeInfo.CurrencyCode Then
                         OverseaCurr = OverseaCurr + COUNTARR(i) + vbCrLf
                         Currlist(0) = COUNTARR(i)
-                        otherPosi = i
+                        localIndex = i
                         Exit For
                     End If
                 Next
                 ' The office currency, when present, is placed in slot 0 so it prints first. The
                 ' other currencies follow in their grid order.
-                Dim incur As Integer = If(otherPosi = -1, 0, 1)
+                Dim slot As Integer = If(localIndex = -1, 0, 1)
                 For i As Integer = 0 To COUNTARR.Length - 2
-                    If i <> otherPosi Then
+                    If i <> localIndex Then
                         If i = COUNTARR.Length - 2 Then
                             OverseaCurr = OverseaCurr + COUNTARR(i)
                         Else
                             OverseaCurr = OverseaCurr + COUNTARR(i) + vbCrLf
                         End If
-                        Currlist(incur) = COUNTARR(i)
-                        incur = incur + 1
+                        Currlist(slot) = COUNTARR(i)
+                        slot = slot + 1
                     End If
                 Next
-                Dim gama As Double = 0
+                Dim currencyTotal As Double = 0
                 For i As Integer = 0 To Currlist.Length - 2
                     For j As Integer = 0 To bgv2.RowCount - 1
                         ' Office-currency rows are summed from FARE_LOC_AMT and all other rows
@@ -96,9 +96,9 @@ Partial Public Class StlInv31M
                         ' currency's line.
                         If Currlist(i) = bgv2.GetRowCellValue(j, "CURR_CD").ToString Then
                             If Currlist(i) = ClientSessionOfficeInfo.CurrencyCode Then
-                                gama = gama + bgv2.GetRowCellValue(j, "FARE_LOC_AMT")
+                                currencyTotal = currencyTotal + bgv2.GetRowCellValue(j, "FARE_LOC_AMT")
                             Else
-                                gama = gama + bgv2.GetRowCellValue(j, "FARE_AMT")
+                                currencyTotal = currencyTotal + bgv2.GetRowCellValue(j, "FARE_AMT")
                             End If
 
                         End If
@@ -108,11 +108,11 @@ Partial Public Class StlInv31M
                     ' every total except the last, keeping it aligned line by line with
                     ' OverseaCurr.
                     If i = COUNTARR.Length - 2 Then
-                        totalcurrency = totalcurrency + Format(gama, "#,##0.00")
+                        totalcurrency = totalcurrency + Format(currencyTotal, "#,##0.00")
                     Else
-                        totalcurrency = totalcurrency + Format(gama, "#,##0.00") + vbCrLf
+                        totalcurrency = totalcurrency + Format(currencyTotal, "#,##0.00") + vbCrLf
                     End If
-                    gama = 0
+                    currencyTotal = 0
                 Next
             End If
 

@@ -59,20 +59,20 @@ Partial Public Class StlPay01L
         End If
 
         Dim ds As DataSet = e.Result
-        Dim sib As DataRow
+        Dim statusRow As DataRow
         Me.T_FARE_LOC_AMT.Text = ""
         ' The grid and total are cleared before the status is checked, so a failed search leaves
         ' an empty grid rather than the previous results.
         CType(Me.WG1.DataSource, DataTable).Rows.Clear()
 
         ' The first row of KEY_VALUE_PAIRS carries Status and StatusMessage.
-        sib = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
+        statusRow = ds.Tables("KEY_VALUE_PAIRS").Rows(0)
 
-        If sib.Item("Status") = "SUCCESS" Then
+        If statusRow.Item("Status") = "SUCCESS" Then
             Me.BindToDataset(ds, "Data")
             Me.Wg1Subtotal()
         Else
-            MsgBox(sib.Item("StatusMessage"))
+            MsgBox(statusRow.Item("StatusMessage"))
         End If
 
         ' Set on both success and failure.

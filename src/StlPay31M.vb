@@ -45,7 +45,7 @@ Partial Public Class StlPay31M
             Dim ArrayCurr() As String
             Dim ArrayUnique() As String
             Dim rowCount As Integer = 0
-            Dim RcountC As Integer = -1
+            Dim localIndex As Integer = -1
             For i = 0 To bgv2.RowCount - 1
                 ' The duplicate check is a substring test against the accumulated "CODE/" string,
                 ' not an exact match per code.
@@ -77,13 +77,13 @@ Partial Public Class StlPay31M
                     If ArrayCurr(i) = ClientSessionOfficeInfo.CurrencyCode Then
                         amt = amt + ArrayCurr(i) + vbCrLf
                         ArrayUnique(0) = ArrayCurr(i)
-                        RcountC = i
+                        localIndex = i
                         Exit For
                     End If
                 Next
-                Dim k As Integer = If(RcountC < 0, 0, 1)
+                Dim k As Integer = If(localIndex < 0, 0, 1)
                 For i = 0 To ArrayCurr.Length - 2
-                    If i <> RcountC Then
+                    If i <> localIndex Then
                         If i = ArrayCurr.Length - 2 Then
                             amt = amt + ArrayCurr(i)
                         Else
@@ -419,30 +419,30 @@ Partial Public Class StlPay31M
             Exit Sub
         End If
 
-        Dim previewArgs() As Object
+        Dim saveArgs() As Object
         Dim tmp_ins_flag As String = ""
         If Me.DataState = DataStates.Inserted Then
             tmp_ins_flag = "I"
         Else
             tmp_ins_flag = "U"
         End If
-        previewArgs = New Object(1) {tmp_ins_flag, getToDataSet()}
-        Dim previewDs As DataSet
+        saveArgs = New Object(1) {tmp_ins_flag, getToDataSet()}
+        Dim saveDs As DataSet
         Try
-            previewDs = WCFBiz.Instance.MethodCall("CALRENOR.Biz.StlPay31M", "Save", previewArgs, False)
+            saveDs = WCFBiz.Instance.MethodCall("CALRENOR.Biz.StlPay31M", "Save", saveArgs, False)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
         End Try
 
-        Dim previewDr As DataRow = previewDs.Tables("KEY_VALUE_PAIRS").Rows(0)
-        If previewDr("Status") <> "SUCCESS" Then
-            MsgBox(previewDr("StatusMessage"))
+        Dim saveDr As DataRow = saveDs.Tables("KEY_VALUE_PAIRS").Rows(0)
+        If saveDr("Status") <> "SUCCESS" Then
+            MsgBox(saveDr("StatusMessage"))
             Exit Sub
         End If
 
         ' The Save result is bound from "SearchResult.Data", not "Data" as in the searches.
-        BindToDataset(previewDs, "SearchResult.Data")
+        BindToDataset(saveDs, "SearchResult.Data")
 
         MsgBox("Operation completed successfully.")
 
