@@ -88,7 +88,7 @@ Partial Public Class StlInv31M
         ' Any charge ticked for billing that has no tax-invoice item name blocks the save.
         For i As Integer = bgv2.RowCount - 1 To 0 Step -1
 
-            If bgv2.GetRowCellValue(bgv2.FocusedRowHandle, "_INSFLAG") <> "D" Then
+            If bgv2.GetRowCellValue(i, "_INSFLAG") <> "D" Then
 
                 If bgv2.GetRowCellValue(i, "CHK") = True Then
 
