@@ -237,7 +237,7 @@ Public Class StlInv01L
                 Dim SR_NO As String = GV1.GetRowCellValue(GV1.FocusedRowHandle, "SR_NO")
                 Dim Svc As String = GV1.GetRowCellValue(GV1.FocusedRowHandle, "SVC_TYPE")
 
-                target_onLoad("", mbl, hbl, Mbl_no, Orgn_hbl, SR_NO, Svc)
+                target_onLoad("StlInv01M", mbl, hbl, Mbl_no, Orgn_hbl, SR_NO, Svc)
 
             End If
 
